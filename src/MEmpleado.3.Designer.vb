@@ -1,0 +1,52 @@
+Partial Class MEmpleado
+    Inherits System.Windows.Forms.Form
+
+    Public WithEvents OrejaEmpleado As System.Windows.Forms.TabControl
+    Public WithEvents Image7 As System.Windows.Forms.PictureBox
+    Public WithEvents EqtEmpleado As System.Windows.Forms.Label
+    Public WithEvents Image1 As System.Windows.Forms.PictureBox
+    Public WithEvents CmbSituacion As System.Windows.Forms.ComboBox
+    Public WithEvents CmbCondicion As System.Windows.Forms.ComboBox
+    Public WithEvents CmbActividad As System.Windows.Forms.ComboBox
+    Public WithEvents CmbZona As System.Windows.Forms.ComboBox
+    Public WithEvents CmbContratacion As System.Windows.Forms.ComboBox
+    Public WithEvents EqtSituacion As System.Windows.Forms.Label
+    Public WithEvents EqtCondicion As System.Windows.Forms.Label
+    Public WithEvents EqtActividad As System.Windows.Forms.Label
+    Public WithEvents EqtZona As System.Windows.Forms.Label
+    Public WithEvents DisSIJP As System.Windows.Forms.GroupBox
+    Public WithEvents CmbOSocial As System.Windows.Forms.ComboBox
+    Public WithEvents EtiqutaOSocial As System.Windows.Forms.Label
+    Public WithEvents EqtContratacion As System.Windows.Forms.Label
+    Friend WithEvents TexCargo As System.Windows.Forms.TextBox
+    Friend WithEvents TblCampo As System.Windows.Forms.ListView
+    Friend WithEvents TblConceptoDisponible As System.Windows.Forms.ListView
+    Friend WithEvents TblConceptoActual As System.Windows.Forms.ListView
+    Friend WithEvents TblHijo As System.Windows.Forms.ListView
+    Public WithEvents EqtRemuneracionAsignada As System.Windows.Forms.Label
+    Public WithEvents CmbRemuneracionAsignada As System.Windows.Forms.ComboBox
+    Friend WithEvents BtnValidar As System.Windows.Forms.Button
+    Friend WithEvents BtnCategoriaRapido As System.Windows.Forms.Button
+    Public WithEvents BtnElimnarHijo As System.Windows.Forms.Button
+    Public WithEvents EqtCentroCosto As System.Windows.Forms.Label
+    Friend WithEvents BtnCentroCostoRapido As System.Windows.Forms.Button
+    Public WithEvents CmbCentroCosto As System.Windows.Forms.ComboBox
+    Friend WithEvents DisComentario As System.Windows.Forms.GroupBox
+    Public WithEvents DiseñoDocumentoConyuge As System.Windows.Forms.GroupBox
+    Public WithEvents TexNumeroConyuge As System.Windows.Forms.TextBox
+    Public WithEvents OpnConyuge2 As System.Windows.Forms.RadioButton
+    Public WithEvents OpnConyuge1 As System.Windows.Forms.RadioButton
+    Public WithEvents OpnConyuge3 As System.Windows.Forms.RadioButton
+    Public WithEvents OpnConyuge0 As System.Windows.Forms.RadioButton
+    Public WithEvents EqtTipoDocumentoConyuge As System.Windows.Forms.Label
+    Public WithEvents EqtNumeroConyuge As System.Windows.Forms.Label
+    Public WithEvents DiseñoDocumentoHijo As System.Windows.Forms.GroupBox
+    Public WithEvents TexNumeroHijo As System.Windows.Forms.TextBox
+    Public WithEvents OpnHijo3 As System.Windows.Forms.RadioButton
+    Public WithEvents OpnHijo2 As System.Windows.Forms.RadioButton
+    Public WithEvents OpnHijo1 As System.Windows.Forms.RadioButton
+    Public WithEvents OpnHijo0 As System.Windows.Forms.RadioButton
+    Public WithEvents EqtTipoDocumentoHijo As System.Windows.Forms.Label
+    Public WithEvents EqtNumeroHijo As System.Windows.Forms.Label
+    Friend WithEvents EqtComentario As System.Windows.Forms.Label
+End Class
