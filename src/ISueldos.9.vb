@@ -1,5 +1,6 @@
 Partial Friend Class ISueldos
     Inherits Form
+    Private PuntoIrt As Integer, HojaIrd As Integer, Private_I As Integer, IndicadorLeftLetraIrDosRecibos As Integer
 #Region "Impresion - 02 de Octubre de 2014"
 
     ''' <summary>

@@ -20,7 +20,7 @@ Partial Friend Class MEmpleado
                 ' what comes before it, so "42     Perez Juan" gives Left(...,2) = "42" and Val =
                 ' 42. With no triple space, InStr returns 0 and Left gets -1, which throws and
                 ' lands in the Catch.
-                SubAbrirTblBD("SELECT * FROM SEmpleados WHERE Legajo = " & Val(Left(CmbEmpleado.Text, InStr(CmbEmpleado.Text, Space(3)) - 1)))
+                SubAbrirTblBD("SELECT * FROM SEmpleados WHERE Legajo = " & Val(Strings.Left(CmbEmpleado.Text, InStr(CmbEmpleado.Text, Space(3)) - 1)))
                 ' Assumes the query returned a row. An empty result throws, and the Catch shows
                 ' the unlink-first message.
                 With TTbl.Rows(0)
@@ -104,7 +104,7 @@ Partial Friend Class MEmpleado
 
             ' Same Legajo parsing as the delete handler. It depends on the five-space separator
             ' written when the combo is filled.
-            SubAbrirTblBD("SELECT * FROM SEmpleados WHERE Legajo = " & Val(Left(CmbEmpleado.Text, InStr(CmbEmpleado.Text, Space(3)) - 1)))
+            SubAbrirTblBD("SELECT * FROM SEmpleados WHERE Legajo = " & Val(Strings.Left(CmbEmpleado.Text, InStr(CmbEmpleado.Text, Space(3)) - 1)))
 
             With TTbl.Rows(0)
                 .Item("Apellido") = TexApellido.Text
@@ -265,7 +265,7 @@ Partial Friend Class MEmpleado
             ' For "42     Perez", InStr returns 3, Left gives "42 ", and Val ignores the trailing
             ' space, giving 42. Quotes in the concept name are doubled for the SQL literal, so
             ' O'Hara becomes O''Hara.
-            SubAbrirTblBD("SELECT * FROM SEmpleadosConceptos WHERE Legajo = " & Val(Left(CmbEmpleado.Text, InStr(2, CmbEmpleado.Text, " "))) & " AND Concepto = " & "'" & Replace(TblConceptoActual.SelectedItems(0).SubItems(1).Text, "'", "''") & "'")
+            SubAbrirTblBD("SELECT * FROM SEmpleadosConceptos WHERE Legajo = " & Val(Strings.Left(CmbEmpleado.Text, InStr(2, CmbEmpleado.Text, " "))) & " AND Concepto = " & "'" & Replace(TblConceptoActual.SelectedItems(0).SubItems(1).Text, "'", "''") & "'")
             With TTbl.Rows(0)
                 .Item("Orden") = TexOrdenConceptoActual.Text
                 .Item("Valor") = TexValorActual.Text
@@ -329,9 +329,9 @@ Partial Friend Class MEmpleado
             End If
 
             ' Left keeps the first space along with the digits, and Val ignores it.
-            SubAbrirTblBD("SELECT * FROM SEmpleados WHERE Legajo = " & Val(Left(CmbEmpleado.Text, InStr(CmbEmpleado.Text, Space(3)))) & " ORDER BY Legajo")
+            SubAbrirTblBD("SELECT * FROM SEmpleados WHERE Legajo = " & Val(Strings.Left(CmbEmpleado.Text, InStr(CmbEmpleado.Text, Space(3)))) & " ORDER BY Legajo")
             ' Int drops any fractional part Val might return, so the Legajo in the query is whole.
-            SubAbrirTblBD2("SELECT * FROM SEmpleadosConceptos WHERE Legajo = " & Int(Val(Left(CmbEmpleado.Text, InStr(2, CmbEmpleado.Text, " ")))) & " ORDER BY Orden, Concepto")
+            SubAbrirTblBD2("SELECT * FROM SEmpleadosConceptos WHERE Legajo = " & Int(Val(Strings.Left(CmbEmpleado.Text, InStr(2, CmbEmpleado.Text, " ")))) & " ORDER BY Orden, Concepto")
             SubAbrirTblBD3("SELECT * FROM Empresa")
             With TTbl.Rows(0)
                 ' Hourly concepts (FHorario, FMHorario) may be linked only when the employee's
@@ -347,7 +347,7 @@ Partial Friend Class MEmpleado
             Dim FilaConcepto As DataRow = TTbl2.NewRow
             With FilaConcepto
                 .Item("Empleador") = TTbl3.Rows(0).Item("Empleador").ToString
-                .Item("Legajo") = Val(Left(CmbEmpleado.Text, InStr(CmbEmpleado.Text, Space(3))))
+                .Item("Legajo") = Val(Strings.Left(CmbEmpleado.Text, InStr(CmbEmpleado.Text, Space(3))))
                 .Item("Orden") = TexOrdenConcepto.Text
                 .Item("Concepto") = TblConceptoDisponible.SelectedItems(0).SubItems(1).Text
                 ' Any type text not listed here leaves Tipo and Categoria unset on the new row.
@@ -404,7 +404,7 @@ Partial Friend Class MEmpleado
 
             ' Finds the child by Legajo and exact name. Only an existing child is updated, and a
             ' name with no match throws at Rows(0).
-            SubAbrirTblBD("SELECT * FROM SHijos WHERE Legajo = " & Val(Left(CmbEmpleado.Text, InStr(2, CmbEmpleado.Text, " "))) & " AND ApellidoNombreHijo = " & "'" & Replace(TexNombreHijo.Text, "'", "''") & "'" & " ORDER BY ApellidoNombreHijo")
+            SubAbrirTblBD("SELECT * FROM SHijos WHERE Legajo = " & Val(Strings.Left(CmbEmpleado.Text, InStr(2, CmbEmpleado.Text, " "))) & " AND ApellidoNombreHijo = " & "'" & Replace(TexNombreHijo.Text, "'", "''") & "'" & " ORDER BY ApellidoNombreHijo")
             With TTbl.Rows(0)
                 If OpnHijo0.Checked Then
                     .Item("DocumentoHijo") = OpnHijo0.Text

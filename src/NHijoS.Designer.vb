@@ -2,7 +2,7 @@
 #Region "Windows Form Designer generated code "
 	Private components As System.ComponentModel.IContainer
 	<System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
-		Dim resources As System.Resources.ComponentResourceManager = New System.Resources.ComponentResourceManager(GetType(NHijoS))
+		Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(NHijoS))
 		Me.BtnGuarDatHijo = New System.Windows.Forms.Button
 		Me.DiseñoHijo = New System.Windows.Forms.GroupBox
 		Me.DiseñoDocumentoHijo = New System.Windows.Forms.GroupBox

@@ -22,7 +22,7 @@ Friend Class NHijoS
                 ' first character. For "125 PEREZ JUAN", InStr gives 4, Left gives "125 " and Val
                 ' gives 125. Quotes in the payroll name are doubled so it stays a single SQL
                 ' literal.
-                SubAbrirTblBDSueldo2("SELECT * FROM Empleado WHERE NombreSueldo = '" & Replace(GlbListaSueldo, "'", "''") & "' AND Legajo = " & Val(Left(frmMHijoS.CmbEmpleado.Text, InStr(2, frmMHijoS.CmbEmpleado.Text, " "))))
+                SubAbrirTblBDSueldo2("SELECT * FROM Empleado WHERE NombreSueldo = '" & Replace(GlbListaSueldo, "'", "''") & "' AND Legajo = " & Val(Strings.Left(frmMHijoS.CmbEmpleado.Text, InStr(2, frmMHijoS.CmbEmpleado.Text, " "))))
                 SubAbrirTblBDSueldo3("SELECT * FROM Descripcion WHERE NombreSueldo = '" & Replace(GlbListaSueldo, "'", "''") & "'")
                 'TblSueldo2
                 Dim TDatosSueldo2 As Data.DataRow
@@ -43,7 +43,7 @@ Friend Class NHijoS
                 'Nombre de sueldo
                 TNuevoRegistro.Item("NombreSueldo") = GlbListaSueldo
                 'Legajo del empleado
-                TNuevoRegistro.Item("Legajo") = Val(Left(frmMHijoS.CmbEmpleado.Text, InStr(2, frmMHijoS.CmbEmpleado.Text, " ")))
+                TNuevoRegistro.Item("Legajo") = Val(Strings.Left(frmMHijoS.CmbEmpleado.Text, InStr(2, frmMHijoS.CmbEmpleado.Text, " ")))
 
                 '******Datos del hijo******
                 'Nombre

@@ -111,7 +111,6 @@ Module Variable
     Public Ruta As String
     Public Const Numerics As String = "Numeric"
     Public Const Dates As String = "Date"
-    Public Const Strings As String = "String"
     Public Const SinCategoria As String = "Sin Categoría"
     ''' <summary>
     ''' URI scheme prefix for mail links; the address follows the colon directly, with no slashes.

@@ -1,0 +1,6 @@
+Public Class FormulaTests
+    <Fact>
+    Public Sub PlaceholderCompiles()
+        Assert.True(True)
+    End Sub
+End Class
