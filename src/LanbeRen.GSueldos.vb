@@ -33,7 +33,7 @@ Partial Friend Class GSueldos
 			SubAbrirTblBDSueldo("SELECT * FROM Descripcion")
 			SubAbrirTblBDSueldo2("SELECT * FROM CampoSIJP")
 			SubAbrirTblBD("SELECT * FROM Empresa")
-			SubAbrirTblBD2("SELECT * FROM SEmpleados WHERE NOT Egreso <> NULL ORDER BY Legajo")
+			SubAbrirTblBD2("SELECT * FROM SEmpleados WHERE Egreso Is Null ORDER BY Legajo")
 			SubAbrirTblBD3("SELECT * FROM SCampoSIJP WHERE Inicio <> 0")
 			' The Legajo order here is relied on by the concept scan below.
 			SubAbrirTblBD4("SELECT SEmpleadosConceptos.Empleador, SEmpleadosConceptos.Legajo, SEmpleadosConceptos.Orden, SEmpleadosConceptos.Concepto, SEmpleadosConceptos.Categoria, SEmpleadosConceptos.Tipo, SEmpleadosConceptos.Valor, SEmpleadosConceptos.Multiplicador, SEmpleadosConceptos.[Desactivado], SEmpleadosConceptos.Alternativo FROM SEmpleados LEFT JOIN SEmpleadosConceptos ON SEmpleados.Legajo = SEmpleadosConceptos.Legajo WHERE((Not (SEmpleados.Egreso) Is Not Null) AND (SEmpleadosConceptos.Legajo) Is Not Null) ORDER BY SEmpleadosConceptos.Legajo, SEmpleadosConceptos.Orden, SEmpleadosConceptos.Concepto")
@@ -347,7 +347,7 @@ Partial Friend Class GSueldos
 		Try
 			If Not ValoresRealizado Then
 				Dim TRegistro As DataRow
-				SubAbrirTblBD("SELECT * FROM SEmpleados WHERE NOT Egreso <> NULL ORDER BY Legajo")
+				SubAbrirTblBD("SELECT * FROM SEmpleados WHERE Egreso Is Null ORDER BY Legajo")
 
 				' Clearing the list also drops any selection made before this activation.
 				ListaEmpleado.Items.Clear()

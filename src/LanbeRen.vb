@@ -31,7 +31,7 @@ Friend Class LanbeRen
             Case 4
                 Dim dim0 As String = "Transferir datos entre empresas"
                 If Not FnRestriccionVentanaGSueldos(dim0) Then
-                    MainMenu.MenuItems(0).MenuItems(5).Enabled = False
+                    MainMenu.MenuItems(0).MenuItems(4).Enabled = False
                     Dim frmTD As New TDEmpresa
                     frmTD.MdiParent = Me
                     frmTD.Visible = True

@@ -390,7 +390,7 @@ Friend Class MACampoSIJP
                     ' The employer name is read from the first row of SEmpleadosCampoSIJP. An
                     ' empty table makes Item(0) fail and the error is shown.
                     Call SubAbrirTblBD6("SELECT * FROM SEmpleadosCampoSIJP")
-                    TTbl3 = TTbl.Rows.Item(0)
+                    TTbl3 = TTbl6.Rows.Item(0)
                     e.Graphics.DrawString("Listado de Campos SICOSS variables por empleado", oFont13, Brushes.Blue, 50, 60)
                     e.Graphics.DrawLine(Pens.Red, 35, 104, 800, 104)
                     e.Graphics.DrawString(Date.Today & "  Empleador : " & TTbl3.Item("Empleador").ToString, oFont, Brushes.Black, 35, 112)

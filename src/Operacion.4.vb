@@ -211,7 +211,7 @@ Partial Module Operacion
                         Case "3"
                             NumeroEscrito = NumeroEscrito & "trece "
                         Case "4"
-                            NumeroEscrito = NumeroEscrito & "catorse "
+                            NumeroEscrito = NumeroEscrito & "catorce "
                         Case "5"
                             NumeroEscrito = NumeroEscrito & "quince "
                         Case "6"

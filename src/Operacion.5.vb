@@ -190,7 +190,7 @@ Partial Module Operacion
 
         'Prepara los referentes temporales si lo hubiera y da formateo a las fechas consultadas.
         If StrConv(Right(ExpresionFecha, 4), vbUpperCase) = "EEEE" Then ExpresionFecha = Left(ExpresionFecha, 6) & Right(FechaPeriodo, 4)
-        If StrConv(Mid(ExpresionFecha, 4, 2), vbUpperCase) = "EE" Then ExpresionFecha = Left(ExpresionFecha, 6) & Mid(FechaPeriodo, 4, 2) & Right(ExpresionFecha, 5)
+        If StrConv(Mid(ExpresionFecha, 4, 2), vbUpperCase) = "EE" Then ExpresionFecha = Left(ExpresionFecha, 3) & Mid(FechaPeriodo, 4, 2) & Right(ExpresionFecha, 5)
         If StrConv(Left(ExpresionFecha, 2), vbUpperCase) = "EE" Then ExpresionFecha = Left(FechaPeriodo, 2) & Right(ExpresionFecha, 8)
 
         'Determina el periodo inicio y el periodo de finalización que desea acotar.

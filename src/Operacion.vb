@@ -235,7 +235,7 @@ Partial Module Operacion
         FnFormulaNumeroComaPorPunto = FormulaNumero
     End Function
     Function FnRestriccionVentanaCompactar(ByRef NombreVentana As String) As Boolean
-        If LanbeRen.MainMenu.MenuItems(2).MenuItems(11).Enabled = False Then
+        If LanbeRen.MainMenu.MenuItems(2).MenuItems(12).Enabled = False Then
             MsgBox("Si el formulario ""Compactar BDs"" está abierta, no es posible ingresar al formulario " & NombreVentana & ".", MsgBoxStyle.Critical)
             FnRestriccionVentanaCompactar = True
         Else
@@ -243,7 +243,7 @@ Partial Module Operacion
         End If
     End Function
     Function FnRestriccionVentana(ByRef NombreVentana As String) As Boolean
-        If LanbeRen.MainMenu.MenuItems(2).MenuItems(5).Enabled = False Then
+        If LanbeRen.MainMenu.MenuItems(2).MenuItems(6).Enabled = False Then
             MsgBox("Si el formulario ""Empresa"" está abierta, no es posible ingresar el formulario " & NombreVentana & ".", MsgBoxStyle.Critical)
             Return True
         Else

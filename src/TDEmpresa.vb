@@ -16,7 +16,7 @@ Public Class TDEmpresa
     Dim EmpleadorOrigenAnterior, EmpleadorDestinoAnterior As String, RutaEmpleadorOrigen, RutaEmpleadorDestino As String
 
     Private Sub TDEmpresa_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
-        LanbeRen.MainMenu.MenuItems(0).MenuItems(5).Enabled = True
+        LanbeRen.MainMenu.MenuItems(0).MenuItems(4).Enabled = True
     End Sub
 
     Private Sub IDEmpresa_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
