@@ -1,6 +1,7 @@
-Public Class FormulaTests
+Public Class CuitTests
     <Fact>
-    Public Sub PlaceholderCompiles()
-        Assert.True(True)
+    Public Sub CuitValidoYNoValido()
+        Assert.Contains("es correcto", String.Join("|", Mensajes(Sub() Operacion.SubCUITValido("20-12345678-6"))))
+        Assert.Contains("no es correcto", String.Join("|", Mensajes(Sub() Operacion.SubCUITValido("20-12345678-0"))))
     End Sub
 End Class
