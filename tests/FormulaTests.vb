@@ -1,7 +1,10 @@
-Public Class CuitTests
+Public Class FormulaTests
     <Fact>
-    Public Sub CuitValidoYNoValido()
-        Assert.Contains("es correcto", String.Join("|", Mensajes(Sub() Operacion.SubCUITValido("20-12345678-6"))))
-        Assert.Contains("no es correcto", String.Join("|", Mensajes(Sub() Operacion.SubCUITValido("20-12345678-0"))))
+    Public Sub InterpreteRespetaPrecedencia()
+        Cancelar = False
+        Dim Expresion As String = "10-2*3", Resultado As Double
+        Operacion.SubInterpreteEcuacion(Expresion, Resultado)
+        Assert.False(Cancelar)
+        Assert.Equal(4.0, Resultado, 3)
     End Sub
 End Class
