@@ -1,0 +1,2 @@
+-- Sueld.mdb: the same tables and rows as sueldos.mdb.
+.read Datos/sueldos.sql
