@@ -42,7 +42,7 @@ INSERT INTO Configuracion VALUES (0, 1, 1, 1, 0, 0, 1, 1522499, 0, 0, 0, NULL, 0
 
 INSERT INTO Empresas VALUES ('EMPRESA MODELO S.A.', 'Av. Corrientes 1234, C.A.B.A.', 'Comercio minorista',
     'Av. Corrientes 1234, C.A.B.A.', '30-71234567-1', '901-123456-7', 'ANSES', 'Diciembre 2005', 0,
-    '2006-01-09 00:00:00', 'Banco de la Nación Argentina', '0', '<valores>', '<valores-empleado>');
+    '2006-01-09 00:00:00', 'Banco de la Nación Argentina', '0', '50374', '50374');
 
 INSERT INTO SCategoria VALUES ('EMPRESA MODELO S.A.', 'Administrativo', 'Personal mensualizado');
 INSERT INTO SCategoria VALUES ('EMPRESA MODELO S.A.', 'Operario', 'Personal jornalizado');

@@ -1,5 +1,5 @@
--- valores.mdb: one row, read at start (LanbeRen). The value stays the program's placeholder.
+-- valores.mdb: one row, read at start (LanbeRen) as a number; the Jet stand-in ignores the password made from it.
 CREATE TABLE Valores (
     Valores TEXT(50) COLLATE NOCASE NOT NULL PRIMARY KEY);
 
-INSERT INTO Valores VALUES ('<valores>');
+INSERT INTO Valores VALUES ('50374');
