@@ -29,15 +29,13 @@ Friend Class IClave
         If BtnCancelar.Text = "&Salir" Then
             End
         Else
-            Me.Visible = False
+            Me.Close()
         End If
     End Sub
 
     Private Sub IClave_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         TexClave.Text = ""
         Me.Visible = False
-        ' Cancela el Cerrado hace oculto el objeto Formulario.
-        e.Cancel = True
     End Sub
 
     Private Sub IClave_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
