@@ -386,12 +386,13 @@ Partial Friend Class GSueldos
 				LanbeRen.Cursor = System.Windows.Forms.Cursors.WaitCursor
 				SubDeshacer()
 				OperacionCancelar = True
+				CType(MdiParent, LanbeRen).MainMenu.MenuItems(1).MenuItems(0).Enabled = True
+				frmMaestro.BtnGSueldo.Enabled = True
 				Me.Visible = False
 				LanbeRen.Cursor = System.Windows.Forms.Cursors.Default
 			End If
 
 		Else
-			' The entry points to this form are re-enabled only on this path.
 			CType(MdiParent, LanbeRen).MainMenu.MenuItems(1).MenuItems(0).Enabled = True
 			frmMaestro.BtnGSueldo.Enabled = True
 			Me.Visible = False
