@@ -209,7 +209,7 @@ Partial Friend Class ISueldos
         LanbeRen.MainMenu.MenuItems(1).MenuItems(1).Enabled = True
         'Descarga el formulario
         Me.Visible = False
-        ' Cleared so a later Load does not auto-open an old run name.
+        ' Cleared so a later show does not auto-open an old run name.
         GlbLiquidacionAbrir = ""
         ' The close is cancelled and the form is only hidden, so the same instance and its loaded
         ' state are reused. Load does not run again on the next show.
@@ -254,6 +254,37 @@ Partial Friend Class ISueldos
         Catch ex As Exception
             MessageBox.Show(ex.Message, "TelteRix LanbeRen 2010", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
+    End Sub
+
+    ''' <summary>
+    ''' VisibleChanged fires on both show and hide, and Load runs only once for this kept
+    ''' instance: either way the fields, lists and buttons start clean, and a show with
+    ''' GlbLiquidacionAbrir set opens that payroll.
+    ''' </summary>
+    Private Sub ISueldos_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
+        Call SubLimpiarTex()
+        ListaSueldo.SelectedIndex = -1
+        ListaEmpleado.Items.Clear()
+        TblConcepto.Items.Clear()
+        CambioInterno = True
+        ChcConfirmada.Checked = False
+        CambioInterno = False
+        BtnRecibos.Enabled = False
+        ChcPrevisualizar.Enabled = False
+        Chc2Recibos.Enabled = False
+        BtnCImpresionR.Enabled = False
+        BtnLibro.Enabled = False
+        BtnExportacionSIJP.Enabled = False
+        BtnAdicion.Enabled = False
+        BtnModificar.Enabled = False
+        BtnEliminarConcepto.Enabled = False
+        BtnCalculo.Enabled = False
+        BtnEliminar.Enabled = False
+        BtnHijoSueldo.Enabled = False
+        If Me.Visible And GlbLiquidacionAbrir <> "" Then
+            ListaSueldo.Text = GlbLiquidacionAbrir
+            Call ListaSueldo_SelectedIndexChanged(ListaSueldo, New System.EventArgs())
+        End If
     End Sub
 
     Private Sub ISueldos_MouseMove(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
