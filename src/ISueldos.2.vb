@@ -197,7 +197,7 @@ Partial Friend Class ISueldos
                             Case "Código de Actividad"
                                 SubRegistrarCampo("ActividadSIJP", TFila5, TNumero, TFila3)
                             Case "Código de Condición"
-                                SubRegistrarCampo("ActividadSIJP", TFila5, TNumero, TFila3)
+                                SubRegistrarCampo("CondicionSIJP", TFila5, TNumero, TFila3)
                             Case "Código de Modalidad de Contratación"
                                 SubRegistrarCampo("ContratacionSIJP", TFila5, TNumero, TFila3)
                             Case "Código de Obra Social"
