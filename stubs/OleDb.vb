@@ -81,8 +81,10 @@ Namespace Global.System.Data.OleDb
 
         ' Dates are written as 'yyyy-MM-dd HH:mm:ss' text; a Single goes as the Double of its shortest text
         ' (0.1 and not 0.100000001), so that the update's WHERE finds what SQL text such as 0.1 stored.
+        ' A Yes/No column holds no Null in Jet: Null is written as No.
         Protected Overrides Sub OnRowUpdating(ByVal e As Common.RowUpdatingEventArgs)
             For Each p As Common.DbParameter In e.Command.Parameters
+                If p.Value Is DBNull.Value AndAlso e.Row.Table.Columns(p.SourceColumn)?.DataType Is GetType(Boolean) Then p.Value = False
                 If TypeOf p.Value Is Date Then p.Value = CDate(p.Value).ToString("yyyy-MM-dd HH:mm:ss", Inv)
                 If TypeOf p.Value Is Single Then p.Value = Double.Parse(CSng(p.Value).ToString("R", Inv), Inv)
             Next
