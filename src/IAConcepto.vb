@@ -58,8 +58,8 @@ Friend Class IAConcepto
                 ' three-character legajo. For "012 Perez Juan", that space is at 10, so Right
                 ' takes the last 4 characters, "Juan".
                 NuevaFila.Item("Nombre") = Trim(Microsoft.VisualBasic.Right(frmISueldos.ListaEmpleado.Text, Len(frmISueldos.ListaEmpleado.Text) - InStr(6, frmISueldos.ListaEmpleado.Text, " ")))    'Nombre Empleado
-                NuevaFila.Item("Concepto") = TblConceptoDisponible.SelectedItems(0).SubItems(2).Text
-                NuevaFila.Item("Categoria") = TblConceptoDisponible.SelectedItems(0).SubItems(3).Text
+                NuevaFila.Item("Concepto") = TblConceptoDisponible.SelectedItems(0).SubItems(1).Text
+                NuevaFila.Item("Categoria") = Trim(TblConceptoDisponible.SelectedItems(0).SubItems(3).Text)
                 NuevaFila.Item("Tipo") = "FH"
                 NuevaFila.Item("Multiplicador") = TexMulti.Text
                 NuevaFila.Item("Valor") = TexValor.Text
@@ -166,9 +166,9 @@ Friend Class IAConcepto
             ' TTbl is replaced by the query in the selection handler, so the list must be filled
             ' from it before that handler runs at the end of Load.
             SubAbrirTblBD("SELECT * FROM SConceptos ORDER BY Orden, Concepto")
-            ' Legajo is the first three characters and goes unquoted into the SQL, so it is read
-            ' as a number. Rows(0) throws when no employee matches, and the list stays empty.
-            SubAbrirTblBD2("SELECT * FROM SEmpleados WHERE Legajo = " & frmISueldos.ListaEmpleado.Text.Substring(0, 3))
+            ' Legajo is the text before the first space and goes unquoted into the SQL, so it is
+            ' read as a number. Rows(0) throws when no employee matches, and the list stays empty.
+            SubAbrirTblBD2("SELECT * FROM SEmpleados WHERE Legajo = " & frmISueldos.ListaEmpleado.Text.Substring(0, InStr(frmISueldos.ListaEmpleado.Text, " ")))
             FilaEmpleado = TTbl2.Rows(0)
             TblConceptoDisponible.Items.Clear()
             With TblConceptoDisponible
