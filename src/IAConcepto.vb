@@ -80,13 +80,14 @@ Friend Class IAConcepto
             NuevaFila2.Item("Legajo") = frmISueldos.ListaEmpleado.Text.Substring(0, InStr(frmISueldos.ListaEmpleado.Text, " "))                      'Legajo Empleado
             NuevaFila2.Item("Apellido") = Trim(Mid(frmISueldos.ListaEmpleado.Text, InStr(frmISueldos.ListaEmpleado.Text, " "), InStr(6, frmISueldos.ListaEmpleado.Text, " "))) 'Apellido Empleado
             NuevaFila2.Item("Nombre") = Trim(Microsoft.VisualBasic.Right(frmISueldos.ListaEmpleado.Text, Len(frmISueldos.ListaEmpleado.Text) - InStr(6, frmISueldos.ListaEmpleado.Text, " "))) 'Nombre Empleado
-            ' Maps the display name back to the two-letter code used in Load. FH stores only
-            ' Multiplicador, FM stores both formulas, and the other types store only FormulaValor.
-            ' A name not listed leaves Tipo unset.
+            ' Maps the display name back to the two-letter code used in Load. FH stores the typed
+            ' Multiplicador, FM stores both formulas, and every type stores FormulaValor, which the
+            ' recalculation values. A name not listed leaves Tipo unset.
             Select Case TblConceptoDisponible.SelectedItems(0).SubItems(2).Text
                 Case "FHorario"
                     NuevaFila2.Item("Tipo") = "FH"
                     NuevaFila2.Item("Multiplicador") = TexMulti.Text
+                    NuevaFila2.Item("FormulaValor") = TexValor.Text
                 Case "FFijo"
                     NuevaFila2.Item("Tipo") = "FF"
                     NuevaFila2.Item("FormulaValor") = TexValor.Text
