@@ -23,9 +23,9 @@ Friend Class IMFConcepto
         Dim FilaValores As DataRow
         Try
             With Variable.frmISueldos
-                ' The employee number is taken here as the first three characters of the list
-                ' text.
-                Call Operacion.SubAbrirTblBDSueldo2("SELECT * FROM Parcial WHERE NombreSueldo = '" & .ListaSueldo.Text.Replace("'", "''") & "' AND Legajo = " & .ListaEmpleado.Text.Substring(0, 3) & " And Concepto = '" & .TblConcepto.SelectedItems(0).SubItems(1).Text.Replace("'", "''") & "'")
+                ' The employee number is taken here as the list text up to and including its
+                ' first space.
+                Call Operacion.SubAbrirTblBDSueldo2("SELECT * FROM Parcial WHERE NombreSueldo = '" & .ListaSueldo.Text.Replace("'", "''") & "' AND Legajo = " & .ListaEmpleado.Text.Substring(0, InStr(.ListaEmpleado.Text, " ")) & " And Concepto = '" & .TblConcepto.SelectedItems(0).SubItems(1).Text.Replace("'", "''") & "'")
                 FilaParcial = Variable.TTblSueldo2.Rows(0)
                 'Actualizo el orden de la formula 
                 FilaParcial.Item("Orden") = TexOrden.Text
@@ -40,7 +40,7 @@ Friend Class IMFConcepto
                 ' For FHorario the multiplier is stored in both Valores and Parcial, and Valores
                 ' is saved first.
                 ElseIf .TblConcepto.SelectedItems(0).SubItems(2).Text = "FHorario" Then
-                    Call Operacion.SubAbrirTblBDSueldo("SELECT * FROM Valores WHERE NombreSueldo = '" & .ListaSueldo.Text.Replace("'", "''") & "' AND Legajo = " & .ListaEmpleado.Text.Substring(0, 3) & " And Concepto = '" & .TblConcepto.SelectedItems(0).SubItems(1).Text.Replace("'", "''") & "'")
+                    Call Operacion.SubAbrirTblBDSueldo("SELECT * FROM Valores WHERE NombreSueldo = '" & .ListaSueldo.Text.Replace("'", "''") & "' AND Legajo = " & .ListaEmpleado.Text.Substring(0, InStr(.ListaEmpleado.Text, " ")) & " And Concepto = '" & .TblConcepto.SelectedItems(0).SubItems(1).Text.Replace("'", "''") & "'")
                     FilaValores = Variable.TTblSueldo.Rows(0)
                     FilaValores.Item("Multiplicador") = TexMulti.Text
                     Variable.BDTblSueldo.Update(Variable.TTblSueldo)
