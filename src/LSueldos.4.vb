@@ -86,8 +86,9 @@ Partial Friend Class LSueldos
     End Sub
 
     Private Sub LSueldos_FormClosed(sender As Object, e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
-        ' Closing this form enables BtnLSueldo on frmMaestro again.
+        ' Closing this form enables BtnLSueldo on frmMaestro and Administración > Listado again.
         frmMaestro.BtnLSueldo.Enabled = True
+        LanbeRen.MainMenu.MenuItems(1).MenuItems(2).Enabled = True
     End Sub
 
     Private Sub LSueldos_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
