@@ -131,6 +131,8 @@ Public Class ECertificado
                         ' exception is caught below.
                         .Icon = New System.Drawing.Icon(Application.StartupPath & "\TelteRix.ico")
                         .ShowDialog()
+                        ' Mono keeps the preview's controller on the document: put the standard one back.
+                        .Document.PrintController = New StandardPrintController
                     End With
                 Else
                     Dim ventanadpi As New PrintDialog

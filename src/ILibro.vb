@@ -219,6 +219,8 @@ Public Class ILibro
                     .Text = "TelteRix LanbeRen 2010"
                     .Icon = New Icon(Windows.Forms.Application.StartupPath & "\TelteRix.ico")
                     .ShowDialog()
+                    ' Mono keeps the preview's controller on the document: put the standard one back.
+                    .Document.PrintController = New StandardPrintController
                 End With
             Else
                 Dim objPrint As New PrintDialog
@@ -446,6 +448,8 @@ Public Class ILibro
                     .Text = "TelteRix LanbeRen 2010"
                     .Icon = New Icon(Windows.Forms.Application.StartupPath & "\TelteRix.ico")
                     .ShowDialog()
+                    ' Mono keeps the preview's controller on the document: put the standard one back.
+                    .Document.PrintController = New StandardPrintController
                 End With
             Else
                 Dim objPrint As New PrintDialog

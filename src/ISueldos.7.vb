@@ -262,6 +262,8 @@ Partial Friend Class ISueldos
                     ' constructor throws and no preview is shown.
                     .Icon = New System.Drawing.Icon(Application.StartupPath & "\TelteRix.ico")
                     .ShowDialog()
+                    ' Mono keeps the preview's controller on the document: put the standard one back.
+                    .Document.PrintController = New StandardPrintController
                 End With
 
             Else

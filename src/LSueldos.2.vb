@@ -836,6 +836,8 @@ Partial Friend Class LSueldos
                         'Cargamos el icono de la aplicacion
                         .Icon = New Icon(System.Windows.Forms.Application.StartupPath & "\TelteRix.ico")
                         .ShowDialog()
+                        ' Mono keeps the preview's controller on the document: put the standard one back.
+                        .Document.PrintController = New StandardPrintController
                     End With
                 Else
                     Yimpresion = New System.Windows.Forms.PrintDialog
