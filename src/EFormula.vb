@@ -32,13 +32,6 @@ Friend Class EFormula
 		BarraEditor.Panels.Item(0).Text = "Presione aquí para salir del Editor de fórmulas salvando los cambios"
 	End Sub
 	
-	Private Sub EFormula_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
-		' Closing is always cancelled and the form only hidden, so this instance and its typed
-		' expression survive every Close call for later reuse.
-		e.Cancel = True
-		Me.Visible = False
-	End Sub
-	
 	Private Sub EFormula_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
 		Call SubIconGuarDat(Image1)
 		Call SubVariablesFormula(ListaConcepto)

@@ -113,9 +113,14 @@ Partial Module Operacion
                 TTbl5.Rows.Add(TFil5Nuevo)
 
                 ' Saving after each row means a cancellation keeps the rows already written for
-                ' earlier employees.
-                BDTbl5.Update(TTbl5)
-                TTbl5.AcceptChanges()
+                ' earlier employees. An employee who already has the concept is named in the message below.
+                Try
+                    BDTbl5.Update(TTbl5)
+                    TTbl5.AcceptChanges()
+                Catch
+                    TTbl5.RejectChanges()
+                    EmpleadoSinConcepto = EmpleadoSinConcepto & " - " & Estado.EqtNombre.Text
+                End Try
                 ' Lets the status window repaint and pending UI events run before Cancelar is
                 ' checked.
                 Application.DoEvents()

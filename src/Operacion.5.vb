@@ -199,14 +199,14 @@ Partial Module Operacion
             ' (16-28) or MM (1-28). Any other value ends with Cancelar set, including a day filled
             ' in from EE or AA.
             Case "PP"
-                FechaFinaliza = "01/" & Right(ExpresionFecha, 8)
-                FechaInicio = "15/" & Right(ExpresionFecha, 8)
+                FechaFinaliza = "01" & Right(ExpresionFecha, 8)
+                FechaInicio = "15" & Right(ExpresionFecha, 8)
             Case "SS"
-                FechaFinaliza = "16/" & Right(ExpresionFecha, 8)
-                FechaInicio = "28/" & Right(ExpresionFecha, 8)
+                FechaFinaliza = "16" & Right(ExpresionFecha, 8)
+                FechaInicio = "28" & Right(ExpresionFecha, 8)
             Case "MM"
-                FechaFinaliza = "01/" & Right(ExpresionFecha, 8)
-                FechaInicio = "28/" & Right(ExpresionFecha, 8)
+                FechaFinaliza = "01" & Right(ExpresionFecha, 8)
+                FechaInicio = "28" & Right(ExpresionFecha, 8)
             Case Else
                 MsgBox("No se determinó el período en el índice de uno de los conceptos del empleado :   " & UCase(Apellido & " " & Nombre), MsgBoxStyle.Critical)
                 Cancelar = True
