@@ -455,13 +455,13 @@ Partial Friend Class MEmpleado
         LanbeRen.BarraEstado.Panels(0).Text = ""
 
     End Sub
-    Private Sub OpnConyuge_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub OpnConyuge_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles OpnConyuge0.CheckedChanged, OpnConyuge1.CheckedChanged, OpnConyuge2.CheckedChanged, OpnConyuge3.CheckedChanged
 
 
         DatosNoGuardados = True
 
     End Sub
-    Private Sub OpnEmpleado_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub OpnEmpleado_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles OpnEmpleado0.CheckedChanged, OpnEmpleado1.CheckedChanged, OpnEmpleado2.CheckedChanged, OpnEmpleado3.CheckedChanged
 
 
         DatosNoGuardados = True
@@ -483,7 +483,7 @@ Partial Friend Class MEmpleado
         End If
 
     End Sub
-    Private Sub OpnHijo_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub OpnHijo_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles OpnHijo0.CheckedChanged, OpnHijo1.CheckedChanged, OpnHijo2.CheckedChanged, OpnHijo3.CheckedChanged
 
 
         DatosNoGuardadosHijo = True
@@ -835,13 +835,13 @@ Partial Friend Class MEmpleado
         DatosNoGuardados = True
 
     End Sub
-    Private Sub TexNumeroConyuge_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub TexNumeroConyuge_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles TexNumeroConyuge.TextChanged
 
 
         DatosNoGuardados = True
 
     End Sub
-    Private Sub TexNumeroHijo_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub TexNumeroHijo_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles TexNumeroHijo.TextChanged
 
 
         DatosNoGuardadosHijo = True

@@ -26,7 +26,7 @@ Friend Class MHijo
 					' combo. The combo text is the number, five spaces and the name, so "123
 					' Perez Juan" gives Left(…, 4) = "123 " and Val = 123. Doubling single quotes
 					' keeps the child's name inside the SQL literal.
-					SubAbrirTblBD("SELECT * FROM SHijos WHERE Legajo = " & Val(Microsoft.VisualBasic.Left(SeleccionEmpleado, InStr(2, SeleccionEmpleado, " "))) & "And ApellidoNombreHijo = '" & Replace(TexNombreHijo.Text, "'", "''") & "'")
+					SubAbrirTblBD("SELECT * FROM SHijos WHERE Legajo = " & Val(Microsoft.VisualBasic.Left(SeleccionEmpleado, InStr(2, SeleccionEmpleado, " "))) & " And ApellidoNombreHijo = '" & Replace(TexNombreHijo.Text, "'", "''") & "'")
 					' This takes the first matching row. If no row matches, Rows(0) throws and the
 					' Catch shows the message.
 					X = Variable.TTbl.Rows(0)
@@ -58,7 +58,7 @@ Friend Class MHijo
 				MessageBox.Show("Faltan datos requeridos.", "TelteRix LanbeRen 2010", MessageBoxButtons.OK, MessageBoxIcon.Error)
 			Else
 				' This uses the same employee number and name lookup as the delete.
-				SubAbrirTblBD("SELECT * FROM SHijos WHERE Legajo = " & Val(Microsoft.VisualBasic.Left(SeleccionEmpleado, InStr(2, SeleccionEmpleado, " "))) & "And ApellidoNombreHijo = '" & Replace(TexNombreHijo.Text, "'", "''") & "'")
+				SubAbrirTblBD("SELECT * FROM SHijos WHERE Legajo = " & Val(Microsoft.VisualBasic.Left(SeleccionEmpleado, InStr(2, SeleccionEmpleado, " "))) & " And ApellidoNombreHijo = '" & Replace(TexNombreHijo.Text, "'", "''") & "'")
 				X = Variable.TTbl.Rows(0)
 				If OpnHijo0.Checked Then
 					X.Item("DocumentoHijo") = OpnHijo0.Text
@@ -222,7 +222,7 @@ Friend Class MHijo
 		LanbeRen.BarraEstado.Panels.Item(0).Text = ""
 	End Sub
 	
-	Private Sub OpnHijo_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub OpnHijo_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles OpnHijo0.CheckedChanged, OpnHijo1.CheckedChanged, OpnHijo2.CheckedChanged, OpnHijo3.CheckedChanged
 		DatosNoGuardados = True
 	End Sub
 	
@@ -231,7 +231,7 @@ Friend Class MHijo
 		DatosNoGuardados = True
 	End Sub
 	
-	Private Sub TexNumeroHijo_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+	Private Sub TexNumeroHijo_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles TexNumeroHijo.KeyPress
 		DatosNoGuardados = True
 	End Sub
 	

@@ -71,7 +71,7 @@ Friend Class MHijoS
             If TexNombreHijo.Text = "" Then
                 MessageBox.Show("Antes debe seleccionar el nombre de un empleado.", "TelteRix LanbeRen 2010", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Else
-                Operacion.SubAbrirTblBDSueldo("SELECT * FROM Hijos WHERE NombreSueldo = '" & Replace(GlbListaSueldo, "'", "''") & "' AND Legajo = " & Val(Microsoft.VisualBasic.Left(SeleccionEmpleado, InStr(2, SeleccionEmpleado, " "))) & "And ApellidoNombreHijo = '" & Replace(TexNombreHijo.Text, "'", "''") & "'")
+                Operacion.SubAbrirTblBDSueldo("SELECT * FROM Hijos WHERE NombreSueldo = '" & Replace(GlbListaSueldo, "'", "''") & "' AND Legajo = " & Val(Microsoft.VisualBasic.Left(SeleccionEmpleado, InStr(2, SeleccionEmpleado, " "))) & " And ApellidoNombreHijo = '" & Replace(TexNombreHijo.Text, "'", "''") & "'")
                 Operacion.SubAbrirTblBDSueldo2("SELECT * FROM Descripcion WHERE NombreSueldo = '" & Replace(GlbListaSueldo, "'", "''") & "'")
 
                 ' Edits the first row returned for this payroll list, Legajo and child name.
@@ -270,7 +270,7 @@ Friend Class MHijoS
         SubCondicionFecha(TexNacimientoHijo, CInt(eventArgs.KeyCode))
         DatosNoGuardados = True
     End Sub
-    Private Sub TexNumeroHijo_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub TexNumeroHijo_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles TexNumeroHijo.KeyPress
         DatosNoGuardados = True
     End Sub
     Private Sub DiseñoHijo_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles DiseñoHijo.MouseMove

@@ -1,7 +1,7 @@
 Partial Friend Class NEmpleado
 	Inherits System.Windows.Forms.Form
 
-	Private Sub BtnFormula_MouseMove(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs)
+	Private Sub BtnFormula_MouseMove(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles BtnFormula0.MouseMove, BtnFormula1.MouseMove
 		LanbeRen.BarraEstado.Panels(0).Text = "Presione aquí para editar la ecuación seleccionada"
 	End Sub
 
@@ -127,7 +127,7 @@ Partial Friend Class NEmpleado
 			' the catch without undoing it.
 			MessageBox.Show("Los datos se guardaron. A continuación se enlazarán los campos genéricos si es necesario.", "TelteRix LanbeRen 2010", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
-			Dim ITbl3 As DataRow, ITbl4 As DataRow, ITbl5 As DataRow
+			Dim ITbl3 As DataRow, ITbl4 As DataRow
 			' Each SCampoSIJP field of type 'V' becomes one SEmpleadosCampoSIJP row for this file
 			' number. Its expression and value are copied from the field definition.
 			SubAbrirTblBD3("SELECT * FROM SCampoSIJP WHERE Tipo = 'V'")
@@ -135,7 +135,6 @@ Partial Friend Class NEmpleado
 			For Ciclo = 0 To TTbl3.Rows.Count - 1
 				ITbl3 = TTbl3.Rows(Ciclo)
 				ITbl4 = TTbl4.NewRow
-				ITbl5 = TTbl4.Rows(0)
 				' Empleador comes from the field row here, not from the company table.
 				ITbl4.Item("Empleador") = ITbl3.Item("Empleador").ToString
 				ITbl4.Item("Legajo") = Val(TexLegajo.Text)
@@ -205,9 +204,8 @@ Partial Friend Class NEmpleado
 				Exit Sub
 			End If
 
-			Dim ITbl2 As DataRow, ITbl3 As DataRow
+			Dim ITbl2 As DataRow
 			ITbl2 = TTbl2.NewRow
-			ITbl3 = TTbl2.Rows(0)
 			' The employer code comes from the first company row.
 			Dim ITbl4 As DataRow = TTbl3.Rows(0)
 			ITbl2.Item("Empleador") = ITbl4.Item("Empleador").ToString
@@ -310,7 +308,7 @@ Partial Friend Class NEmpleado
 				Exit Sub
 			End If
 
-			Dim ITbl As DataRow = TTbl.NewRow(), ITbl2 As DataRow = TTbl.Rows(0), ITbl5 As DataRow = TTbl3.Rows(0)
+			Dim ITbl As DataRow = TTbl.NewRow(), ITbl5 As DataRow = TTbl3.Rows(0)
 			ITbl.Item("Empleador") = ITbl5.Item("Empleador").ToString
 			ITbl.Item("Legajo") = TexLegajo.Text
 			ITbl.Item("ApellidoNombreHijo") = TexNombreHijo.Text

@@ -23,21 +23,21 @@ Partial Friend Class NEmpleado
 			Call SubAbrirTblBD2("SELECT * FROM SCategoria ORDER BY Categoria")
 			Call SubAbrirTblBD3("SELECT * FROM Documentacion")
 			Call SubAbrirTblBD7("SELECT * FROM SCentroCosto ORDER BY CentroCosto")
-			' Numero must be a valid row index in Documentacion; otherwise the catch shows the
-			' error and nothing below is filled.
-			Dim Datarow1 As DataRow = TTbl3.Rows(Numero)
+			' The first four Documentacion rows name the four document types; otherwise the catch
+			' shows the error and nothing below is filled.
+			Dim Datarow1 As DataRow = TTbl3.Rows(0)
 			OpnEmpleado0.Text = Datarow1.Item("NombreDocumento").ToString
 			OpnConyuge0.Text = Datarow1.Item("NombreDocumento").ToString
 			OpnHijo0.Text = Datarow1.Item("NombreDocumento").ToString
-			Dim Datarow2 As DataRow = TTbl3.Rows(Numero)
+			Dim Datarow2 As DataRow = TTbl3.Rows(1)
 			OpnEmpleado1.Text = Datarow2.Item("NombreDocumento").ToString
 			OpnConyuge1.Text = Datarow2.Item("NombreDocumento").ToString
 			OpnHijo1.Text = Datarow2.Item("NombreDocumento").ToString
-			Dim Datarow21 As DataRow = TTbl3.Rows(Numero)
+			Dim Datarow21 As DataRow = TTbl3.Rows(2)
 			OpnEmpleado2.Text = Datarow21.Item("NombreDocumento").ToString
 			OpnConyuge2.Text = Datarow21.Item("NombreDocumento").ToString
 			OpnHijo2.Text = Datarow21.Item("NombreDocumento").ToString
-			Dim Datarow22 As DataRow = TTbl3.Rows(Numero)
+			Dim Datarow22 As DataRow = TTbl3.Rows(3)
 			OpnEmpleado3.Text = Datarow22.Item("NombreDocumento").ToString
 			OpnConyuge3.Text = Datarow22.Item("NombreDocumento").ToString
 			OpnHijo3.Text = Datarow22.Item("NombreDocumento").ToString
@@ -197,7 +197,7 @@ Partial Friend Class NEmpleado
 	Private Sub NEmpleado_MouseMove(ByVal eventSender As Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
 		LanbeRen.BarraEstado.Panels.Item(0).Text = ""
 	End Sub
-	Private Sub OpnConyuge_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub OpnConyuge_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles OpnConyuge0.CheckedChanged, OpnConyuge1.CheckedChanged, OpnConyuge2.CheckedChanged, OpnConyuge3.CheckedChanged
 		DatosNoGuardados = True
 	End Sub
 	Private Sub OpnEstado_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles OpnEstado.CheckedChanged
@@ -211,7 +211,7 @@ Partial Friend Class NEmpleado
 			JubilacionTipo = "EST"
 		End If
 	End Sub
-	Private Sub OpnHijo_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub OpnHijo_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles OpnHijo0.CheckedChanged, OpnHijo1.CheckedChanged, OpnHijo2.CheckedChanged, OpnHijo3.CheckedChanged
 		DatosNoGuardadosHijo = True
 	End Sub
 	Private Sub OpnJornal_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles OpnJornal.CheckedChanged
@@ -340,10 +340,10 @@ Partial Friend Class NEmpleado
 	Private Sub TexNumero_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles TexNumero.TextChanged
 		DatosNoGuardados = True
 	End Sub
-	Private Sub TexNumeroConyuge_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub TexNumeroConyuge_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles TexNumeroConyuge.TextChanged
 		DatosNoGuardados = True
 	End Sub
-	Private Sub TexNumeroHijo_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub TexNumeroHijo_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles TexNumeroHijo.TextChanged
 		DatosNoGuardadosHijo = True
 	End Sub
 	Private Sub TexObra_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles TexObra.TextChanged
@@ -504,7 +504,7 @@ Partial Friend Class NEmpleado
 		frmNCentroCosto.Visible = True
 		BtnCentroCostoRapido.Enabled = False
 	End Sub
-	Private Sub OpnEmpleado_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+	Private Sub OpnEmpleado_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpnEmpleado0.CheckedChanged, OpnEmpleado1.CheckedChanged, OpnEmpleado2.CheckedChanged, OpnEmpleado3.CheckedChanged
 		DatosNoGuardados = True
 	End Sub
 	Private Sub BtnFormula0_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnFormula0.Click, BtnFormula1.Click

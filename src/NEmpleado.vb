@@ -23,13 +23,12 @@ Partial Friend Class NEmpleado
     Const CmtNoGuardadoPregunta As String = ". ¿Desea guardar los datos?"
 
     ''' <summary>
-    ''' Until they are assigned, these strings hold Nothing and Numero holds 0, so code that reads
-    ''' them must accept that starting state.
+    ''' Until they are assigned, these strings hold Nothing, so code that reads them must accept
+    ''' that starting state.
     ''' </summary>
     Dim ContratacionTipo As String
     Dim JubilacionTipo As String
     Dim NombreCmbCategoria As String
-    Dim Numero As Integer
     ''' <summary>
     ''' Main data, child and concept each have their own unsaved flag, so clearing one leaves the
     ''' others as they were. All three start as False.

@@ -1,6 +1,6 @@
 Friend Class NHijo
     Private lvwColumnSorter As ListViewColumnSorter 'Creamos la instancia de la clase ordenar
-    Dim Numero As Integer, DatosNoGuardados As Boolean
+    Dim DatosNoGuardados As Boolean
 
     Public Sub New()
         MyBase.New()
@@ -35,7 +35,6 @@ Friend Class NHijo
                 ' and no row is added.
                 Dim ColEmpleador As DataRow = TTbl2.Rows(0)
                 Dim NewRowX As DataRow = TTbl.NewRow
-                Dim Tbl5Col As DataRow = TTbl.Rows(0)
                 ' The employer name always comes from the first row of Empresa.
                 Dim ColEmpre As DataRow = TTbl3.Rows(0)
                 NewRowX("Empleador") = ColEmpre.Item("Empleador").ToString
@@ -130,13 +129,13 @@ Friend Class NHijo
             Call SubAbrirTblBD("SELECT * FROM SEmpleados ORDER BY Legajo")
             Call SubAbrirTblBD2("SELECT * FROM Documentacion")
             Dim TextoComboBox As String
-            Dim ColDocumentos As DataRow = TTbl2.Rows(Numero)
+            Dim ColDocumentos As DataRow = TTbl2.Rows(0)
             OpnHijo0.Text = ColDocumentos.Item("NombreDocumento").ToString
-            Dim ColDocumentos1 As DataRow = TTbl2.Rows(Numero)
+            Dim ColDocumentos1 As DataRow = TTbl2.Rows(1)
             OpnHijo1.Text = ColDocumentos1.Item("NombreDocumento").ToString
-            Dim ColDocumentos2 As DataRow = TTbl2.Rows(Numero)
+            Dim ColDocumentos2 As DataRow = TTbl2.Rows(2)
             OpnHijo2.Text = ColDocumentos2.Item("NombreDocumento").ToString
-            Dim ColDocumentos3 As DataRow = TTbl2.Rows(Numero)
+            Dim ColDocumentos3 As DataRow = TTbl2.Rows(3)
             OpnHijo3.Text = ColDocumentos3.Item("NombreDocumento").ToString
             TextoComboBox = Me.CmbEmpleado.Text 'Para guardar lo que se ha tipeado o lo que se ha seleccionado antes de salir del Form para evitar que el último valor que visualizaba la persona no se pierda al volver al Form.
             Me.CmbEmpleado.Items.Clear()
@@ -173,7 +172,7 @@ Friend Class NHijo
     Private Sub NHijo_MouseMove(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseMove
         LanbeRen.BarraEstado.Panels(0).Text = ""
     End Sub
-    Private Sub OpnHijo_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub OpnHijo_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles OpnHijo0.CheckedChanged, OpnHijo1.CheckedChanged, OpnHijo2.CheckedChanged, OpnHijo3.CheckedChanged
         DatosNoGuardados = True
     End Sub
     ''' <summary>
@@ -186,7 +185,7 @@ Friend Class NHijo
     Private Sub TexNombreHijo_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles TexNombreHijo.KeyPress
         Call SubMayuscula(eventArgs)
     End Sub
-    Private Sub TexNumeroHijo_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub TexNumeroHijo_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles TexNumeroHijo.KeyPress
         DatosNoGuardados = True
     End Sub
     Private Sub TexObservacionHijo_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles TexObservacionHijo.KeyPress

@@ -32,8 +32,6 @@ Friend Class NHijoS
                 'TblSueldo
                 Dim TNuevoRegistro As Data.DataRow
                 TNuevoRegistro = TTblSueldo.NewRow
-                Dim TDatos As Data.DataRow
-                TDatos = TTblSueldo.Rows(0)
                 'TblSueldo3
                 Dim TDatosSueldo3 As Data.DataRow
                 ' The document type is stored as the label text from the payroll's Descripcion
@@ -159,7 +157,7 @@ Friend Class NHijoS
         'Cuando los datos no son guardados
         DatosNoGuardados = True
     End Sub
-    Private Sub TexNumeroHijo_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub TexNumeroHijo_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles TexNumeroHijo.KeyPress
         'Cuando los datos no son guardados
         DatosNoGuardados = True
     End Sub
