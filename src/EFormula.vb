@@ -33,8 +33,10 @@ Friend Class EFormula
 	End Sub
 	
 	Private Sub EFormula_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
-		' Closing is always cancelled and the form only hidden, so this instance and its typed
-		' expression survive every Close call for later reuse.
+		' A dialog's Close only hides it; hiding it from here would leave the other windows
+		' disabled. Otherwise closing is cancelled and the form only hidden, so this instance and
+		' its typed expression survive every Close call for later reuse.
+		If Modal Then Exit Sub
 		e.Cancel = True
 		Me.Visible = False
 	End Sub
