@@ -32,9 +32,8 @@ Friend Class CHijos
                             TblHijo.Items.Add(.Item("ApellidoNombreHijo").ToString, ic)
                             TblHijo.Items(ic + 1).SubItems.Add("" & .Item("DocumentoHijo").ToString)
                             TblHijo.Items(ic + 1).SubItems.Add("" & .Item("NumeroHijo").ToString)
-                            ' An empty birth date makes CDate throw. The Catch then shows the
-                            ' error, and the rows added before it stay in the list.
-                            TblHijo.Items(ic + 1).SubItems.Add("" & FormatDateTime(CDate(.Item("NacimientoHijo").ToString), DateFormat.ShortDate))
+                            ' An empty birth date is listed empty.
+                            TblHijo.Items(ic + 1).SubItems.Add("" & If(.Item("NacimientoHijo").ToString = "", "", FormatDateTime(CDate(.Item("NacimientoHijo").ToString), DateFormat.ShortDate)))
                             TblHijo.Items(ic + 1).SubItems.Add("" & .Item("ObservacionHijo").ToString)
                         End With
                     Next Ciclo

@@ -344,9 +344,11 @@ Partial Friend Class MEmpleado
                     End If
                 End If
                 Tabla.Items.Item(Fila + 1).SubItems.Add("" & Linea.Item("NumeroHijo").ToString)
-                ' With no birth date no cell is added, so the remark takes the birth-date column.
+                ' With no birth date the birth-date cell is left empty.
                 If Linea.Item("NacimientoHijo").ToString.Length <> 0 Then
                     Tabla.Items.Item(Fila + 1).SubItems.Add(FormatDateTime(CDate(Linea.Item("NacimientoHijo").ToString), DateFormat.ShortDate))
+                Else
+                    Tabla.Items.Item(Fila + 1).SubItems.Add("")
                 End If
                 Tabla.Items.Item(Fila + 1).SubItems.Add("" & Linea.Item("ObservacionHijo").ToString)
             Next Ciclo

@@ -125,8 +125,8 @@ Friend Class MHijo
 							.Items.Add(X.Item("ApellidoNombreHijo").ToString, Numero)
 							.Items.Item(Numero + 1).SubItems.Add("" & X.Item("DocumentoHijo").ToString)
 							.Items.Item(Numero + 1).SubItems.Add("" & X.Item("NumeroHijo").ToString)
-							' CDate throws if the stored birth date is empty or not a date.
-							.Items.Item(Numero + 1).SubItems.Add("" & FormatDateTime(CDate(X.Item("NacimientoHijo").ToString), DateFormat.ShortDate))
+							' An empty birth date is listed empty.
+							.Items.Item(Numero + 1).SubItems.Add("" & If(X.Item("NacimientoHijo").ToString = "", "", FormatDateTime(CDate(X.Item("NacimientoHijo").ToString), DateFormat.ShortDate)))
 							.Items.Item(Numero + 1).SubItems.Add("" & X.Item("ObservacionHijo").ToString)
 						Next Variable.Ciclo
 					End With
