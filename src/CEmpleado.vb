@@ -9,8 +9,8 @@ Partial Friend Class CEmpleado
     Inherits System.Windows.Forms.Form
 #Region "DECLARACIONES"
     ''' <summary>
-    ''' The constructor assigns this field twice, so it ends up holding the sorter of the last
-    ''' ListView set up there, which is TblConceptoActual.
+    ''' One sorter, set on both TblHijos and TblConceptoActual in the constructor, so the one
+    ''' that both ColumnClick handlers change is the one each list sorts with.
     ''' </summary>
     Private lvwColumnSorter As ListViewColumnSorter ' Crea una instancia a una 'Columna Clasificador'
     Private InformacionImpresion As String
@@ -77,8 +77,6 @@ Partial Friend Class CEmpleado
         ' Asigna el ListViewItemSorter al Control ListView
         TblHijos.ListViewItemSorter = lvwColumnSorter
 
-        ' Crea una instancia a una nueva Columna Clasificador
-        lvwColumnSorter = New ListViewColumnSorter()
         ' Asigna el ListViewItemSorter al Control ListView
         TblConceptoActual.ListViewItemSorter = lvwColumnSorter
     End Sub

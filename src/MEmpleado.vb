@@ -44,14 +44,14 @@ Partial Friend Class MEmpleado
     Private CancelarCmb As Boolean
 
     ''' <summary>
-    ''' Builds the controls first, then attaches the shared column sorter to the field and concept
-    ''' lists. TblHijo gets no sorter here.
+    ''' Builds the controls first, then attaches the shared column sorter to the field, concept
+    ''' and children lists.
     ''' </summary>
     Public Sub New()
         MyBase.New()
         InitializeComponent()
-        ' One sorter instance serves all three lists below. Any column or order it keeps is
-        ' shared, so sorting one list by a column also changes how the other two compare their
+        ' One sorter instance serves all four lists below. Any column or order it keeps is
+        ' shared, so sorting one list by a column also changes how the others compare their
         ' items the next time they sort.
         lvwColumnSorter = New ListViewColumnSorter()
         ' This must come after InitializeComponent, since the list views only exist once the
@@ -61,6 +61,7 @@ Partial Friend Class MEmpleado
         ' handle the columns of all three lists.
         TblConceptoActual.ListViewItemSorter = lvwColumnSorter
         TblConceptoDisponible.ListViewItemSorter = lvwColumnSorter
+        TblHijo.ListViewItemSorter = lvwColumnSorter
     End Sub
 
     'Form reemplaza a Dispose para limpiar la lista de componentes.
