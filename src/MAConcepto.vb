@@ -23,7 +23,7 @@ Friend Class MAConcepto
     Private Sub BtnEliminar_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles BtnEliminar.Click
         Try
             Dim BD As System.Data.DataRow
-            Dim I As Integer, I2 As Integer
+            Dim I As Integer
             With TblConcepto
                 ' An empty Valor box stands in for "nothing selected". The prompt names only the
                 ' first selected entry, although all selected entries are unlinked.
@@ -33,14 +33,13 @@ Friend Class MAConcepto
                 End If
                 If MsgBox("¿Desea desenlazar el/los concepto/s del empleado inicial " & StrConv(.SelectedItems(0).SubItems(0).Text & " " & .SelectedItems(0).SubItems(1).Text, vbUpperCase), MsgBoxStyle.YesNo, "TelteRix LanbeRen 2010") = MsgBoxResult.No Then Exit Sub
                 Me.Cursor = Cursors.WaitCursor
-                ' Deletes go from the last selected entry down, because AcceptChanges drops the
-                ' deleted row and shifts the indexes after it.
+                ' Each entry's row is the one with its Legajo and Concepto (columns 0 and 3), the key
+                ' of SEmpleadosConceptos, whatever the list's order or what TTbl held before.
+                Operacion.SubAbrirTblBD("SELECT * FROM SEmpleadosConceptos")
                 For I = .SelectedItems.Count - 1 To 0 Step -1
-                    ' The list index is used as a TTbl row index. This holds only while TTbl still
-                    ' has the rows MAConcepto_Activated listed, in the same order.
-                    I2 = CInt(.SelectedIndices(I))
-                    BD = TTbl.Rows(I2)
-                    BD.Delete()
+                    For Each BD In TTbl.Select()
+                        If BD("Legajo").ToString = .SelectedItems(I).Text And BD("Concepto").ToString = .SelectedItems(I).SubItems(3).Text Then BD.Delete()
+                    Next
                     BDTbl.Update(TTbl)
                     TTbl.AcceptChanges()
                 Next I
