@@ -13,8 +13,9 @@ Partial Module Operacion
 
     Function FnRetHTML(ByVal Url As String) As String
         Dim wRequest As WebRequest = System.Net.WebRequest.Create(Url)
-        Dim wResponse As WebResponse = wRequest.GetResponse()
-        Return New StreamReader(wResponse.GetResponseStream()).ReadToEnd()
+        Using wResponse As WebResponse = wRequest.GetResponse()
+            Return New StreamReader(wResponse.GetResponseStream()).ReadToEnd()
+        End Using
     End Function
 
     Sub SubTablaOrdenarDatos(ByRef ControlList As ListView, ByRef e As ColumnClickEventArgs, ByRef lvwColumnSorter As ListViewColumnSorter, ByVal TipoVariable As String)
