@@ -58,7 +58,7 @@ Partial Friend Class MEmpleado
         ' designer code has created them; assigning earlier would hit Nothing.
         TblCampo.ListViewItemSorter = lvwColumnSorter
         ' TblConceptoActual and TblConceptoDisponible share the comparer with TblCampo, so it must
-        ' handle the columns of all three lists.
+        ' handle the columns of all these lists.
         TblConceptoActual.ListViewItemSorter = lvwColumnSorter
         TblConceptoDisponible.ListViewItemSorter = lvwColumnSorter
         TblHijo.ListViewItemSorter = lvwColumnSorter
