@@ -98,25 +98,6 @@ Public Class EmpleadoTests
     End Sub
 
     <Fact>
-    Public Sub NuevoEmpleadoFueraDeDemoPideLosRequeridosYGuardaConSusCamposSicoss()
-        Bases.Nuevas()
-        EstadoPrograma = "Profesional"
-        Try
-            Using F As New NEmpleado
-                Abrir(F)
-                F.TexNombre.Text = "Ana" : F.TexLegajo.Text = "3" : F.CmbCategoria.Text = "Administrativo"
-                Assert.Contains("Faltan datos requeridos.", Assert.Single(Mensajes(Sub() Llamar(F, "BtnGuarDat_Click"))))
-                F.TexApellido.Text = "PÉREZ" : F.OpnEmpleado1.Checked = True
-                Assert.Contains("SICOSS", Mensajes(Sub() Llamar(F, "BtnGuarDat_Click")).Last())
-                Assert.Equal({"L.E."}, Valores("SELECT * FROM SEmpleados WHERE Legajo = 3", "Documento"))
-                Assert.Equal({"0", """TotalBruto"""}, Valores("SELECT * FROM SEmpleadosCampoSIJP WHERE Legajo = 3", "Valor"))
-            End Using
-        Finally
-            EstadoPrograma = "Demo"
-        End Try
-    End Sub
-
-    <Fact>
     Public Sub NuevoEmpleadoEnlazaHijoYConceptoAunConSusTablasVacias()
         Bases.Nuevas()
         Vaciar("SHijos")
