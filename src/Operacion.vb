@@ -13,8 +13,9 @@ Partial Module Operacion
 
     Function FnRetHTML(ByVal Url As String) As String
         Dim wRequest As WebRequest = System.Net.WebRequest.Create(Url)
-        Dim wResponse As WebResponse = wRequest.GetResponse()
-        Return New StreamReader(wResponse.GetResponseStream()).ReadToEnd()
+        Using wResponse As WebResponse = wRequest.GetResponse()
+            Return New StreamReader(wResponse.GetResponseStream()).ReadToEnd()
+        End Using
     End Function
 
     Sub SubTablaOrdenarDatos(ByRef ControlList As ListView, ByRef e As ColumnClickEventArgs, ByRef lvwColumnSorter As ListViewColumnSorter, ByVal TipoVariable As String)
@@ -23,15 +24,15 @@ Partial Module Operacion
             ' being sorted.
             If (e.Column = lvwColumnSorter.SortColumn) Then
                 ' Reverse the current sort direction for this column.
-                If (lvwColumnSorter.Order = SortOrder.Ascending) Then
-                    lvwColumnSorter.Order = SortOrder.Descending
+                If (lvwColumnSorter.Order = Windows.Forms.SortOrder.Ascending) Then
+                    lvwColumnSorter.Order = Windows.Forms.SortOrder.Descending
                 Else
-                    lvwColumnSorter.Order = SortOrder.Ascending
+                    lvwColumnSorter.Order = Windows.Forms.SortOrder.Ascending
                 End If
             Else
                 ' Set the column number that is to be sorted; default to ascending.
                 lvwColumnSorter.SortColumn = e.Column
-                lvwColumnSorter.Order = SortOrder.Ascending
+                lvwColumnSorter.Order = Windows.Forms.SortOrder.Ascending
             End If
 
             ' Perform the sort with these new sort options.
