@@ -276,7 +276,7 @@ Friend Class CompactarBD
     End Sub
 
 
-    Private Sub CompactarBD_Activated(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Activated
+    Private Sub CompactarBD_Activated(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
 
         Dim TablaDatosEmpresasGral As DataRow
 

@@ -316,12 +316,12 @@ Friend Class Empresa
                         DirectorioBorrar = Ruta & Directorio
                         ' Borro las bds
                         Kill(DirectorioBorrar & "Director.mdb")
-                        ' Kill throws if any of the four files is missing, and RmDir throws if the
-                        ' folder still holds anything. Either one stops the method before the
-                        ' master row is deleted.
+                        ' Kill throws if Director.mdb or Sueldos.mdb is missing, and RmDir throws
+                        ' if the folder still holds anything. Either one stops the method before
+                        ' the master row is deleted. The *2.mdb copies exist only after Compactar.
                         Kill(DirectorioBorrar & "Sueldos.mdb")
-                        Kill(DirectorioBorrar & "director2.mdb")
-                        Kill(DirectorioBorrar & "sueldos2.mdb")
+                        If Dir(DirectorioBorrar & "director2.mdb") <> "" Then Kill(DirectorioBorrar & "director2.mdb")
+                        If Dir(DirectorioBorrar & "sueldos2.mdb") <> "" Then Kill(DirectorioBorrar & "sueldos2.mdb")
                         RmDir(Ruta & Directorio)
                         ' Borra los datos de la empresa de la bd del directorio Raiz
                         DataRowEmpresas.Delete()
@@ -609,7 +609,7 @@ Friend Class Empresa
 
     ''' <summary>
     ''' Answering Yes cancels the close so the edits can still be saved, and answering No closes
-    ''' without saving. The menu item is re-enabled only when nothing was pending.
+    ''' without saving. The menu item is re-enabled whenever the form does close.
     ''' </summary>
     Private Sub Empresa_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
 
@@ -617,9 +617,8 @@ Friend Class Empresa
             If MessageBox.Show("Realizó cambios en datos que no guardó en las BDs. ¿Desea guardar los cambios de los datos en las BDs?", "TelteRix LanbeRen 2010", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
                 e.Cancel = True
             End If
-        Else
-            LanbeRen.MainMenu.MenuItems(2).MenuItems(6).Enabled = True
         End If
+        If Not e.Cancel Then LanbeRen.MainMenu.MenuItems(2).MenuItems(6).Enabled = True
 
     End Sub
 

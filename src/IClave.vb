@@ -29,15 +29,20 @@ Friend Class IClave
         If BtnCancelar.Text = "&Salir" Then
             End
         Else
-            Me.Visible = False
+            Me.Close()
         End If
     End Sub
 
     Private Sub IClave_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         TexClave.Text = ""
         Me.Visible = False
-        ' Cancela el Cerrado hace oculto el objeto Formulario.
-        e.Cancel = True
+        ' Se cierra sin cancelar: un diálogo modal no se elimina al cerrarse, y solo así Mono vuelve a
+        ' habilitar las demás ventanas (ocultarlo las deja deshabilitadas).
+    End Sub
+
+    ' frmIClave se conserva entre usos: cada vez que se muestra empieza sin acceso.
+    Private Sub IClave_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
+        If Visible Then ClaveAcceso = False
     End Sub
 
     Private Sub IClave_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load

@@ -146,6 +146,8 @@ Public Class TDEmpresa
 
                                 For ICiclo = 0 To TTblOrigen.Rows.Count - 1
                                     TRegTblOrigen = TTblOrigen.Rows(ICiclo)
+                                    ' Every company already has the fixed "Sin Categoría" row.
+                                    If TRegTblOrigen("Categoria").ToString = SinCategoria Then Continue For
                                     TRegTblDestino = TTblDestino.NewRow
                                     TRegTblDestino("Empleador") = CmbEmpleadorDestino.Text
                                     TRegTblDestino("Categoria") = TRegTblOrigen("Categoria").ToString
@@ -164,7 +166,7 @@ Public Class TDEmpresa
                                     TRegTblDestino = TTblDestino.NewRow
                                     TRegTblDestino("Empleador") = CmbEmpleadorDestino.Text
                                     TRegTblDestino("Concepto") = TRegTblOrigen("Concepto").ToString
-                                    TRegTblDestino("Orden") = TRegTblOrigen("Orden").ToString
+                                    TRegTblDestino("Orden") = TRegTblOrigen("Orden")
                                     TRegTblDestino("Tipo") = TRegTblOrigen("Tipo").ToString
                                     TRegTblDestino("Categoria") = TRegTblOrigen("Categoria").ToString
                                     TRegTblDestino("Valor") = TRegTblOrigen("Valor").ToString
@@ -188,12 +190,12 @@ Public Class TDEmpresa
                                     TRegTblOrigen = TTblOrigen.Rows(ICiclo)
                                     TRegTblDestino = TTblDestino.NewRow
                                     TRegTblDestino("Empleador") = CmbEmpleadorDestino.Text
-                                    TRegTblDestino("Orden") = TRegTblOrigen("Orden").ToString
+                                    TRegTblDestino("Orden") = TRegTblOrigen("Orden")
                                     TRegTblDestino("Legajo") = TRegTblOrigen("Legajo").ToString
                                     TRegTblDestino("Apellido") = TRegTblOrigen("Apellido").ToString
                                     TRegTblDestino("Nombre") = TRegTblOrigen("Nombre").ToString
-                                    TRegTblDestino("Documento") = TRegTblOrigen("Documento").ToString
-                                    TRegTblDestino("Numero") = TRegTblOrigen("Numero").ToString
+                                    TRegTblDestino("Documento") = TRegTblOrigen("Documento")
+                                    TRegTblDestino("Numero") = TRegTblOrigen("Numero")
                                     TRegTblDestino("Sector") = TRegTblOrigen("Sector").ToString
                                     TRegTblDestino("Turno") = TRegTblOrigen("Turno").ToString
                                     TRegTblDestino("Domicilio") = TRegTblOrigen("Domicilio").ToString
@@ -202,20 +204,20 @@ Public Class TDEmpresa
                                     TRegTblDestino("Provincia") = TRegTblOrigen("Provincia").ToString
                                     TRegTblDestino("Telefono") = TRegTblOrigen("Telefono").ToString
                                     TRegTblDestino("Email") = TRegTblOrigen("Email").ToString
-                                    TRegTblDestino("Nacimiento") = TRegTblOrigen("Nacimiento").ToString
+                                    TRegTblDestino("Nacimiento") = TRegTblOrigen("Nacimiento")
                                     TRegTblDestino("Nacionalidad") = TRegTblOrigen("Nacionalidad").ToString
                                     TRegTblDestino("EestadoCivil") = TRegTblOrigen("EestadoCivil").ToString
-                                    TRegTblDestino("Ingreso") = TRegTblOrigen("Ingreso").ToString
-                                    TRegTblDestino("Egreso") = TRegTblOrigen("Egreso").ToString
-                                    TRegTblDestino("Categoria") = TRegTblOrigen("Categoria").ToString
+                                    TRegTblDestino("Ingreso") = TRegTblOrigen("Ingreso")
+                                    TRegTblDestino("Egreso") = TRegTblOrigen("Egreso")
+                                    TRegTblDestino("Categoria") = TRegTblOrigen("Categoria")
                                     TRegTblDestino("Cargo") = TRegTblOrigen("Cargo").ToString
                                     TRegTblDestino("Jornal/Mensual") = TRegTblOrigen("Jornal/Mensual").ToString
                                     TRegTblDestino("Sindicato") = TRegTblOrigen("Sindicato").ToString
                                     TRegTblDestino("ObraSocial") = TRegTblOrigen("ObraSocial").ToString
                                     TRegTblDestino("NombreConyuge") = TRegTblOrigen("NombreConyuge").ToString
-                                    TRegTblDestino("DocumentoConyuge") = TRegTblOrigen("DocumentoConyuge").ToString
-                                    TRegTblDestino("NumeroConyuge") = TRegTblOrigen("NumeroConyuge").ToString
-                                    TRegTblDestino("NacimientoConyuge") = TRegTblOrigen("NacimientoConyuge").ToString
+                                    TRegTblDestino("DocumentoConyuge") = TRegTblOrigen("DocumentoConyuge")
+                                    TRegTblDestino("NumeroConyuge") = TRegTblOrigen("NumeroConyuge")
+                                    TRegTblDestino("NacimientoConyuge") = TRegTblOrigen("NacimientoConyuge")
                                     TRegTblDestino("NacionalidadConyuge") = TRegTblOrigen("NacionalidadConyuge").ToString
                                     TRegTblDestino("OpcionJubilacion") = TRegTblOrigen("OpcionJubilacion").ToString
                                     TRegTblDestino("AFJP") = TRegTblOrigen("AFJP").ToString
