@@ -1,0 +1,200 @@
+Imports System.IO
+
+Public Class AdministracionTests
+    <Fact>
+    Public Sub DocumentacionGuardaLosOchoNombres()
+        Bases.Nuevas()
+        Dim P As LanbeRen = Principal()
+        Dim D As Documento = Abrir(Of Documento)(P.MainMenu.MenuItems(2).MenuItems(7))
+        Assert.Equal("L.C.", D.TexDocumento3.Text)
+        D.TexDocumento3.Text = "LC" : D.TexDocumento8.Text = "Caja"
+        Assert.Empty(Mensajes(Sub() Clic(D.BtnGuarDat)))
+        D.Close()
+        Assert.True(P.MainMenu.MenuItems(2).MenuItems(7).Enabled)
+        SubAbrirTblBD("SELECT * FROM Documentacion")
+        Assert.Equal({"D.N.I.", "L.E.", "LC", "C.I.", "CUIL", "C.U.I.T.", "Ingresos Brutos", "Caja"}, TTbl.Rows.Cast(Of DataRow).Select(Function(f) f("NombreDocumento").ToString))
+    End Sub
+
+    <Fact>
+    Public Sub ConfiguracionGeneralEscribeCadaColumnaYSuGlobal()
+        Bases.Nuevas()
+        Dim P As LanbeRen = Principal()
+        Dim C As Configuracion = Abrir(Of Configuracion)(P.MainMenu.MenuItems(0).MenuItems(1))
+        Try
+            For Each Casilla As CheckBox In {C.ChcIngresarSueldo, C.ChcRedondeo, C.ChcMaestro, C.ChcDatosMayuscula, C.ChcBorrarDatoRegistro, C.ChcCambiarPunto, C.ChcSoftware, C.ChcVersion, C.ChcBloqueo}
+                Clic(Casilla)
+            Next
+            SubAbrirConfiguracionGral("SELECT * FROM Configuracion")
+            Dim Fila As DataRow = TConfiguracion.Rows(0)
+            Assert.Equal({False, True, False, True, False, False, True, True}, {"BorrarDatosIngresadosGSueldo", "RedondeoTotalNeto", "MaestroVentana", "MayusculaApellido", "BorrarDatosIngresados", "CambiarPunto", "ActualizacionSoftware", "ActualizacionVersion"}.Select(Function(n) CBool(Fila(n))))
+            Assert.Equal({True, False, False, True, True}, {Mayuscula, BorrarDatoNuevoRegistro, CambiarPunto, ActualizacionSoftwareSi, ActualizacionVersionSi})
+            Assert.Equal(1, CInt(Fila("Bloqueo")))
+            Assert.True(P.TmrBloqueo.Enabled)
+            Assert.Equal(60000, P.TmrBloqueo.Interval)
+            Clic(C.ChcBloqueo)
+            SubAbrirConfiguracionGral("SELECT * FROM Configuracion")
+            Assert.Equal(0, CInt(TConfiguracion.Rows(0)("Bloqueo")))
+            Assert.False(P.TmrBloqueo.Enabled)
+        Finally
+            P.TmrBloqueo.Stop()
+            C.Close()
+            Mayuscula = False : BorrarDatoNuevoRegistro = True : CambiarPunto = True
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub CambiarContrasenaPideLaAnteriorYLaConfirmacion()
+        Bases.Nuevas()
+        Dim P As LanbeRen = Principal()
+        Dim K As Clave = Abrir(Of Clave)(P.MainMenu.MenuItems(2).MenuItems(11))
+        K.TexClaveAnterior.Text = "1111" : K.TexClaveActual.Text = "5678" : K.TexConfirmar.Text = "5678"
+        Assert.Contains("antigua no es correcta", String.Join("|", Mensajes(Sub() Clic(K.BtnAceptar))))
+        K.TexClaveAnterior.Text = "1234" : K.TexConfirmar.Text = "5679"
+        Assert.Contains("no tienen coincidencia", String.Join("|", Mensajes(Sub() Clic(K.BtnAceptar))))
+        K.TexConfirmar.Text = "5678"
+        Assert.Empty(Mensajes(Sub() Clic(K.BtnAceptar)))
+        Assert.True(K.IsDisposed)
+        Assert.True(P.MainMenu.MenuItems(2).MenuItems(11).Enabled)
+        SubAbrirConfiguracionGral("SELECT * FROM Configuracion")
+        Assert.Equal(5678 ^ 2 - 257, CDbl(TConfiguracion.Rows(0)("Clave")))
+    End Sub
+
+    ' frmIClave es una sola instancia: una clave correcta no deja pasar después una errónea ni Cancelar.
+    <Fact>
+    Public Sub ClaveDeAccesoSoloConLaClaveCorrecta()
+        Bases.Nuevas()
+        Dim P As LanbeRen = Principal()
+        Assert.Empty(ConClave("1234", Sub() frmIClave.ShowDialog()))
+        Assert.True(ClaveAcceso)
+        Assert.Contains("no es correcta", String.Join("|", ConClave("9999", Sub() frmIClave.ShowDialog())))
+        Assert.False(ClaveAcceso)
+        ConClave("1234", Sub() frmIClave.ShowDialog())
+        ConClave(Nothing, Sub() frmIClave.ShowDialog())
+        Assert.False(ClaveAcceso)
+        Assert.True(P.Enabled)
+    End Sub
+
+    <Fact>
+    Public Sub BloqueoPideLaClaveConSalir()
+        Bases.Nuevas()
+        Dim P As LanbeRen = Principal()
+        Try
+            ConClave("1234", Sub() Llamar(P, "TmrBloqueo_Tick", P.TmrBloqueo, EventArgs.Empty))
+            Assert.Equal("&Salir", BotonClave)
+            Assert.True(ClaveAcceso)
+            Assert.True(P.TmrBloqueo.Enabled)
+        Finally
+            P.TmrBloqueo.Stop()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub CompactarGuardaLaCopiaYCambiaLaContrasena()
+        Dim Carpeta As String = Bases.Nuevas()
+        Dim P As LanbeRen = Principal()
+        Dim C As CompactarBD = Abrir(Of CompactarBD)(P.MainMenu.MenuItems(2).MenuItems(12))
+        Llamar(C, "OnActivated", EventArgs.Empty)
+        Llamar(C, "OnActivated", EventArgs.Empty)
+        Assert.Equal({"EMPRESA MODELO S.A."}, C.ListaEmpresa.Items.Cast(Of String))
+        C.ListaEmpresa.SetSelected(0, True)
+        Assert.Contains("sueldos.mdb", String.Join("|", Mensajes(Sub() Clic(C.BtnCompactar))))
+        Assert.Equal({"director.mdb", "director2.mdb", "sueldos.mdb", "sueldos2.mdb"}, {"director.mdb", "director2.mdb", "directorc.mdb", "sueldos.mdb", "sueldos2.mdb", "sueldosc.mdb"}.Where(Function(f) File.Exists(Path.Combine(Carpeta, f))))
+
+        C.ChcContrasen.Checked = True : C.OpnBDGeneral.Checked = True
+        C.TexContrasenaActual.Text = "0" : C.TexContrasenaNueva.Text = "4534" : C.TexContrasenaNueva2.Text = "4534"
+        Assert.Contains("director.mdb", String.Join("|", Mensajes(Sub() Clic(C.BtnCompactar))))
+        SubAbrirEmpresasGral("SELECT * FROM Empresas")
+        SubAbrirTblBDValores("SELECT * FROM Valores")
+        Assert.Equal({"59442", "59442"}, {CStr(TEmpresas.Rows(0)("Valores")), CStr(TTValores.Rows(0)("Valores"))})
+        C.Close()
+        Assert.True(P.MainMenu.MenuItems(2).MenuItems(12).Enabled)
+    End Sub
+
+    <Fact>
+    Public Sub TransferirCopiaLosDatosConElEmpleadorDestino()
+        Bases.Nuevas()
+        Dim P As LanbeRen = Principal()
+        Dim Titulo As String = P.Text
+        Try
+            Dim E As Empresa = CrearEmpresa(P, "DESTINO S.A.")
+            Mensajes(Sub() E.Close(), DialogResult.No)
+            Dim T As TDEmpresa = Abrir(Of TDEmpresa)(P.MainMenu.MenuItems(0).MenuItems(4))
+            Assert.False(P.MainMenu.MenuItems(0).MenuItems(4).Enabled)
+            Assert.True(P.MainMenu.MenuItems(0).MenuItems(5).Enabled)
+            Llamar(T, "OnActivated", EventArgs.Empty)
+            T.CmbEmpleadorOrigen.Text = "EMPRESA MODELO S.A." : T.CmbEmpleadorDestino.Text = "DESTINO S.A."
+            For i As Integer = 0 To T.ListaTbl.Items.Count - 1
+                T.ListaTbl.SetSelected(i, True)
+            Next
+            Dim Textos As List(Of String) = Mensajes(Sub() Clic(T.BtnTransferir))
+            Assert.Single(Textos)
+            Assert.Contains("con éxito", Textos(0))
+            T.Close()
+            Assert.True(P.MainMenu.MenuItems(0).MenuItems(4).Enabled)
+
+            Directorio = "\1\"
+            For Each Tabla As String In {"SCampoSIJP WHERE Tipo = 'V'", "SCategoria", "SConceptos", "SEmpleados"}
+                SubAbrirTblBD("SELECT * FROM " & Tabla)
+                Assert.All(TTbl.Rows.Cast(Of DataRow), Sub(f) Assert.Equal("DESTINO S.A.", f("Empleador")))
+                Assert.Equal(If(Tabla = "SCategoria", 3, If(Tabla = "SConceptos", 9, 2)), TTbl.Rows.Count)
+            Next
+            Assert.All(TTbl.Rows.Cast(Of DataRow), Sub(f) Assert.True(IsDBNull(f("Egreso"))))
+        Finally
+            P.Text = Titulo
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ActivacionGuardaLaClaveYSigueEnDemo()
+        Bases.Nuevas()
+        Dim P As LanbeRen = Principal()
+        ' El número de instalación que el inicio del programa guarda en una base nueva.
+        SubAbrirConfiguracionGral("SELECT * FROM Configuracion")
+        TConfiguracion.Rows(0)("DocEmpleado") = 1234 ^ 2 + 315
+        BDConfiguracion.Update(TConfiguracion)
+        Dim N As NEstado = Abrir(Of NEstado)(P.MainMenu.MenuItems(2).MenuItems(13))
+        Llamar(N, "OnActivated", EventArgs.Empty)
+        Assert.Empty(Mensajes(Sub() N.CmbEmpleador.Text = "EMPRESA MODELO S.A."))
+        Assert.Contains("1234", N.TexCodigo.Text)
+        N.TexVersion.Text = "12345"
+        Assert.Contains("se guardaron", String.Join("|", Mensajes(Sub() Clic(N.BtnGuarDat), DialogResult.Yes)))
+        SubAbrirEmpresasGral("SELECT * FROM Empresas")
+        Assert.Equal(12345 + 1436258, CDbl(TEmpresas.Rows(0)("DocEmpleador")))
+        Assert.Equal("Demo", EstadoPrograma)
+        Assert.EndsWith("""estado Demo""", P.Text)
+        N.Close()
+        Assert.True(P.MainMenu.MenuItems(2).MenuItems(13).Enabled)
+    End Sub
+
+    <Fact>
+    Public Sub AcercaDeMuestraEstadoYContacto()
+        Bases.Nuevas()
+        Principal()
+        Dim V As New GalveTor.Version
+        Llamar(V, "version_Load", V, EventArgs.Empty)
+        Assert.Equal("Estado actual del software LanbeRen 2010 : ""Demo""", V.EqtEstado.Text)
+        Assert.Equal({"info@empresa.example", "http://www.empresa.example"}, {V.VnlEmailTelteRix.Text, V.VnlURL.Text})
+        V.Dispose()
+    End Sub
+
+    ' Los índices de las restricciones son los de Empresa (Datos/6) y Compactar BDs (Datos/12).
+    <Fact>
+    Public Sub RestriccionesSegunLasVentanasAbiertas()
+        Bases.Nuevas()
+        With Principal().MainMenu.MenuItems(2)
+            Assert.StartsWith("E&mpresa", .MenuItems(6).Text)
+            Assert.StartsWith("Compactar &BDs", .MenuItems(12).Text)
+            Assert.Empty(Mensajes(Sub() Assert.False(FnRestriccionVentana("X") Or FnRestriccionVentanaCompactar("X") Or FnRestriccionVentanaGSueldos("X"))))
+            .MenuItems(6).Enabled = False : .MenuItems(12).Enabled = False : BloqueoTbl = True
+            Try
+                Dim Textos As List(Of String) = Mensajes(Sub() Assert.True(FnRestriccionVentana("X") And FnRestriccionVentanaCompactar("X") And FnRestriccionVentanaGSueldos("X")))
+                Assert.Equal(3, Textos.Count)
+                Assert.Contains("""Empresa""", Textos(0))
+                Assert.Contains("""Compactar BDs""", Textos(1))
+                Assert.Contains("liquidación de sueldos", Textos(2))
+            Finally
+                .MenuItems(6).Enabled = True : .MenuItems(12).Enabled = True : BloqueoTbl = False
+            End Try
+        End With
+    End Sub
+End Class
