@@ -4,11 +4,11 @@ Public Class AdministracionTests
     <Fact>
     Public Sub DocumentacionGuardaLosOchoNombres()
         Bases.Nuevas()
-        Dim P As LanbeRen = Principal()
-        Dim D As Documento = Abrir(Of Documento)(P.MainMenu.MenuItems(2).MenuItems(7))
+        Dim P As LanbeRen = VentanaPrincipal()
+        Dim D As Documento = AbrirMenu(Of Documento)(P.MainMenu.MenuItems(2).MenuItems(7))
         Assert.Equal("L.C.", D.TexDocumento3.Text)
         D.TexDocumento3.Text = "LC" : D.TexDocumento8.Text = "Caja"
-        Assert.Empty(Mensajes(Sub() Clic(D.BtnGuarDat)))
+        Assert.Empty(Mensajes(Sub() Pulsar(D.BtnGuarDat)))
         D.Close()
         Assert.True(P.MainMenu.MenuItems(2).MenuItems(7).Enabled)
         SubAbrirTblBD("SELECT * FROM Documentacion")
@@ -18,11 +18,11 @@ Public Class AdministracionTests
     <Fact>
     Public Sub ConfiguracionGeneralEscribeCadaColumnaYSuGlobal()
         Bases.Nuevas()
-        Dim P As LanbeRen = Principal()
-        Dim C As Configuracion = Abrir(Of Configuracion)(P.MainMenu.MenuItems(0).MenuItems(1))
+        Dim P As LanbeRen = VentanaPrincipal()
+        Dim C As Configuracion = AbrirMenu(Of Configuracion)(P.MainMenu.MenuItems(0).MenuItems(1))
         Try
             For Each Casilla As CheckBox In {C.ChcIngresarSueldo, C.ChcRedondeo, C.ChcMaestro, C.ChcDatosMayuscula, C.ChcBorrarDatoRegistro, C.ChcCambiarPunto, C.ChcSoftware, C.ChcVersion, C.ChcBloqueo}
-                Clic(Casilla)
+                Pulsar(Casilla)
             Next
             SubAbrirConfiguracionGral("SELECT * FROM Configuracion")
             Dim Fila As DataRow = TConfiguracion.Rows(0)
@@ -31,7 +31,7 @@ Public Class AdministracionTests
             Assert.Equal(1, CInt(Fila("Bloqueo")))
             Assert.True(P.TmrBloqueo.Enabled)
             Assert.Equal(60000, P.TmrBloqueo.Interval)
-            Clic(C.ChcBloqueo)
+            Pulsar(C.ChcBloqueo)
             SubAbrirConfiguracionGral("SELECT * FROM Configuracion")
             Assert.Equal(0, CInt(TConfiguracion.Rows(0)("Bloqueo")))
             Assert.False(P.TmrBloqueo.Enabled)
@@ -45,14 +45,14 @@ Public Class AdministracionTests
     <Fact>
     Public Sub CambiarContrasenaPideLaAnteriorYLaConfirmacion()
         Bases.Nuevas()
-        Dim P As LanbeRen = Principal()
-        Dim K As Clave = Abrir(Of Clave)(P.MainMenu.MenuItems(2).MenuItems(11))
+        Dim P As LanbeRen = VentanaPrincipal()
+        Dim K As Clave = AbrirMenu(Of Clave)(P.MainMenu.MenuItems(2).MenuItems(11))
         K.TexClaveAnterior.Text = "1111" : K.TexClaveActual.Text = "5678" : K.TexConfirmar.Text = "5678"
-        Assert.Contains("antigua no es correcta", String.Join("|", Mensajes(Sub() Clic(K.BtnAceptar))))
+        Assert.Contains("antigua no es correcta", String.Join("|", Mensajes(Sub() Pulsar(K.BtnAceptar))))
         K.TexClaveAnterior.Text = "1234" : K.TexConfirmar.Text = "5679"
-        Assert.Contains("no tienen coincidencia", String.Join("|", Mensajes(Sub() Clic(K.BtnAceptar))))
+        Assert.Contains("no tienen coincidencia", String.Join("|", Mensajes(Sub() Pulsar(K.BtnAceptar))))
         K.TexConfirmar.Text = "5678"
-        Assert.Empty(Mensajes(Sub() Clic(K.BtnAceptar)))
+        Assert.Empty(Mensajes(Sub() Pulsar(K.BtnAceptar)))
         Assert.True(K.IsDisposed)
         Assert.True(P.MainMenu.MenuItems(2).MenuItems(11).Enabled)
         SubAbrirConfiguracionGral("SELECT * FROM Configuracion")
@@ -63,7 +63,7 @@ Public Class AdministracionTests
     <Fact>
     Public Sub ClaveDeAccesoSoloConLaClaveCorrecta()
         Bases.Nuevas()
-        Dim P As LanbeRen = Principal()
+        Dim P As LanbeRen = VentanaPrincipal()
         Assert.Empty(ConClave("1234", Sub() frmIClave.ShowDialog()))
         Assert.True(ClaveAcceso)
         Assert.Contains("no es correcta", String.Join("|", ConClave("9999", Sub() frmIClave.ShowDialog())))
@@ -77,9 +77,9 @@ Public Class AdministracionTests
     <Fact>
     Public Sub BloqueoPideLaClaveConSalir()
         Bases.Nuevas()
-        Dim P As LanbeRen = Principal()
+        Dim P As LanbeRen = VentanaPrincipal()
         Try
-            ConClave("1234", Sub() Llamar(P, "TmrBloqueo_Tick", P.TmrBloqueo, EventArgs.Empty))
+            ConClave("1234", Sub() Invocar(P, "TmrBloqueo_Tick", P.TmrBloqueo, EventArgs.Empty))
             Assert.Equal("&Salir", BotonClave)
             Assert.True(ClaveAcceso)
             Assert.True(P.TmrBloqueo.Enabled)
@@ -91,18 +91,18 @@ Public Class AdministracionTests
     <Fact>
     Public Sub CompactarGuardaLaCopiaYCambiaLaContrasena()
         Dim Carpeta As String = Bases.Nuevas()
-        Dim P As LanbeRen = Principal()
-        Dim C As CompactarBD = Abrir(Of CompactarBD)(P.MainMenu.MenuItems(2).MenuItems(12))
-        Llamar(C, "OnActivated", EventArgs.Empty)
-        Llamar(C, "OnActivated", EventArgs.Empty)
+        Dim P As LanbeRen = VentanaPrincipal()
+        Dim C As CompactarBD = AbrirMenu(Of CompactarBD)(P.MainMenu.MenuItems(2).MenuItems(12))
+        Invocar(C, "OnActivated", EventArgs.Empty)
+        Invocar(C, "OnActivated", EventArgs.Empty)
         Assert.Equal({"EMPRESA MODELO S.A."}, C.ListaEmpresa.Items.Cast(Of String))
         C.ListaEmpresa.SetSelected(0, True)
-        Assert.Contains("sueldos.mdb", String.Join("|", Mensajes(Sub() Clic(C.BtnCompactar))))
+        Assert.Contains("sueldos.mdb", String.Join("|", Mensajes(Sub() Pulsar(C.BtnCompactar))))
         Assert.Equal({"director.mdb", "director2.mdb", "sueldos.mdb", "sueldos2.mdb"}, {"director.mdb", "director2.mdb", "directorc.mdb", "sueldos.mdb", "sueldos2.mdb", "sueldosc.mdb"}.Where(Function(f) File.Exists(Path.Combine(Carpeta, f))))
 
         C.ChcContrasen.Checked = True : C.OpnBDGeneral.Checked = True
         C.TexContrasenaActual.Text = "0" : C.TexContrasenaNueva.Text = "4534" : C.TexContrasenaNueva2.Text = "4534"
-        Assert.Contains("director.mdb", String.Join("|", Mensajes(Sub() Clic(C.BtnCompactar))))
+        Assert.Contains("director.mdb", String.Join("|", Mensajes(Sub() Pulsar(C.BtnCompactar))))
         SubAbrirEmpresasGral("SELECT * FROM Empresas")
         SubAbrirTblBDValores("SELECT * FROM Valores")
         Assert.Equal({"59442", "59442"}, {CStr(TEmpresas.Rows(0)("Valores")), CStr(TTValores.Rows(0)("Valores"))})
@@ -113,20 +113,20 @@ Public Class AdministracionTests
     <Fact>
     Public Sub TransferirCopiaLosDatosConElEmpleadorDestino()
         Bases.Nuevas()
-        Dim P As LanbeRen = Principal()
+        Dim P As LanbeRen = VentanaPrincipal()
         Dim Titulo As String = P.Text
         Try
             Dim E As Empresa = CrearEmpresa(P, "DESTINO S.A.")
             Mensajes(Sub() E.Close(), DialogResult.No)
-            Dim T As TDEmpresa = Abrir(Of TDEmpresa)(P.MainMenu.MenuItems(0).MenuItems(4))
+            Dim T As TDEmpresa = AbrirMenu(Of TDEmpresa)(P.MainMenu.MenuItems(0).MenuItems(4))
             Assert.False(P.MainMenu.MenuItems(0).MenuItems(4).Enabled)
             Assert.True(P.MainMenu.MenuItems(0).MenuItems(5).Enabled)
-            Llamar(T, "OnActivated", EventArgs.Empty)
+            Invocar(T, "OnActivated", EventArgs.Empty)
             T.CmbEmpleadorOrigen.Text = "EMPRESA MODELO S.A." : T.CmbEmpleadorDestino.Text = "DESTINO S.A."
             For i As Integer = 0 To T.ListaTbl.Items.Count - 1
                 T.ListaTbl.SetSelected(i, True)
             Next
-            Dim Textos As List(Of String) = Mensajes(Sub() Clic(T.BtnTransferir))
+            Dim Textos As List(Of String) = Mensajes(Sub() Pulsar(T.BtnTransferir))
             Assert.Single(Textos)
             Assert.Contains("con éxito", Textos(0))
             T.Close()
@@ -147,17 +147,17 @@ Public Class AdministracionTests
     <Fact>
     Public Sub ActivacionGuardaLaClaveYSigueEnDemo()
         Bases.Nuevas()
-        Dim P As LanbeRen = Principal()
+        Dim P As LanbeRen = VentanaPrincipal()
         ' El número de instalación que el inicio del programa guarda en una base nueva.
         SubAbrirConfiguracionGral("SELECT * FROM Configuracion")
         TConfiguracion.Rows(0)("DocEmpleado") = 1234 ^ 2 + 315
         BDConfiguracion.Update(TConfiguracion)
-        Dim N As NEstado = Abrir(Of NEstado)(P.MainMenu.MenuItems(2).MenuItems(13))
-        Llamar(N, "OnActivated", EventArgs.Empty)
+        Dim N As NEstado = AbrirMenu(Of NEstado)(P.MainMenu.MenuItems(2).MenuItems(13))
+        Invocar(N, "OnActivated", EventArgs.Empty)
         Assert.Empty(Mensajes(Sub() N.CmbEmpleador.Text = "EMPRESA MODELO S.A."))
         Assert.Contains("1234", N.TexCodigo.Text)
         N.TexVersion.Text = "12345"
-        Assert.Contains("se guardaron", String.Join("|", Mensajes(Sub() Clic(N.BtnGuarDat), DialogResult.Yes)))
+        Assert.Contains("se guardaron", String.Join("|", Mensajes(Sub() Pulsar(N.BtnGuarDat), DialogResult.Yes)))
         SubAbrirEmpresasGral("SELECT * FROM Empresas")
         Assert.Equal(12345 + 1436258, CDbl(TEmpresas.Rows(0)("DocEmpleador")))
         Assert.Equal("Demo", EstadoPrograma)
@@ -169,9 +169,9 @@ Public Class AdministracionTests
     <Fact>
     Public Sub AcercaDeMuestraEstadoYContacto()
         Bases.Nuevas()
-        Principal()
+        VentanaPrincipal()
         Dim V As New GalveTor.Version
-        Llamar(V, "version_Load", V, EventArgs.Empty)
+        Invocar(V, "version_Load", V, EventArgs.Empty)
         Assert.Equal("Estado actual del software LanbeRen 2010 : ""Demo""", V.EqtEstado.Text)
         Assert.Equal({"info@empresa.example", "http://www.empresa.example"}, {V.VnlEmailTelteRix.Text, V.VnlURL.Text})
         V.Dispose()
@@ -181,7 +181,7 @@ Public Class AdministracionTests
     <Fact>
     Public Sub RestriccionesSegunLasVentanasAbiertas()
         Bases.Nuevas()
-        With Principal().MainMenu.MenuItems(2)
+        With VentanaPrincipal().MainMenu.MenuItems(2)
             Assert.StartsWith("E&mpresa", .MenuItems(6).Text)
             Assert.StartsWith("Compactar &BDs", .MenuItems(12).Text)
             Assert.Empty(Mensajes(Sub() Assert.False(FnRestriccionVentana("X") Or FnRestriccionVentanaCompactar("X") Or FnRestriccionVentanaGSueldos("X"))))

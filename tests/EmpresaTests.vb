@@ -8,7 +8,7 @@ Imports System.Reflection
 Module Ventanas
     Public BotonClave As String
 
-    Function Principal() As LanbeRen
+    Function VentanaPrincipal() As LanbeRen
         Dim P As LanbeRen = GalveTor.My.MyProject.Forms.LanbeRen
         If Not P.Visible Then
             Dim ArchivoRuta As String = Path.Combine(Application.StartupPath, "Ruta.txt")
@@ -22,41 +22,48 @@ Module Ventanas
         Return P
     End Function
 
-    Function Abrir(Of T As Form)(ByVal Menu As MenuItem) As T
+    Function AbrirMenu(Of T As Form)(ByVal Menu As MenuItem) As T
         Mensajes(Sub() Menu.PerformClick())
-        Return Principal().MdiChildren.OfType(Of T)().Last()
+        Return VentanaPrincipal().MdiChildren.OfType(Of T)().Last()
     End Function
 
-    Sub Clic(ByVal Control As Control)
-        Llamar(Control, "OnClick", EventArgs.Empty)
+    Sub Pulsar(ByVal Control As Control)
+        Invocar(Control, "OnClick", EventArgs.Empty)
     End Sub
 
-    Sub Llamar(ByVal Objeto As Object, ByVal Metodo As String, ParamArray Argumentos() As Object)
+    Sub Invocar(ByVal Objeto As Object, ByVal Metodo As String, ParamArray Argumentos() As Object)
         Objeto.GetType.GetMethod(Metodo, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Objeto, Argumentos)
     End Sub
 
     ' Corre la acción; al abrirse el diálogo de clave escribe la clave y acepta (Nothing: cancela).
+    ' Al final el diálogo y sus mensajes quedan sin dueño: Mono no puede quitárselo al finalizarlos.
     Function ConClave(ByVal Clave As String, ByVal Accion As Action) As List(Of String)
-        Dim Reloj As New Timer With {.Interval = 50}
+        Dim Reloj As New Timer With {.Interval = 50}, V As IClave = Nothing
         AddHandler Reloj.Tick, Sub()
-                                   Dim V As IClave = Application.OpenForms.OfType(Of IClave).FirstOrDefault(Function(f) f.Visible)
+                                   V = Application.OpenForms.OfType(Of IClave).FirstOrDefault(Function(f) f.Visible)
                                    If V Is Nothing Then Exit Sub
                                    Reloj.Stop()
                                    BotonClave = V.BtnCancelar.Text
-                                   If Clave Is Nothing Then Clic(V.BtnCancelar) Else V.TexClave.Text = Clave : Clic(V.BtnAceptar)
+                                   If Clave Is Nothing Then Pulsar(V.BtnCancelar) Else V.TexClave.Text = Clave : Pulsar(V.BtnAceptar)
                                End Sub
         Reloj.Start()
         Try
             Return Mensajes(Accion)
         Finally
             Reloj.Stop()
+            If V IsNot Nothing Then
+                For Each Mensaje As Form In V.OwnedForms
+                    Mensaje.Owner = Nothing
+                Next
+                V.Owner = Nothing
+            End If
         End Try
     End Function
 
     Function CrearEmpresa(ByVal Principal As LanbeRen, ByVal Nombre As String) As Empresa
-        Dim E As Empresa = Abrir(Of Empresa)(Principal.MainMenu.MenuItems(2).MenuItems(6))
+        Dim E As Empresa = AbrirMenu(Of Empresa)(Principal.MainMenu.MenuItems(2).MenuItems(6))
         E.TexEmpleador.Text = Nombre : E.TexDireccion.Text = "Calle 1" : E.TexCUIT.Text = "20-12345678-6" : E.TexFechaDeposito.Text = "15/03/2024"
-        Dim Textos As List(Of String) = Mensajes(Sub() Clic(E.BtnCrear))
+        Dim Textos As List(Of String) = Mensajes(Sub() Pulsar(E.BtnCrear))
         Assert.Contains("se guardaron en las BDs", Textos(0))
         ' Crear guarda los marcadores "<valores>" del código: pasar a la empresa nueva falla en CInt.
         Assert.Contains("""<valores>""", Textos(1))
@@ -68,7 +75,7 @@ Public Class EmpresaTests
     <Fact>
     Public Sub CrearCambiarGuardarYEliminarEmpresa()
         Dim Carpeta As String = Bases.Nuevas()
-        Dim P As LanbeRen = Principal()
+        Dim P As LanbeRen = VentanaPrincipal()
         Dim Titulo As String = P.Text
         Try
             Dim E As Empresa = CrearEmpresa(P, "NUEVA S.R.L.")
@@ -88,9 +95,9 @@ Public Class EmpresaTests
             Assert.Equal("\", Directorio)
             Assert.Contains("Empresa : EMPRESA MODELO S.A.", P.Text)
             E.TexDireccion.Text = "Florida 1"
-            Mensajes(Sub() Clic(E.BtnGuarDat))
+            Mensajes(Sub() Pulsar(E.BtnGuarDat))
             E.TexBancoDeposito.Text = "Banco Y" : E.TexFechaDeposito.Text = "20/02/2006"
-            Mensajes(Sub() Clic(E.BtnDeposito))
+            Mensajes(Sub() Pulsar(E.BtnDeposito))
             SubAbrirEmpresasGral("SELECT * FROM Empresas WHERE Directorio = '0'")
             SubAbrirTblBD("SELECT * FROM Empresa")
             For Each Fila As DataRow In {TEmpresas.Rows(0), TTbl.Rows(0)}
@@ -104,11 +111,11 @@ Public Class EmpresaTests
             TEmpresas.Rows(0)("Valores") = "50374" : TEmpresas.Rows(0)("ValoresEmpleado") = "50374"
             BDEmpresas.Update(TEmpresas)
             Assert.Empty(Mensajes(Sub() E.CmbEmpleador.Text = "NUEVA S.R.L."))
-            Assert.Contains("eliminados", String.Join("|", Mensajes(Sub() Clic(E.BtnEliminar), DialogResult.Yes)))
+            Assert.Contains("eliminados", String.Join("|", Mensajes(Sub() Pulsar(E.BtnEliminar), DialogResult.Yes)))
             Assert.False(Directory.Exists(Path.Combine(Carpeta, "1")))
             SubAbrirEmpresasGral("SELECT * FROM Empresas")
             Assert.Equal(1, TEmpresas.Rows.Count)
-            Assert.Contains("Raiz", String.Join("|", Mensajes(Sub() Clic(E.BtnEliminar), DialogResult.Yes)))
+            Assert.Contains("Raiz", String.Join("|", Mensajes(Sub() Pulsar(E.BtnEliminar), DialogResult.Yes)))
 
             ' Cerrar sin guardar un cambio vuelve a habilitar el menú Empresa.
             E.TexCaja.Text = "otra"
