@@ -28,7 +28,7 @@ Public Class NCentroCosto
             'en caso de contestar negativamente se oculta la ventana de ingreso de datos y se actualizan las ventanas LanbeRen
             Me.Visible = False
             LanbeRen.MainMenu.MenuItems(2).MenuItems(2).MenuItems(1).Enabled = True
-            NEmpleado.BtnCentroCostoRapido.Enabled = False
+            NEmpleado.BtnCentroCostoRapido.Enabled = True
         End If
 
     End Sub
