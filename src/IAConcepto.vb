@@ -58,8 +58,8 @@ Friend Class IAConcepto
                 ' three-character legajo. For "012 Perez Juan", that space is at 10, so Right
                 ' takes the last 4 characters, "Juan".
                 NuevaFila.Item("Nombre") = Trim(Microsoft.VisualBasic.Right(frmISueldos.ListaEmpleado.Text, Len(frmISueldos.ListaEmpleado.Text) - InStr(6, frmISueldos.ListaEmpleado.Text, " ")))    'Nombre Empleado
-                NuevaFila.Item("Concepto") = TblConceptoDisponible.SelectedItems(0).SubItems(2).Text
-                NuevaFila.Item("Categoria") = TblConceptoDisponible.SelectedItems(0).SubItems(3).Text
+                NuevaFila.Item("Concepto") = TblConceptoDisponible.SelectedItems(0).SubItems(1).Text
+                NuevaFila.Item("Categoria") = Trim(TblConceptoDisponible.SelectedItems(0).SubItems(3).Text)
                 NuevaFila.Item("Tipo") = "FH"
                 NuevaFila.Item("Multiplicador") = TexMulti.Text
                 NuevaFila.Item("Valor") = TexValor.Text
@@ -80,13 +80,14 @@ Friend Class IAConcepto
             NuevaFila2.Item("Legajo") = frmISueldos.ListaEmpleado.Text.Substring(0, InStr(frmISueldos.ListaEmpleado.Text, " "))                      'Legajo Empleado
             NuevaFila2.Item("Apellido") = Trim(Mid(frmISueldos.ListaEmpleado.Text, InStr(frmISueldos.ListaEmpleado.Text, " "), InStr(6, frmISueldos.ListaEmpleado.Text, " "))) 'Apellido Empleado
             NuevaFila2.Item("Nombre") = Trim(Microsoft.VisualBasic.Right(frmISueldos.ListaEmpleado.Text, Len(frmISueldos.ListaEmpleado.Text) - InStr(6, frmISueldos.ListaEmpleado.Text, " "))) 'Nombre Empleado
-            ' Maps the display name back to the two-letter code used in Load. FH stores only
-            ' Multiplicador, FM stores both formulas, and the other types store only FormulaValor.
-            ' A name not listed leaves Tipo unset.
+            ' Maps the display name back to the two-letter code used in Load. FH stores the typed
+            ' Multiplicador, FM stores both formulas, and every type stores FormulaValor, which the
+            ' recalculation values. A name not listed leaves Tipo unset.
             Select Case TblConceptoDisponible.SelectedItems(0).SubItems(2).Text
                 Case "FHorario"
                     NuevaFila2.Item("Tipo") = "FH"
                     NuevaFila2.Item("Multiplicador") = TexMulti.Text
+                    NuevaFila2.Item("FormulaValor") = TexValor.Text
                 Case "FFijo"
                     NuevaFila2.Item("Tipo") = "FF"
                     NuevaFila2.Item("FormulaValor") = TexValor.Text
@@ -166,9 +167,9 @@ Friend Class IAConcepto
             ' TTbl is replaced by the query in the selection handler, so the list must be filled
             ' from it before that handler runs at the end of Load.
             SubAbrirTblBD("SELECT * FROM SConceptos ORDER BY Orden, Concepto")
-            ' Legajo is the first three characters and goes unquoted into the SQL, so it is read
-            ' as a number. Rows(0) throws when no employee matches, and the list stays empty.
-            SubAbrirTblBD2("SELECT * FROM SEmpleados WHERE Legajo = " & frmISueldos.ListaEmpleado.Text.Substring(0, 3))
+            ' Legajo is the text before the first space and goes unquoted into the SQL, so it is
+            ' read as a number. Rows(0) throws when no employee matches, and the list stays empty.
+            SubAbrirTblBD2("SELECT * FROM SEmpleados WHERE Legajo = " & frmISueldos.ListaEmpleado.Text.Substring(0, InStr(frmISueldos.ListaEmpleado.Text, " ")))
             FilaEmpleado = TTbl2.Rows(0)
             TblConceptoDisponible.Items.Clear()
             With TblConceptoDisponible
