@@ -270,7 +270,7 @@ Friend Class MHijoS
         SubCondicionFecha(TexNacimientoHijo, CInt(eventArgs.KeyCode))
         DatosNoGuardados = True
     End Sub
-    Private Sub TexNumeroHijo_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub TexNumeroHijo_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles TexNumeroHijo.KeyPress
         DatosNoGuardados = True
     End Sub
     Private Sub DiseñoHijo_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles DiseñoHijo.MouseMove
