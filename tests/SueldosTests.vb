@@ -6,17 +6,10 @@ Imports System.Drawing.Printing
 ''' Ayudas de las pruebas de los trabajos de sueldos: la ventana principal, los diálogos y las páginas.
 ''' </summary>
 Module Sueldos8
-    ' La ventana principal en estado Demo sobre bases nuevas; la primera vez lee Ruta de Ruta.txt.
+    ' La ventana principal en estado Demo sobre bases nuevas.
     Function Principal() As LanbeRen
-        Dim Carpeta As String = Bases.Nuevas()
-        Dim Ventana As LanbeRen = GalveTor.My.MyProject.Forms.LanbeRen
-        If Not Ventana.IsHandleCreated Then File.WriteAllText(Path.Combine(Application.StartupPath, "Ruta.txt"), Carpeta)
-        Try
-            Mensajes(Sub() Ventana.Show())
-        Finally
-            File.Delete(Path.Combine(Application.StartupPath, "Ruta.txt"))
-        End Try
-        Return Ventana
+        Bases.Nuevas()
+        Return VentanaPrincipal()
     End Function
 
     ' Un campo privado, o un manejador privado llamado con sus argumentos.
