@@ -79,7 +79,7 @@ Public Class AdministracionTests
         Bases.Nuevas()
         Dim P As LanbeRen = VentanaPrincipal()
         Try
-            ConClave("1234", Sub() Invocar(P, "TmrBloqueo_Tick", P.TmrBloqueo, EventArgs.Empty))
+            ConClave("1234", Sub() Privado(P, "TmrBloqueo_Tick", P.TmrBloqueo, EventArgs.Empty))
             Assert.Equal("&Salir", BotonClave)
             Assert.True(ClaveAcceso)
             Assert.True(P.TmrBloqueo.Enabled)
@@ -93,8 +93,8 @@ Public Class AdministracionTests
         Dim Carpeta As String = Bases.Nuevas()
         Dim P As LanbeRen = VentanaPrincipal()
         Dim C As CompactarBD = AbrirMenu(Of CompactarBD)(P.MainMenu.MenuItems(2).MenuItems(12))
-        Invocar(C, "OnActivated", EventArgs.Empty)
-        Invocar(C, "OnActivated", EventArgs.Empty)
+        Privado(C, "OnActivated", EventArgs.Empty)
+        Privado(C, "OnActivated", EventArgs.Empty)
         Assert.Equal({"EMPRESA MODELO S.A."}, C.ListaEmpresa.Items.Cast(Of String))
         C.ListaEmpresa.SetSelected(0, True)
         Assert.Contains("sueldos.mdb", String.Join("|", Mensajes(Sub() Pulsar(C.BtnCompactar))))
@@ -121,7 +121,7 @@ Public Class AdministracionTests
             Dim T As TDEmpresa = AbrirMenu(Of TDEmpresa)(P.MainMenu.MenuItems(0).MenuItems(4))
             Assert.False(P.MainMenu.MenuItems(0).MenuItems(4).Enabled)
             Assert.True(P.MainMenu.MenuItems(0).MenuItems(5).Enabled)
-            Invocar(T, "OnActivated", EventArgs.Empty)
+            Privado(T, "OnActivated", EventArgs.Empty)
             T.CmbEmpleadorOrigen.Text = "EMPRESA MODELO S.A." : T.CmbEmpleadorDestino.Text = "DESTINO S.A."
             For i As Integer = 0 To T.ListaTbl.Items.Count - 1
                 T.ListaTbl.SetSelected(i, True)
@@ -153,7 +153,7 @@ Public Class AdministracionTests
         TConfiguracion.Rows(0)("DocEmpleado") = 1234 ^ 2 + 315
         BDConfiguracion.Update(TConfiguracion)
         Dim N As NEstado = AbrirMenu(Of NEstado)(P.MainMenu.MenuItems(2).MenuItems(13))
-        Invocar(N, "OnActivated", EventArgs.Empty)
+        Privado(N, "OnActivated", EventArgs.Empty)
         Assert.Empty(Mensajes(Sub() N.CmbEmpleador.Text = "EMPRESA MODELO S.A."))
         Assert.Contains("1234", N.TexCodigo.Text)
         N.TexVersion.Text = "12345"
@@ -171,7 +171,7 @@ Public Class AdministracionTests
         Bases.Nuevas()
         VentanaPrincipal()
         Dim V As New GalveTor.Version
-        Invocar(V, "version_Load", V, EventArgs.Empty)
+        Privado(V, "version_Load", V, EventArgs.Empty)
         Assert.Equal("Estado actual del software LanbeRen 2010 : ""Demo""", V.EqtEstado.Text)
         Assert.Equal({"info@empresa.example", "http://www.empresa.example"}, {V.VnlEmailTelteRix.Text, V.VnlURL.Text})
         V.Dispose()

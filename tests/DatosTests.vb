@@ -1,15 +1,9 @@
 Imports System.IO
-Imports System.Reflection
 
 ''' <summary>
 ''' Categorías, centros de costos, conceptos, editor de fórmulas y campos SICOSS, como los abre el menú Datos.
 ''' </summary>
 Public Class DatosTests
-    ' Corre un manejador privado del formulario, como lo haría su evento.
-    Private Shared Sub Pulsar(ByVal Ventana As Form, ByVal Manejador As String, Optional ByVal Argumentos As EventArgs = Nothing)
-        Ventana.GetType.GetMethod(Manejador, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Ventana, {Ventana, If(Argumentos, EventArgs.Empty)})
-    End Sub
-
     Private Shared Function Valores(ByVal Consulta As String) As String()
         Assert.Empty(Mensajes(Sub() Operacion.SubAbrirTblBD(Consulta)))
         Return TTbl.Rows.Cast(Of DataRow).Select(Function(f) String.Join("|", f.ItemArray)).ToArray
@@ -19,21 +13,21 @@ Public Class DatosTests
     Public Sub CategoriaNuevaRenombradaConsultadaYBajaRechazadaSiSeUsa()
         Bases.Nuevas()
         Dim Nueva As New NCategoria
-        Assert.Contains("Faltan datos requeridos.", String.Concat(Mensajes(Sub() Pulsar(Nueva, "BtnGuarDat_Click"))))
+        Assert.Contains("Faltan datos requeridos.", String.Concat(Mensajes(Sub() Privado(Nueva, "BtnGuarDat_Click"))))
         Nueva.TexNombre.Text = "Vendedor" : Nueva.TexObservacion.Text = "Comisionistas"
-        Mensajes(Sub() Pulsar(Nueva, "BtnGuarDat_Click"))
+        Mensajes(Sub() Privado(Nueva, "BtnGuarDat_Click"))
 
         Dim Cambio As New MCategoria
-        Pulsar(Cambio, "MCategoria_Activated")
+        Privado(Cambio, "MCategoria_Activated")
         Assert.Equal({"Administrativo", "Operario", "Vendedor"}, Cambio.CmbCategoria.Items.Cast(Of String))
         Cambio.CmbCategoria.SelectedItem = "Operario"
-        Assert.Contains("no debe ser utilizada por ningún concepto ni empleado", String.Concat(Mensajes(Sub() Pulsar(Cambio, "BtnEliminar_Click"), DialogResult.Yes)))
+        Assert.Contains("no debe ser utilizada por ningún concepto ni empleado", String.Concat(Mensajes(Sub() Privado(Cambio, "BtnEliminar_Click"), DialogResult.Yes)))
         Cambio.CmbCategoria.SelectedItem = "Vendedor"
         Cambio.TexNombre.Text = "Vendedores"
-        Mensajes(Sub() Pulsar(Cambio, "BtnGuarDat_Click"))
+        Mensajes(Sub() Privado(Cambio, "BtnGuarDat_Click"))
 
         Dim Consulta As New CCategoria
-        Pulsar(Consulta, "CCategoria_Activated")
+        Privado(Consulta, "CCategoria_Activated")
         Consulta.CmbCategoria.SelectedItem = "Vendedores"
         Assert.Equal("Comisionistas", Consulta.TexObservacion.Text)
         Assert.Equal(4, Valores("SELECT * FROM SCategoria").Length)
@@ -44,22 +38,22 @@ Public Class DatosTests
         Bases.Nuevas()
         Dim Nuevo As New NCentroCosto
         Nuevo.TexNombre.Text = "Ventas" : Nuevo.TexCodigo.Text = "V1"
-        Mensajes(Sub() Pulsar(Nuevo, "BtnGuarDat_Click"))
+        Mensajes(Sub() Privado(Nuevo, "BtnGuarDat_Click"))
 
         Dim Cambio As New MCentroCosto
-        Pulsar(Cambio, "MCentroCosto_Activated")
+        Privado(Cambio, "MCentroCosto_Activated")
         Cambio.CmbSeleccion.SelectedItem = "Ventas"
         Cambio.TexNombre.Text = "Ventas Norte" : Cambio.TexObservacion.Text = "Salón"
-        Mensajes(Sub() Pulsar(Cambio, "BtnGuarDat_Click"))
+        Mensajes(Sub() Privado(Cambio, "BtnGuarDat_Click"))
         Assert.Equal({"EMPRESA MODELO S.A.|V1|Ventas Norte|Salón"}, Valores("SELECT * FROM SCentroCosto WHERE Codigo = 'V1'"))
 
         Dim Consulta As New CCentroCosto
-        Pulsar(Consulta, "CCentroCosto_Activated")
+        Privado(Consulta, "CCentroCosto_Activated")
         Consulta.CmbSeleccion.SelectedItem = "Ventas Norte"
         Assert.Equal("V1", Consulta.TexCodigo.Text)
 
         Cambio.CmbSeleccion.SelectedItem = "Ventas Norte"
-        Mensajes(Sub() Pulsar(Cambio, "BtnEliminar_Click"), DialogResult.Yes)
+        Mensajes(Sub() Privado(Cambio, "BtnEliminar_Click"), DialogResult.Yes)
         Assert.Empty(Valores("SELECT * FROM SCentroCosto WHERE Codigo = 'V1'"))
     End Sub
 
@@ -67,25 +61,25 @@ Public Class DatosTests
     Public Sub ConceptoNuevoSeVerificaYSeEnlazaATodosLosEmpleados()
         Bases.Nuevas()
         Dim Nuevo As New NConcepto
-        Pulsar(Nuevo, "NConcepto_Activated")
+        Privado(Nuevo, "NConcepto_Activated")
         Nuevo.TexOrden.Text = "9"
         Nuevo.TexExpresionFormula.Text = "100"
-        Assert.Contains("Faltan datos requeridos.", String.Concat(Mensajes(Sub() Pulsar(Nuevo, "BtnGuarDat_Click"))))
+        Assert.Contains("Faltan datos requeridos.", String.Concat(Mensajes(Sub() Privado(Nuevo, "BtnGuarDat_Click"))))
         Nuevo.TexNombreFormula.Text = "AJUSTE REDONDEO"
-        Assert.Contains("no puede ser usado", String.Concat(Mensajes(Sub() Pulsar(Nuevo, "BtnGuarDat_Click"))))
+        Assert.Contains("no puede ser usado", String.Concat(Mensajes(Sub() Privado(Nuevo, "BtnGuarDat_Click"))))
         Nuevo.TexNombreFormula.Text = "Premio"
         Nuevo.TexExpresionFormula.Text = """FFijo:Sueldo básico""**0,05"
-        Assert.Contains("signo aritmético mal posicionado", String.Concat(Mensajes(Sub() Pulsar(Nuevo, "BtnGuarDat_Click"))))
+        Assert.Contains("signo aritmético mal posicionado", String.Concat(Mensajes(Sub() Privado(Nuevo, "BtnGuarDat_Click"))))
         Assert.Empty(Valores("SELECT * FROM SConceptos WHERE Orden = 9"))
 
         Nuevo.TexExpresionFormula.Text = """FFijo:Sueldo básico""*0,05"
         Nuevo.ChcGeneralFormula.Checked = True
-        Mensajes(Sub() Pulsar(Nuevo, "BtnGuarDat_Click"))
+        Mensajes(Sub() Privado(Nuevo, "BtnGuarDat_Click"))
         Assert.Equal({"9|EMPRESA MODELO S.A.|Premio|Sin Categoría|FF|""FFijo:Sueldo básico""*0,05||True|False|"}, Valores("SELECT * FROM SConceptos WHERE Orden = 9"))
         Assert.Equal(2, Valores("SELECT * FROM SEmpleadosConceptos WHERE Concepto = 'Premio'").Length)
 
         Dim Consulta As New CConcepto
-        Pulsar(Consulta, "CConcepto_Activated")
+        Privado(Consulta, "CConcepto_Activated")
         Consulta.CmbConcepto.SelectedItem = "FFijo:Premio"
         Assert.True(Consulta.ChcGeneralFormula.Checked)
     End Sub
@@ -98,14 +92,14 @@ Public Class DatosTests
         BDTbl.Update(TTbl)
 
         Dim Cambio As New MConcepto
-        Pulsar(Cambio, "MConcepto_Activated")
+        Privado(Cambio, "MConcepto_Activated")
         Cambio.CmbConcepto.SelectedItem = "FFijo:Presentismo"
-        Dim Textos As List(Of String) = Mensajes(Sub() Pulsar(Cambio, "BtnGuarDat_Click"))
+        Dim Textos As List(Of String) = Mensajes(Sub() Privado(Cambio, "BtnGuarDat_Click"))
         Assert.Contains("no pudo ser enlazado en los siguientes empleados :   1  GÓMEZ Juan Carlos", String.Concat(Textos))
         Assert.Contains("Las modificaciones de los datos se guardaron en las BDs.", String.Concat(Textos))
         Assert.Equal(2, Valores("SELECT * FROM SEmpleadosConceptos WHERE Concepto = 'Presentismo'").Length)
 
-        Assert.Contains("no debe ser usado por ningún Empleado", String.Concat(Mensajes(Sub() Pulsar(Cambio, "BtnEliminar_Click"), DialogResult.Yes)))
+        Assert.Contains("no debe ser usado por ningún Empleado", String.Concat(Mensajes(Sub() Privado(Cambio, "BtnEliminar_Click"), DialogResult.Yes)))
     End Sub
 
     <Fact>
@@ -118,9 +112,9 @@ Public Class DatosTests
                                    If Not Editor.Visible Then Return
                                    Reloj.Stop()
                                    Editor.TexExpresionFormula.Text = "(10"
-                                   Textos.AddRange(Mensajes(Sub() Pulsar(Editor, "BtnAceptar_Click")))
+                                   Textos.AddRange(Mensajes(Sub() Privado(Editor, "BtnAceptar_Click")))
                                    Editor.TexExpresionFormula.Text = """FFijo:Sueldo básico""*0,03"
-                                   Pulsar(Editor, "BtnAceptar_Click")
+                                   Privado(Editor, "BtnAceptar_Click")
                                End Sub
         Reloj.Start()
         Operacion.SubLlamarEFormula(Caja, Editor)
@@ -139,7 +133,7 @@ Public Class DatosTests
         Nuevo.TexNombre.Text = "Aporte adicional OS"
         Nuevo.OpnNumerico.Checked = True
         Nuevo.TexValorNumerico.Text = "20"
-        Mensajes(Sub() Pulsar(Nuevo, "BtnGuarDat_Click"))
+        Mensajes(Sub() Privado(Nuevo, "BtnGuarDat_Click"))
         Assert.Equal({"EMPRESA MODELO S.A.|V|Aporte adicional OS|N|20||"}, Valores("SELECT * FROM SCampoSIJP WHERE NombreCampo = 'Aporte adicional OS'"))
         Assert.Equal({"1|Aporte adicional OS", "2|Aporte adicional OS"}, Valores("SELECT Legajo, NombreCampo FROM SEmpleadosCampoSIJP WHERE NombreCampo = 'Aporte adicional OS' ORDER BY Legajo"))
     End Sub
@@ -149,16 +143,16 @@ Public Class DatosTests
         Bases.Nuevas()
         Dim Maestro As New MACampoSIJP
         Mensajes(Sub() Maestro.Show()) ' la lista de empleados se elige con la ventana a la vista
-        Pulsar(Maestro, "MACampoSIJP_Activated")
+        Privado(Maestro, "MACampoSIJP_Activated")
         Maestro.CmbCampo.SelectedItem = "Cantidad de adherentes"
         Maestro.TblCampo.Items(1).Selected = True
         Maestro.TexValorNumerico.Text = "2"
         Maestro.TexNombreCampo.Text = "Adherentes"
-        Mensajes(Sub() Pulsar(Maestro, "BtnModificar_Click"))
+        Mensajes(Sub() Privado(Maestro, "BtnModificar_Click"))
         Assert.Equal({"1|Adherentes|0", "2|Adherentes|2"}, Valores("SELECT Legajo, NombreCampo, Valor FROM SEmpleadosCampoSIJP WHERE NombreCampo = 'Adherentes' ORDER BY Legajo"))
 
         Maestro.CmbCampo.SelectedItem = "Adherentes"
-        Mensajes(Sub() Pulsar(Maestro, "BtnEliminar_Click"), DialogResult.Yes)
+        Mensajes(Sub() Privado(Maestro, "BtnEliminar_Click"), DialogResult.Yes)
         Assert.Empty(Valores("SELECT * FROM SEmpleadosCampoSIJP WHERE NombreCampo = 'Adherentes'"))
         Assert.Equal({"Remuneración total"}, Maestro.CmbCampo.Items.Cast(Of String))
         Maestro.Hide()
@@ -178,16 +172,16 @@ Public Class DatosTests
         Bases.Nuevas()
         Dim Estructura As New EDatosSIJP
         Mensajes(Sub() Estructura.Show())
-        Pulsar(Estructura, "EDatosSIJP_Activated")
+        Privado(Estructura, "EDatosSIJP_Activated")
         Dim Cambiar = Sub(Campo As String, Inicio As String, Largo As String, Valor As String)
                           Estructura.TblDato.SelectedItems.Clear()
                           Estructura.TblDato.Items.Cast(Of ListViewItem).First(Function(i) i.SubItems(2).Text = Campo).Selected = True
                           Estructura.TexInicio.Text = Inicio : Estructura.TexLargo.Text = Largo : Estructura.TexValorNumerico.Text = Valor
-                          Mensajes(Sub() Pulsar(Estructura, "BtnModificar_Click"), DialogResult.Yes)
+                          Mensajes(Sub() Privado(Estructura, "BtnModificar_Click"), DialogResult.Yes)
                       End Sub
         Dim Salir = Function() As String
                         Dim Cierre As New FormClosingEventArgs(CloseReason.UserClosing, False)
-                        Dim Textos As String = String.Concat(Mensajes(Sub() Pulsar(Estructura, "EDatosSIJP_FormClosing", Cierre), DialogResult.Yes))
+                        Dim Textos As String = String.Concat(Mensajes(Sub() Privado(Estructura, "EDatosSIJP_FormClosing", Estructura, Cierre), DialogResult.Yes))
                         Return If(Cierre.Cancel, Textos, "")
                     End Function
 

@@ -3,22 +3,13 @@
 ''' copias de las bases con los dos empleados modelo.
 ''' </summary>
 Public Class EmpleadoTests
-    ' Corre un manejador privado de un formulario, como lo hace su evento.
-    Private Shared Sub Llamar(ByVal Forma As Object, ByVal Manejador As String, Optional ByVal Argumentos As EventArgs = Nothing)
-        Forma.GetType.GetMethod(Manejador, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Forma, {Forma, If(Argumentos, EventArgs.Empty)})
-    End Sub
-
     ' Abre un formulario como lo hace su menú (Load y Activated), sin mensajes de error.
     Private Shared Sub Abrir(ByVal Forma As Form)
         Assert.Empty(Mensajes(Sub()
-                                  Llamar(Forma, Forma.GetType.Name & "_Load")
-                                  Llamar(Forma, Forma.GetType.Name & "_Activated")
+                                  Privado(Forma, Forma.GetType.Name & "_Load")
+                                  Privado(Forma, Forma.GetType.Name & "_Activated")
                               End Sub))
     End Sub
-
-    Private Shared Function Campo(ByVal Forma As Object, ByVal Nombre As String) As Object
-        Return Forma.GetType.GetField(Nombre, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Forma)
-    End Function
 
     ' Los valores de esas columnas, como texto, en las filas de director.mdb que trae la consulta (SELECT *).
     Private Shared Function Valores(ByVal Consulta As String, ByVal ParamArray Columnas() As String) As String()
@@ -76,8 +67,8 @@ Public Class EmpleadoTests
             Assert.Equal({"45123456", "10/6/2004"}, {F.TexNumeroHijo.Text, F.TexNacimientoHijo.Text})
 
             F.ChcPrevisualizarF.Checked = True
-            Assert.Equal(1, VistaPrevia(F.PrintDocumentoF, Sub() Llamar(F, "BtnListadoF_Click")))
-            Assert.Contains("GÓMEZ Martín", CStr(Campo(F, "InformacionImpresion")))
+            Assert.Equal(1, VistaPrevia(F.PrintDocumentoF, Sub() Privado(F, "BtnListadoF_Click")))
+            Assert.Contains("GÓMEZ Martín", CStr(Privado(F, "InformacionImpresion")))
         End Using
     End Sub
 
@@ -89,10 +80,10 @@ Public Class EmpleadoTests
             Abrir(F)
             Assert.Equal({"D.N.I.", "L.E.", "L.C.", "C.I."}, {F.OpnEmpleado0.Text, F.OpnEmpleado1.Text, F.OpnEmpleado2.Text, F.OpnEmpleado3.Text})
             Dim Tecla As New KeyPressEventArgs("a"c)
-            Assert.Contains("numeros enteros", Assert.Single(Mensajes(Sub() Llamar(F, "TexLegajo_KeyPress", Tecla))))
+            Assert.Contains("numeros enteros", Assert.Single(Mensajes(Sub() Privado(F, "TexLegajo_KeyPress", F, Tecla))))
             Assert.Equal(ChrW(0), Tecla.KeyChar)
             F.TexApellido.Text = "PÉREZ" : F.TexNombre.Text = "Ana" : F.TexLegajo.Text = "3"
-            Assert.Contains("estado Demo", Assert.Single(Mensajes(Sub() Llamar(F, "BtnGuarDat_Click"))))
+            Assert.Contains("estado Demo", Assert.Single(Mensajes(Sub() Privado(F, "BtnGuarDat_Click"))))
             Assert.Empty(Valores("SELECT * FROM SEmpleados WHERE Legajo = 3", "Legajo"))
         End Using
     End Sub
@@ -106,15 +97,15 @@ Public Class EmpleadoTests
             Abrir(F)
             F.TexLegajo.Text = "1" : F.TexApellido.Text = "GÓMEZ" : F.TexNombre.Text = "Juan"
             F.TexNombreHijo.Text = "GÓMEZ Lucía" : F.OpnHijo2.Checked = True
-            Assert.Contains("no son coincidentes", Assert.Single(Mensajes(Sub() Llamar(F, "BtnGuarDatHijo_Click"))))
+            Assert.Contains("no son coincidentes", Assert.Single(Mensajes(Sub() Privado(F, "BtnGuarDatHijo_Click"))))
             F.TexNombre.Text = "Juan Carlos"
-            Assert.Empty(Mensajes(Sub() Llamar(F, "BtnGuarDatHijo_Click")))
+            Assert.Empty(Mensajes(Sub() Privado(F, "BtnGuarDatHijo_Click")))
             Assert.Equal({"GÓMEZ Lucía", "L.C."}, Valores("SELECT * FROM SHijos", "ApellidoNombreHijo", "DocumentoHijo"))
 
             Elegir(F.TblConceptoDisponible, "Horas normales", 1)
-            Assert.Contains("no corresponde", Assert.Single(Mensajes(Sub() Llamar(F, "BtnGuarDatConcepto_Click"))))
+            Assert.Contains("no corresponde", Assert.Single(Mensajes(Sub() Privado(F, "BtnGuarDatConcepto_Click"))))
             Elegir(F.TblConceptoDisponible, "Sueldo básico", 1)
-            Assert.Empty(Mensajes(Sub() Llamar(F, "BtnGuarDatConcepto_Click")))
+            Assert.Empty(Mensajes(Sub() Privado(F, "BtnGuarDatConcepto_Click")))
             Assert.Equal({"Sueldo básico", "1500"}, Valores("SELECT * FROM SEmpleadosConceptos", "Concepto", "Valor"))
         End Using
     End Sub
@@ -127,14 +118,14 @@ Public Class EmpleadoTests
             Abrir(F)
             Assert.Empty(Mensajes(Sub() F.CmbEmpleado.SelectedIndex = 1))
             Assert.Equal("FERNÁNDEZ", F.TexApellido.Text)
-            Assert.Contains("estado Demo", Assert.Single(Mensajes(Sub() Llamar(F, "BtnGuarDat_Click"))))
+            Assert.Contains("estado Demo", Assert.Single(Mensajes(Sub() Privado(F, "BtnGuarDat_Click"))))
             Elegir(F.TblConceptoDisponible, "Sueldo básico", 1)
-            Assert.Contains("enlazó", Assert.Single(Mensajes(Sub() Llamar(F, "BtnGuarDatConcepto_Click"))))
+            Assert.Contains("enlazó", Assert.Single(Mensajes(Sub() Privado(F, "BtnGuarDatConcepto_Click"))))
             Assert.Equal(8, F.TblConceptoActual.Items.Count)
-            Assert.Contains("desenlazar", Mensajes(Sub() Llamar(F, "BtnEliminar_Click"), DialogResult.Yes).Last())
+            Assert.Contains("desenlazar", Mensajes(Sub() Privado(F, "BtnEliminar_Click"), DialogResult.Yes).Last())
             Elegir(F.TblConceptoActual, Nothing)
-            Assert.Single(Mensajes(Sub() Llamar(F, "BtnEliminarConcepto_Click"), DialogResult.Yes))
-            Assert.Single(Mensajes(Sub() Llamar(F, "BtnEliminar_Click"), DialogResult.Yes))
+            Assert.Single(Mensajes(Sub() Privado(F, "BtnEliminarConcepto_Click"), DialogResult.Yes))
+            Assert.Single(Mensajes(Sub() Privado(F, "BtnEliminar_Click"), DialogResult.Yes))
             Assert.Empty(Valores("SELECT * FROM SEmpleados WHERE Legajo = 2", "Legajo"))
             Assert.Empty(Valores("SELECT * FROM SEmpleadosCampoSIJP WHERE Legajo = 2", "Legajo"))
         End Using
@@ -149,20 +140,20 @@ Public Class EmpleadoTests
             Elegir(F.TblHijo, "GÓMEZ Martín")
             F.OpnHijo1.Checked = True
             F.TexNumeroHijo.Text = "45123457"
-            Assert.True(CBool(Campo(F, "DatosNoGuardadosHijo")))
-            Assert.Empty(Mensajes(Sub() Llamar(F, "BtnGuarDatHijo_Click")))
+            Assert.True(CBool(Privado(F, "DatosNoGuardadosHijo")))
+            Assert.Empty(Mensajes(Sub() Privado(F, "BtnGuarDatHijo_Click")))
             Assert.Equal({"L.E.", "45123457"}, Valores("SELECT * FROM SHijos", "DocumentoHijo", "NumeroHijo"))
-            Assert.Single(Mensajes(Sub() Llamar(F, "BtnElimnarHijo_Click"), DialogResult.Yes))
+            Assert.Single(Mensajes(Sub() Privado(F, "BtnElimnarHijo_Click"), DialogResult.Yes))
             Assert.Empty(Valores("SELECT * FROM SHijos", "Legajo"))
 
             Elegir(F.TblConceptoActual, "Presentismo", 1)
             F.TexOrdenConceptoActual.Text = "2"
-            Assert.Empty(Mensajes(Sub() Llamar(F, "BtnGuarDatActual_Click")))
+            Assert.Empty(Mensajes(Sub() Privado(F, "BtnGuarDatActual_Click")))
             Assert.Equal({"2"}, Valores("SELECT * FROM SEmpleadosConceptos WHERE Legajo = 1 AND Concepto = 'Presentismo'", "Orden"))
 
             Elegir(F.TblCampo, "Cantidad de adherentes")
             F.TexValorNumerico.Text = "2"
-            Assert.Empty(Mensajes(Sub() Llamar(F, "BtnGuarDatCampo_Click")))
+            Assert.Empty(Mensajes(Sub() Privado(F, "BtnGuarDatCampo_Click")))
             Assert.Equal({"2"}, Valores("SELECT * FROM SEmpleadosCampoSIJP WHERE Legajo = 1 AND NombreCampo = 'Cantidad de adherentes'", "Valor"))
         End Using
     End Sub
@@ -175,20 +166,20 @@ Public Class EmpleadoTests
             Assert.Equal(14, F.TblConcepto.Items.Count)
             Elegir(F.TblConcepto, "Sueldo básico", 3)
             F.TexOrden.Text = "9"
-            Assert.Empty(Mensajes(Sub() Llamar(F, "BtnGuarDat_Click")))
+            Assert.Empty(Mensajes(Sub() Privado(F, "BtnGuarDat_Click")))
             Assert.Equal({"9"}, Valores("SELECT * FROM SEmpleadosConceptos WHERE Concepto = 'Sueldo básico'", "Orden"))
 
             Assert.Empty(Mensajes(Sub() F.CmbCambioConcepto.Text = "FDeductivo:Jubilación"))
             F.TexValorCambiar.Text = """TotalBruto""*0,12"
-            Assert.Contains("completa", Assert.Single(Mensajes(Sub() Llamar(F, "BtnMacroModificar_Click"))))
+            Assert.Contains("completa", Assert.Single(Mensajes(Sub() Privado(F, "BtnMacroModificar_Click"))))
             Assert.Equal({"""TotalBruto""*0,12", """TotalBruto""*0,12"}, Valores("SELECT * FROM SEmpleadosConceptos WHERE Concepto = 'Jubilación'", "Valor"))
 
             Elegir(F.TblConcepto, "Presentismo", 3)
-            Assert.Single(Mensajes(Sub() Llamar(F, "BtnEliminar_Click"), DialogResult.Yes))
+            Assert.Single(Mensajes(Sub() Privado(F, "BtnEliminar_Click"), DialogResult.Yes))
             Assert.Empty(Valores("SELECT * FROM SEmpleadosConceptos WHERE Concepto = 'Presentismo'", "Legajo"))
 
-            Assert.Equal(1, VistaPrevia(F.PrintDocumento, Sub() Llamar(F, "BtnListado_Click")))
-            Assert.Contains("Concepto : Horas extras", CStr(Campo(F, "InformacionImpresion")))
+            Assert.Equal(1, VistaPrevia(F.PrintDocumento, Sub() Privado(F, "BtnListado_Click")))
+            Assert.Contains("Concepto : Horas extras", CStr(Privado(F, "InformacionImpresion")))
         End Using
     End Sub
 
@@ -210,10 +201,10 @@ Public Class EmpleadoTests
         Using F As New NHijo
             Abrir(F)
             Assert.Equal({"D.N.I.", "L.E.", "L.C.", "C.I."}, {F.OpnHijo0.Text, F.OpnHijo1.Text, F.OpnHijo2.Text, F.OpnHijo3.Text})
-            Assert.Contains("Faltan datos requeridos.", Assert.Single(Mensajes(Sub() Llamar(F, "BtnGuarDatHijo_Click"))))
+            Assert.Contains("Faltan datos requeridos.", Assert.Single(Mensajes(Sub() Privado(F, "BtnGuarDatHijo_Click"))))
             F.CmbEmpleado.SelectedIndex = 0
             F.TexNombreHijo.Text = "GÓMEZ Ana" : F.OpnHijo3.Checked = True : F.TexNumeroHijo.Text = "52000111"
-            Assert.Empty(Mensajes(Sub() Llamar(F, "BtnGuarDatHijo_Click")))
+            Assert.Empty(Mensajes(Sub() Privado(F, "BtnGuarDatHijo_Click")))
             Assert.Equal({"1", "GÓMEZ Ana", "C.I.", "52000111", ""}, Valores("SELECT * FROM SHijos", "Legajo", "ApellidoNombreHijo", "DocumentoHijo", "NumeroHijo", "NacimientoHijo"))
         End Using
     End Sub
@@ -226,9 +217,9 @@ Public Class EmpleadoTests
             Assert.Empty(Mensajes(Sub() F.CmbEmpleado.SelectedIndex = 0))
             Elegir(F.TblHijo, "GÓMEZ Martín")
             F.OpnHijo1.Checked = True : F.TexNumeroHijo.Text = "45123457"
-            Assert.Empty(Mensajes(Sub() Llamar(F, "BtnGuarDatHijo_Click")))
+            Assert.Empty(Mensajes(Sub() Privado(F, "BtnGuarDatHijo_Click")))
             Assert.Equal({"L.E.", "45123457"}, Valores("SELECT * FROM SHijos", "DocumentoHijo", "NumeroHijo"))
-            Assert.Single(Mensajes(Sub() Llamar(F, "BtnEliminar_Click"), DialogResult.Yes))
+            Assert.Single(Mensajes(Sub() Privado(F, "BtnEliminar_Click"), DialogResult.Yes))
             Assert.Empty(Valores("SELECT * FROM SHijos", "Legajo"))
         End Using
     End Sub
@@ -240,7 +231,7 @@ Public Class EmpleadoTests
             Abrir(N)
             N.CmbEmpleado.SelectedIndex = 0
             N.TexNombreHijo.Text = "GÓMEZ Ana"
-            Assert.Empty(Mensajes(Sub() Llamar(N, "BtnGuarDatHijo_Click")))
+            Assert.Empty(Mensajes(Sub() Privado(N, "BtnGuarDatHijo_Click")))
         End Using
         Using C As New CHijos, M As New MHijo, E As New MEmpleado, CE As New CEmpleado
             For Each Forma As Form In {C, M, E, CE}
@@ -256,7 +247,7 @@ Public Class EmpleadoTests
             For Each Lista As ListView In {CE.TblHijos, E.TblHijo}
                 Dim Forma As Form = Lista.FindForm, Ventana As IntPtr = Lista.Handle
                 For Clic = 1 To 2
-                    Llamar(Forma, Lista.Name & "_ColumnClick", New ColumnClickEventArgs(0))
+                    Privado(Forma, Lista.Name & "_ColumnClick", Forma, New ColumnClickEventArgs(0))
                 Next
                 Assert.Equal({"GÓMEZ Martín", "GÓMEZ Ana"}, Lista.Items.Cast(Of ListViewItem).Select(Function(Item) Item.Text))
             Next
@@ -270,7 +261,7 @@ Public Class EmpleadoTests
             Dueño.Show()
             Dim Reloj As New Timer With {.Interval = 100}
             AddHandler Reloj.Tick, Sub()
-                                       If Editor.Visible Then Reloj.Stop() : Llamar(Editor, "BtnCancelar_Click")
+                                       If Editor.Visible Then Reloj.Stop() : Privado(Editor, "BtnCancelar_Click")
                                    End Sub
             Reloj.Start()
             Assert.Empty(Mensajes(Sub() SubLlamarEFormula(New TextBox, Editor)))

@@ -28,12 +28,15 @@ Module Ventanas
     End Function
 
     Sub Pulsar(ByVal Control As Control)
-        Invocar(Control, "OnClick", EventArgs.Empty)
+        Privado(Control, "OnClick", EventArgs.Empty)
     End Sub
 
-    Sub Invocar(ByVal Objeto As Object, ByVal Metodo As String, ParamArray Argumentos() As Object)
-        Objeto.GetType.GetMethod(Metodo, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Objeto, Argumentos)
-    End Sub
+    ' Un campo privado, o un método privado llamado con sus argumentos (sin ellos, como su evento: el objeto y EventArgs.Empty).
+    Function Privado(ByVal Objeto As Object, ByVal Nombre As String, ParamArray Argumentos() As Object) As Object
+        Dim Miembro As MemberInfo = Objeto.GetType.GetMember(Nombre, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance)(0)
+        If TypeOf Miembro Is FieldInfo Then Return CType(Miembro, FieldInfo).GetValue(Objeto)
+        Return CType(Miembro, MethodInfo).Invoke(Objeto, If(Argumentos.Length = 0, {Objeto, EventArgs.Empty}, Argumentos))
+    End Function
 
     ' Corre la acción; al abrirse el diálogo de clave escribe la clave y acepta (Nothing: cancela).
     ' Al final el diálogo y sus mensajes quedan sin dueño: Mono no puede quitárselo al finalizarlos.

@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System.Reflection
 Imports System.Drawing.Printing
 
 ''' <summary>
@@ -10,13 +9,6 @@ Module Sueldos8
     Function Principal() As LanbeRen
         Bases.Nuevas()
         Return VentanaPrincipal()
-    End Function
-
-    ' Un campo privado, o un manejador privado llamado con sus argumentos.
-    Function Privado(ByVal Objeto As Object, ByVal Nombre As String, ParamArray Argumentos() As Object) As Object
-        Dim Miembro As MemberInfo = Objeto.GetType.GetMember(Nombre, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance)(0)
-        If TypeOf Miembro Is FieldInfo Then Return CType(Miembro, FieldInfo).GetValue(Objeto)
-        Return CType(Miembro, MethodInfo).Invoke(Objeto, If(Argumentos.Length = 0, {Nothing, EventArgs.Empty}, Argumentos))
     End Function
 
     ' Corre una acción contestando sus diálogos: los mensajes con Respuesta, la clave de acceso con
@@ -57,7 +49,7 @@ Module Sueldos8
     ' Elige un ítem del menú Administración como lo hace un clic.
     Sub Menu(ByVal Ventana As LanbeRen, ByVal Indice As Integer)
         Dim Item As MenuItem = Ventana.MainMenu.MenuItems(1).MenuItems(Indice)
-        GetType(LanbeRen).GetMethod("MenuItemAdministracionClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Ventana, {Item, EventArgs.Empty})
+        Privado(Ventana, "MenuItemAdministracionClick", Item, EventArgs.Empty)
     End Sub
 
     ' Una liquidación nueva por Generación de sueldos: en Demo copia la liquidación modelo.
