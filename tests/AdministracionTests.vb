@@ -49,7 +49,7 @@ Public Class AdministracionTests
         Dim K As Clave = AbrirMenu(Of Clave)(P.MainMenu.MenuItems(2).MenuItems(11))
         K.TexClaveAnterior.Text = "1111" : K.TexClaveActual.Text = "5678" : K.TexConfirmar.Text = "5678"
         Assert.Contains("antigua no es correcta", String.Join("|", Mensajes(Sub() Pulsar(K.BtnAceptar))))
-        K.TexClaveAnterior.Text = "1234" : K.TexConfirmar.Text = "5679"
+        K.TexClaveAnterior.Text = "2222" : K.TexConfirmar.Text = "5679"
         Assert.Contains("no tienen coincidencia", String.Join("|", Mensajes(Sub() Pulsar(K.BtnAceptar))))
         K.TexConfirmar.Text = "5678"
         Assert.Empty(Mensajes(Sub() Pulsar(K.BtnAceptar)))
@@ -64,11 +64,11 @@ Public Class AdministracionTests
     Public Sub ClaveDeAccesoSoloConLaClaveCorrecta()
         Bases.Nuevas()
         Dim P As LanbeRen = VentanaPrincipal()
-        Assert.Empty(ConClave("1234", Sub() frmIClave.ShowDialog()))
+        Assert.Empty(ConClave("2222", Sub() frmIClave.ShowDialog()))
         Assert.True(ClaveAcceso)
-        Assert.Contains("no es correcta", String.Join("|", ConClave("9999", Sub() frmIClave.ShowDialog())))
+        Assert.Contains("no es correcta", String.Join("|", ConClave("1234", Sub() frmIClave.ShowDialog())))
         Assert.False(ClaveAcceso)
-        ConClave("1234", Sub() frmIClave.ShowDialog())
+        ConClave("2222", Sub() frmIClave.ShowDialog())
         ConClave(Nothing, Sub() frmIClave.ShowDialog())
         Assert.False(ClaveAcceso)
         Assert.True(P.Enabled)
@@ -79,7 +79,7 @@ Public Class AdministracionTests
         Bases.Nuevas()
         Dim P As LanbeRen = VentanaPrincipal()
         Try
-            ConClave("1234", Sub() Privado(P, "TmrBloqueo_Tick", P.TmrBloqueo, EventArgs.Empty))
+            ConClave("2222", Sub() Privado(P, "TmrBloqueo_Tick", P.TmrBloqueo, EventArgs.Empty))
             Assert.Equal("&Salir", BotonClave)
             Assert.True(ClaveAcceso)
             Assert.True(P.TmrBloqueo.Enabled)

@@ -12,7 +12,7 @@ Module Sueldos8
     End Function
 
     ' Corre una acción contestando sus diálogos: los mensajes con Respuesta, la clave de acceso con
-    ' 1234, el diálogo de guardar con Archivo; las vistas previas se cierran tras pintarse.
+    ' 2222, el diálogo de guardar con Archivo; las vistas previas se cierran tras pintarse.
     Function Dialogos8(ByVal Accion As Action, Optional ByVal Respuesta As DialogResult = DialogResult.OK, Optional ByVal Archivo As String = "") As List(Of String)
         Dim Reloj As New Timer With {.Interval = 50}, Vueltas As Integer
         AddHandler Reloj.Tick, Sub()
@@ -20,7 +20,7 @@ Module Sueldos8
                                    For Each Ventana As Form In Application.OpenForms.Cast(Of Form).ToList
                                        If TypeOf Ventana Is PrintPreviewDialog AndAlso Vueltas Mod 10 = 0 Then Ventana.Close()
                                        If TypeOf Ventana Is IClave AndAlso Ventana.Visible AndAlso CType(Ventana, IClave).TexClave.Text = "" Then
-                                           CType(Ventana, IClave).TexClave.Text = "1234"
+                                           CType(Ventana, IClave).TexClave.Text = "2222"
                                            CType(Ventana, IClave).BtnAceptar.PerformClick()
                                        End If
                                        If Ventana.GetType.Name = "DialogForm" Then

@@ -5,7 +5,7 @@
 ALTER TABLE Empresa ADD COLUMN Directorio TEXT(10) COLLATE NOCASE;
 UPDATE Empresa SET Directorio = '0';
 
--- Bloqueo: minutes before the access key is asked again, 0 = off. Clave holds key^2-257 (key 1234).
+-- Bloqueo: minutes before the access key is asked again, 0 = off. Clave holds key^2-257 (key 2222).
 CREATE TABLE Configuracion (
     DocEmpleado DOUBLE NOT NULL PRIMARY KEY,
     MaestroVentana YESNO,
@@ -38,7 +38,7 @@ CREATE TABLE Empresas (
     Valores TEXT(50) COLLATE NOCASE,
     ValoresEmpleado TEXT(50) COLLATE NOCASE);
 
-INSERT INTO Configuracion VALUES (0, 1, 1, 1, 0, 0, 1, 1522499, 0, 0, 0, NULL, 0);
+INSERT INTO Configuracion VALUES (0, 1, 1, 1, 0, 0, 1, 4937027, 0, 0, 0, NULL, 0);
 
 INSERT INTO Empresas VALUES ('EMPRESA MODELO S.A.', 'Av. Corrientes 1234, C.A.B.A.', 'Comercio minorista',
     'Av. Corrientes 1234, C.A.B.A.', '30-71234567-1', '901-123456-7', 'ANSES', 'Diciembre 2005', 0,
