@@ -359,6 +359,7 @@ Partial Friend Class GSueldos
                 NFTblSueldo8.Item("Cargo") = NFTblSueldo5.Item("Cargo").ToString
                 NFTblSueldo8.Item("EstadoCivil") = NFTblSueldo5.Item("EstadoCivil").ToString
                 NFTblSueldo8.Item("CUIL") = NFTblSueldo5.Item("CUIL").ToString
+                NFTblSueldo8.Item("CentroCosto") = NFTblSueldo5.Item("CentroCosto").ToString
                 NFTblSueldo8.Item("SituacionSIJP") = "" + NFTblSueldo5.Item("SituacionSIJP").ToString
                 NFTblSueldo8.Item("CondicionSIJP") = "" + NFTblSueldo5.Item("CondicionSIJP").ToString
                 NFTblSueldo8.Item("ActividadSIJP") = "" + NFTblSueldo5.Item("ActividadSIJP").ToString

@@ -91,6 +91,7 @@ Public Class SueldosTests
             Assert.Equal(Filas(Tabla, Modelo).Count, Filas(Tabla, "FEBRERO 2025").Count)
         Next
         Assert.Equal(1449.5, CDbl(Filas("Resultado", "FEBRERO 2025", " AND Legajo = 1")(0)("Neto")))
+        Assert.Equal("Sin Centro de costos", Filas("Empleado", "FEBRERO 2025", " AND Legajo = 1")(0)("CentroCosto").ToString)
 
         ' Sus controles: faltan datos, o una ventana de datos está abierta.
         Dialogos8(Sub() Generacion.BtnDatos.PerformClick())
