@@ -40,9 +40,10 @@ Friend Class Empresa
     ''' <summary>
     ''' Creates a company. It increments DirectorioContador, inserts the master row, creates the
     ''' numbered folder, copies the template databases into it and writes the same data into the
-    ''' first row of each copy. Any exception is handed to SubDesregistracion.
+    ''' first row of each copy. On any exception SubDesregistracion takes back the master row it added.
     ''' </summary>
     Private Sub BtnCrear_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles BtnCrear.Click
+        Dim DataRowEmpresas As DataRow = Nothing
         Try
 
             Me.Cursor = Cursors.WaitCursor
@@ -60,7 +61,6 @@ Friend Class Empresa
 
             ' Agrego un nuevo registro a las bds del directorio Raiz y
             ' actualizo
-            Dim DataRowEmpresas As DataRow
             DataRowEmpresas = TEmpresas.NewRow
             With DataRowEmpresas
                 ' Agrego valores a los campos completados
@@ -175,7 +175,7 @@ Friend Class Empresa
 
             Me.Cursor = Cursors.Default
         Catch ex As Exception
-            Call SubDesregistracion()
+            If Not DataRowEmpresas Is Nothing AndAlso DataRowEmpresas.RowState <> DataRowState.Detached Then Call SubDesregistracion(DataRowEmpresas)
             Me.Cursor = Cursors.Default
             MessageBox.Show(ex.Message, "TelteRix LanbeRen 2010", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -350,17 +350,19 @@ Friend Class Empresa
     End Sub
 
     ''' <summary>
-    ''' Deletes the first row of whatever TEmpresas holds at this moment, which depends on the last
-    ''' query run through SubAbrirEmpresasGral. It also removes the selected combo entry and selects
-    ''' the first remaining one.
+    ''' Deletes the given row of TEmpresas (the one a failed Alta added, whose name the combo does not hold yet)
+    ''' and stops there. Without one (Eliminar) it deletes the first row, the company Eliminar found by name,
+    ''' removes the selected combo entry and selects the first remaining one.
     ''' </summary>
-    Private Sub SubDesregistracion()
+    Private Sub SubDesregistracion(Optional ByVal DataRowEmpresas As DataRow = Nothing)
         Try
-            ' Elimino el primer registro de la tabla de empresas abierta
-            Dim DataRowEmpresas As DataRow = TEmpresas.Rows(0)
+            ' Elimino el registro dado o el primero de la tabla de empresas abierta
+            Dim Alta As Boolean = Not DataRowEmpresas Is Nothing
+            If Not Alta Then DataRowEmpresas = TEmpresas.Rows(0)
             DataRowEmpresas.Delete()
             BDEmpresas.Update(TEmpresas)
             TEmpresas.AcceptChanges()
+            If Alta Then Exit Sub
             ' Elimino el nombre del empleador seleccionado del combo
             CmbEmpleador.Items.RemoveAt(CmbEmpleador.SelectedIndex)
             CmbEmpleador.Text = CmbEmpleador.Items(0).ToString

@@ -129,4 +129,21 @@ Public Class EmpresaTests
             P.Text = Titulo
         End Try
     End Sub
+
+    ' Un alta que falla quita sólo lo que agregó: con una fecha errónea, con la carpeta ya hecha o con un nombre ya guardado.
+    <Fact>
+    Public Sub AltaFallidaDejaLasEmpresasComoEstaban()
+        Dim Carpeta As String = Bases.Nuevas()
+        Dim E As Empresa = AbrirMenu(Of Empresa)(VentanaPrincipal().MainMenu.MenuItems(2).MenuItems(6))
+        E.TexEmpleador.Text = "OESTE SA" : E.TexFechaDeposito.Text = "31/02/2006"
+        Assert.Contains("31/02/2006", String.Join("|", Mensajes(Sub() Pulsar(E.BtnCrear))))
+        E.TexFechaDeposito.Text = "" : Directory.CreateDirectory(Path.Combine(Carpeta, "1"))
+        Mensajes(Sub() Pulsar(E.BtnCrear))
+        E.TexEmpleador.Text = "EMPRESA MODELO S.A."
+        Mensajes(Sub() Pulsar(E.BtnCrear))
+        SubAbrirEmpresasGral("SELECT * FROM Empresas")
+        Assert.Equal({"EMPRESA MODELO S.A."}, TEmpresas.Rows.Cast(Of DataRow).Select(Function(Fila) CStr(Fila("Empleador"))))
+        Assert.Equal({"EMPRESA MODELO S.A."}, E.CmbEmpleador.Items.Cast(Of String))
+        Mensajes(Sub() E.Close(), DialogResult.No)
+    End Sub
 End Class
