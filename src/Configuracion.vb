@@ -295,9 +295,9 @@ Friend Class Configuracion
         End Try
     End Sub
 
-    Private Sub NUDBloqueo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NUDBloqueo.Click
-        ' A click on the number box reruns the checkbox handler, so the current value is saved and
-        ' the timer interval is reset.
-        ChcBloqueo_Click(ChcBloqueo, New EventArgs)
+    Private Sub NUDBloqueo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NUDBloqueo.Click, NUDBloqueo.ValueChanged
+        ' A click on the number box or a new value, while the lock is on, reruns the checkbox handler, so the
+        ' chosen value is saved and the timer interval is reset. The stored value that Load sets is skipped.
+        If ChcBloqueo.Checked AndAlso NUDBloqueo.Value <> CInt(TConfiguracion.Rows(0).Item("Bloqueo").ToString) Then ChcBloqueo_Click(ChcBloqueo, New EventArgs)
     End Sub
 End Class

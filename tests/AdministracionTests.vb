@@ -74,6 +74,28 @@ Public Class AdministracionTests
         Assert.True(P.Enabled)
     End Sub
 
+    ' Los minutos elegidos con las flechas se guardan y dan el intervalo; abrir el formulario deja el valor guardado.
+    <Fact>
+    Public Sub BloqueoGuardaLosMinutosElegidos()
+        Bases.Nuevas()
+        Dim P As LanbeRen = VentanaPrincipal()
+        SubAbrirConfiguracionGral("SELECT * FROM Configuracion")
+        TConfiguracion.Rows(0)("Bloqueo") = 2
+        BDConfiguracion.Update(TConfiguracion)
+        Dim C As Configuracion = AbrirMenu(Of Configuracion)(P.MainMenu.MenuItems(0).MenuItems(1))
+        Try
+            Assert.True(C.ChcBloqueo.Checked)
+            Assert.False(P.TmrBloqueo.Enabled)
+            C.NUDBloqueo.UpButton()
+            SubAbrirConfiguracionGral("SELECT * FROM Configuracion")
+            Assert.Equal(3, CInt(TConfiguracion.Rows(0)("Bloqueo")))
+            Assert.Equal(180000, P.TmrBloqueo.Interval)
+        Finally
+            P.TmrBloqueo.Stop()
+            C.Close()
+        End Try
+    End Sub
+
     <Fact>
     Public Sub BloqueoPideLaClaveConSalir()
         Bases.Nuevas()
