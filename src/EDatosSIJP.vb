@@ -110,8 +110,7 @@ Friend Class EDatosSIJP
 
 
             ' SubItems(0) holds the "Fijo"/"Variable" text written in EDatosSIJP_Activated.
-            ' Copying to employees, clearing DatosNoGuardados and reloading the list happen only
-            ' for Variable fields.
+            ' Only Variable fields are copied to employees.
             If TblDato.SelectedItems(0).SubItems(0).Text = "Variable" Then ' verifica si el campo es Variable
                 ' Luego de modificar los datos realiza el traslado para el empleado seleccionado
                 If MsgBox("El campo se modificó con éxito. ¿Desea trasladar el valor de Expresión genérica a todos los empleados?", MsgBoxStyle.YesNo, "TelteRix LanbeRen 2010") = MsgBoxResult.Yes Then
@@ -131,11 +130,11 @@ Friend Class EDatosSIJP
                         TTbl2.AcceptChanges()
                     Next
                 End If
-
-                DatosNoGuardados = False
-
-                Call EDatosSIJP_Activated(Me, New System.EventArgs()) ' actualiza los datos en la lista
             End If
+
+            DatosNoGuardados = False
+
+            Call EDatosSIJP_Activated(Me, New System.EventArgs()) ' actualiza los datos en la lista
         Catch ex As Exception
             MessageBox.Show(ex.Message, "TelteRix LanbeRen 2010", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -197,9 +196,13 @@ Friend Class EDatosSIJP
     Private Sub EDatosSIJP_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Try
             If DatosNoGuardados Then
-                ' Answering No closes the form with no layout check and without re-enabling the
-                ' menu item and button below.
-                If MsgBox("Realizó cambios en datos que no guardó en las BDs. ¿Desea guardar los cambios de los datos en las BDs?", MsgBoxStyle.YesNo, "TelteRix LanbeRen 2010") = MsgBoxResult.Yes Then e.Cancel = True ' cancela el cierre del formulario para que el usuario pueda guardar los datos cargados
+                ' Answering No closes the form with no layout check.
+                If MsgBox("Realizó cambios en datos que no guardó en las BDs. ¿Desea guardar los cambios de los datos en las BDs?", MsgBoxStyle.YesNo, "TelteRix LanbeRen 2010") = MsgBoxResult.Yes Then
+                    e.Cancel = True ' cancela el cierre del formulario para que el usuario pueda guardar los datos cargados
+                Else
+                    LanbeRen.MainMenu.MenuItems.Item(2).MenuItems.Item(9).MenuItems.Item(3).Enabled = True ' Muestra el ítem
+                    frmMaestro.BtnEstructuraSIJP.Enabled = True
+                End If
             Else
                 ' Only fields with Inicio <> 0 are checked, sorted by start. A null Inicio or
                 ' Largo gives an empty string that cannot convert to Integer, so the catch runs

@@ -198,4 +198,21 @@ Public Class DatosTests
         Assert.Contains("CÓDIGO DE OBRA SOCIAL y CANTIDAD DE ADHERENTES", Salir())
         Estructura.Hide()
     End Sub
+
+    <Fact>
+    Public Sub EstructuraSicossGuardaUnCampoFijoYAlSalirRehabilitaSuItemYSuBoton()
+        Dim Item As MenuItem = Sueldos8.Principal().MainMenu.MenuItems(2).MenuItems(9).MenuItems(3)
+        Mensajes(Sub() Pulsar(frmMaestro.BtnEstructuraSIJP))
+        Dim Estructura As EDatosSIJP = Application.OpenForms.OfType(Of EDatosSIJP)().Last()
+        Dim Cuil = Function() Estructura.TblDato.Items.Cast(Of ListViewItem).First(Function(i) i.SubItems(2).Text = "CUIL")
+        Cuil().Selected = True
+        Privado(Estructura, "TexLargo_KeyPress", Estructura.TexLargo, New KeyPressEventArgs("0"c))
+        Estructura.TexLargo.Text = "10"
+        Mensajes(Sub() Privado(Estructura, "BtnModificar_Click"))
+        Assert.Equal("10", Cuil().SubItems(4).Text)
+        Assert.Contains("CUIL el largo es necesario que sea 11 en vez de 10", String.Concat(Mensajes(Sub() Estructura.Close(), DialogResult.Yes)))
+        Privado(Estructura, "TexLargo_KeyPress", Estructura.TexLargo, New KeyPressEventArgs("1"c))
+        Mensajes(Sub() Estructura.Close(), DialogResult.No)
+        Assert.True(Item.Enabled And frmMaestro.BtnEstructuraSIJP.Enabled)
+    End Sub
 End Class
