@@ -9,6 +9,10 @@ Public Class ListViewColumnSorter
     Public DataType As String
 
     Public Function Compare(ByVal x As Object, ByVal y As Object) As Integer Implements IComparer.Compare
+        ' Mono ordena la lista en cada Items.Add, antes de que quien la llena dé sus celdas a Items(ItmX + 1): la fila con
+        ' sólo su texto, o sin la columna, va al final, y la de menos celdas (la recién agregada) la última.
+        Dim CeldasX As Integer = CType(x, ListViewItem).SubItems.Count, CeldasY As Integer = CType(y, ListViewItem).SubItems.Count
+        If Math.Min(CeldasX, CeldasY) <= Math.Max(SortColumn, 1) Then Return CeldasY - CeldasX
         Dim TextoX As String = CType(x, ListViewItem).SubItems(SortColumn).Text
         Dim TextoY As String = CType(y, ListViewItem).SubItems(SortColumn).Text
         Dim Resultado As Integer

@@ -73,6 +73,21 @@ Public Class EmpleadoTests
     End Sub
 
     <Fact>
+    Public Sub ConsultarEmpleadoOrdenadoPorConceptoCargaLasFilasDelOtroEmpleado()
+        Bases.Nuevas()
+        Dim F As CEmpleado = AbrirMenu(Of CEmpleado)(VentanaPrincipal().MainMenu.MenuItems(2).MenuItems(0).MenuItems(0))
+        Try
+            F.CmbEmpleado.SelectedIndex = 0 : F.OrejaEmpleado.SelectedIndex = 3
+            Privado(F, "TblConceptoActual_ColumnClick", F, New ColumnClickEventArgs(1))
+            Assert.Empty(Mensajes(Sub() F.CmbEmpleado.SelectedIndex = 1))
+            Assert.Equal(Valores("SELECT * FROM SEmpleadosConceptos WHERE Legajo = 2 ORDER BY Orden", "Orden", "Concepto", "Valor"),
+                         F.TblConceptoActual.Items.Cast(Of ListViewItem).OrderBy(Function(i) i.Text).SelectMany(Function(i) {i.Text, i.SubItems(1).Text, i.SubItems(4).Text}))
+        Finally
+            F.Close()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub NuevoEmpleadoEnDemoRehusaGuardarConSuMensaje()
         Bases.Nuevas()
         EstadoPrograma = "Demo"
