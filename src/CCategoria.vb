@@ -50,6 +50,7 @@ Friend Class CCategoria
 					.Icon = New System.Drawing.Icon(Application.StartupPath & "\TelteRix.ico")
 					
 					.ShowDialog()
+					.Document.PrintController = New StandardPrintController ' Mono keeps the preview's controller on the document
 					
 				End With
 				

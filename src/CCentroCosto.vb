@@ -123,6 +123,7 @@ Public Class CCentroCosto
                     ' If the icon file is missing, this throws and no preview is shown.
                     .Icon = New Icon(Application.StartupPath & "\TelteRix.ico")
                     .ShowDialog()
+                    .Document.PrintController = New StandardPrintController ' Mono keeps the preview's controller on the document
                 End With
             Else
                 Dim Impresion As New PrintDialog

@@ -53,6 +53,7 @@ Friend Class CConcepto
                     ' and the handler shows the error.
                     .Icon = New Icon(Application.StartupPath & "\TelteRix.ico")
                     .ShowDialog()
+                    .Document.PrintController = New StandardPrintController ' Mono keeps the preview's controller on the document
                 End With
             Else
                 With New PrintDialog

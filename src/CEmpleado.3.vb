@@ -265,6 +265,7 @@ Partial Friend Class CEmpleado
                     ' is shown, and the Catch reports the error.
                     .Icon = New Icon(Application.StartupPath & "\TelteRix.ico")
                     .ShowDialog()
+                    .Document.PrintController = New StandardPrintController ' Mono keeps the preview's controller on the document
                 End With
             Else
                 Dim D2 As New System.Windows.Forms.PrintDialog

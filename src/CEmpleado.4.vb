@@ -57,6 +57,7 @@ Partial Class CEmpleado
                     ' is raised and caught before the preview opens.
                     .Icon = New Icon(Application.StartupPath & "\TelteRix.ico")
                     .ShowDialog()
+                    .Document.PrintController = New StandardPrintController ' Mono keeps the preview's controller on the document
                 End With
             Else
                 Dim Ventana1 As New PrintDialog
@@ -232,6 +233,7 @@ Partial Class CEmpleado
                     .Text = "TelteRix LanbeRen 2010"
                     .Icon = New Icon(Application.StartupPath & "\TelteRix.ico")
                     .ShowDialog()
+                    .Document.PrintController = New StandardPrintController ' Mono keeps the preview's controller on the document
                 End With
             Else
                 Dim Ventana1 As New PrintDialog

@@ -61,6 +61,7 @@ Friend Class EDatosSIJP
                     .Text = "TelteRix LanbeRen 2010"
                     .Icon = New System.Drawing.Icon(Application.StartupPath & "\TelteRix.ico")
                     .ShowDialog()
+                    .Document.PrintController = New StandardPrintController ' Mono keeps the preview's controller on the document
                 End With
             Else ' El usuario imprime sin previsualizar el informe
                 Dim Imprimir As New PrintDialog

@@ -100,6 +100,7 @@ Friend Class MACampoSIJP
                     .Text = "TelteRix LanbeRen 2010"
                     .Icon = New System.Drawing.Icon(Application.StartupPath & "\TelteRix.ico")
                     .ShowDialog()
+                    .Document.PrintController = New StandardPrintController ' Mono keeps the preview's controller on the document
                 End With
             Else 'Imprimimos el informe en papel
                 ImpDialog = New System.Windows.Forms.PrintDialog()

@@ -94,6 +94,7 @@ Friend Class MAConcepto
             Dim previewDlg As New PrintPreviewDialog
             previewDlg.Document = PrintDocumento
             previewDlg.ShowDialog()
+            previewDlg.Document.PrintController = New StandardPrintController ' Mono keeps the preview's controller on the document
             Me.Cursor = Cursors.Default
         Catch excpt As Exception
             Me.Cursor = Cursors.Default
