@@ -67,6 +67,7 @@ Friend Class CCategoria
 					
 					If .ShowDialog = Windows.Forms.DialogResult.OK Then PrintDocumento.Print()
 					
+					.Document.PrintController = New StandardPrintController ' Mono's print dialog leaves its controller on the document
 				End With
 				
 			End If

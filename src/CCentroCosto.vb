@@ -135,6 +135,7 @@ Public Class CCentroCosto
                     If .ShowDialog = DialogResult.OK Then
                         PrintDocumento.Print()
                     End If
+                    .Document.PrintController = New StandardPrintController ' Mono's print dialog leaves its controller on the document
                 End With
             End If
             Me.Cursor = Cursors.Default

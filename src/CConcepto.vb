@@ -62,6 +62,7 @@ Friend Class CConcepto
                     ' honors.
                     .AllowSomePages = True
                     If .ShowDialog = Windows.Forms.DialogResult.OK Then PrintDocumento.Print()
+                    .Document.PrintController = New StandardPrintController ' Mono's print dialog leaves its controller on the document
                 End With
             End If
             ' The cursor is restored on both the success and the error path.

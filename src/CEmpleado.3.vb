@@ -279,6 +279,7 @@ Partial Friend Class CEmpleado
                         ' until HasMorePages is False.
                         PrintDocumento.Print()
                     End If
+                    .Document.PrintController = New StandardPrintController ' Mono's print dialog leaves its controller on the document
                 End With
             End If
             Cursor = Cursors.Default

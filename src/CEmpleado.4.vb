@@ -69,6 +69,7 @@ Partial Class CEmpleado
                     If .ShowDialog = Windows.Forms.DialogResult.OK Then
                         PrintDocumentoF.Print()
                     End If
+                    .Document.PrintController = New StandardPrintController ' Mono's print dialog leaves its controller on the document
                 End With
             End If
 
@@ -243,6 +244,7 @@ Partial Class CEmpleado
                     If .ShowDialog = Windows.Forms.DialogResult.OK Then
                         PrintDocumentoE.Print()
                     End If
+                    .Document.PrintController = New StandardPrintController ' Mono's print dialog leaves its controller on the document
                 End With
             End If
 

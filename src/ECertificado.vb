@@ -144,6 +144,7 @@ Public Class ECertificado
                         If .ShowDialog() = Windows.Forms.DialogResult.OK Then
                             PrintDocumento.Print()
                         End If
+                        .Document.PrintController = New StandardPrintController ' Mono's print dialog leaves its controller on the document
                     End With
 
                 End If

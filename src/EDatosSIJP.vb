@@ -70,6 +70,7 @@ Friend Class EDatosSIJP
                     .AllowSomePages = True
                     ' Prints only when the user accepts the dialog.
                     If .ShowDialog() = DialogResult.OK Then PrintDocumento.Print()
+                    .Document.PrintController = New StandardPrintController ' Mono's print dialog leaves its controller on the document
                 End With
             End If
             Me.Cursor = Cursors.Default

@@ -232,6 +232,7 @@ Public Class ILibro
                     If .ShowDialog = Windows.Forms.DialogResult.OK Then
                         PrintDocumento.Print()
                     End If
+                    .Document.PrintController = New StandardPrintController ' Mono's print dialog leaves its controller on the document
                 End With
             End If
             If LanbeRen.TmrBloqueo.Enabled = True Then
@@ -461,6 +462,7 @@ Public Class ILibro
                     If .ShowDialog = Windows.Forms.DialogResult.OK Then
                         PrintDocumentoEncabezado.Print()
                     End If
+                    .Document.PrintController = New StandardPrintController ' Mono's print dialog leaves its controller on the document
                 End With
             End If
             If LanbeRen.TmrBloqueo.Enabled = True Then

@@ -281,6 +281,7 @@ Partial Friend Class ISueldos
                         Me.PrintDocumento2R.Print()
                     End If
 
+                    .Document.PrintController = New StandardPrintController ' Mono's print dialog leaves its controller on the document
                 End With
 
             End If

@@ -850,6 +850,7 @@ Partial Friend Class LSueldos
                         If .ShowDialog = System.Windows.Forms.DialogResult.OK Then
                             PrintDocumento.Print()
                         End If
+                        .Document.PrintController = New StandardPrintController ' Mono's print dialog leaves its controller on the document
                     End With
                 End If
                 If My.Forms.LanbeRen.TmrBloqueo.Enabled = True Then

@@ -110,6 +110,7 @@ Friend Class MACampoSIJP
                     If .ShowDialog() = Windows.Forms.DialogResult.OK Then
                         PrintDocumento.Print()
                     End If
+                    .Document.PrintController = New StandardPrintController ' Mono's print dialog leaves its controller on the document
                 End With
             End If
             Me.Cursor = Cursors.Default
