@@ -50,6 +50,7 @@ Friend Class CCategoria
 					.Icon = New System.Drawing.Icon(Application.StartupPath & "\TelteRix.ico")
 					
 					.ShowDialog()
+					.Document.PrintController = New StandardPrintController ' Mono keeps the preview's controller on the document
 					
 				End With
 				
@@ -66,6 +67,7 @@ Friend Class CCategoria
 					
 					If .ShowDialog = Windows.Forms.DialogResult.OK Then PrintDocumento.Print()
 					
+					.Document.PrintController = New StandardPrintController ' Mono's print dialog leaves its controller on the document
 				End With
 				
 			End If

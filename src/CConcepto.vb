@@ -53,6 +53,7 @@ Friend Class CConcepto
                     ' and the handler shows the error.
                     .Icon = New Icon(Application.StartupPath & "\TelteRix.ico")
                     .ShowDialog()
+                    .Document.PrintController = New StandardPrintController ' Mono keeps the preview's controller on the document
                 End With
             Else
                 With New PrintDialog
@@ -61,6 +62,7 @@ Friend Class CConcepto
                     ' honors.
                     .AllowSomePages = True
                     If .ShowDialog = Windows.Forms.DialogResult.OK Then PrintDocumento.Print()
+                    .Document.PrintController = New StandardPrintController ' Mono's print dialog leaves its controller on the document
                 End With
             End If
             ' The cursor is restored on both the success and the error path.

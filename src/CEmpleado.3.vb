@@ -265,6 +265,7 @@ Partial Friend Class CEmpleado
                     ' is shown, and the Catch reports the error.
                     .Icon = New Icon(Application.StartupPath & "\TelteRix.ico")
                     .ShowDialog()
+                    .Document.PrintController = New StandardPrintController ' Mono keeps the preview's controller on the document
                 End With
             Else
                 Dim D2 As New System.Windows.Forms.PrintDialog
@@ -278,6 +279,7 @@ Partial Friend Class CEmpleado
                         ' until HasMorePages is False.
                         PrintDocumento.Print()
                     End If
+                    .Document.PrintController = New StandardPrintController ' Mono's print dialog leaves its controller on the document
                 End With
             End If
             Cursor = Cursors.Default

@@ -57,6 +57,7 @@ Partial Class CEmpleado
                     ' is raised and caught before the preview opens.
                     .Icon = New Icon(Application.StartupPath & "\TelteRix.ico")
                     .ShowDialog()
+                    .Document.PrintController = New StandardPrintController ' Mono keeps the preview's controller on the document
                 End With
             Else
                 Dim Ventana1 As New PrintDialog
@@ -68,6 +69,7 @@ Partial Class CEmpleado
                     If .ShowDialog = Windows.Forms.DialogResult.OK Then
                         PrintDocumentoF.Print()
                     End If
+                    .Document.PrintController = New StandardPrintController ' Mono's print dialog leaves its controller on the document
                 End With
             End If
 
@@ -232,6 +234,7 @@ Partial Class CEmpleado
                     .Text = "TelteRix LanbeRen 2010"
                     .Icon = New Icon(Application.StartupPath & "\TelteRix.ico")
                     .ShowDialog()
+                    .Document.PrintController = New StandardPrintController ' Mono keeps the preview's controller on the document
                 End With
             Else
                 Dim Ventana1 As New PrintDialog
@@ -241,6 +244,7 @@ Partial Class CEmpleado
                     If .ShowDialog = Windows.Forms.DialogResult.OK Then
                         PrintDocumentoE.Print()
                     End If
+                    .Document.PrintController = New StandardPrintController ' Mono's print dialog leaves its controller on the document
                 End With
             End If
 

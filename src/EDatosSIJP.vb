@@ -61,6 +61,7 @@ Friend Class EDatosSIJP
                     .Text = "TelteRix LanbeRen 2010"
                     .Icon = New System.Drawing.Icon(Application.StartupPath & "\TelteRix.ico")
                     .ShowDialog()
+                    .Document.PrintController = New StandardPrintController ' Mono keeps the preview's controller on the document
                 End With
             Else ' El usuario imprime sin previsualizar el informe
                 Dim Imprimir As New PrintDialog
@@ -69,6 +70,7 @@ Friend Class EDatosSIJP
                     .AllowSomePages = True
                     ' Prints only when the user accepts the dialog.
                     If .ShowDialog() = DialogResult.OK Then PrintDocumento.Print()
+                    .Document.PrintController = New StandardPrintController ' Mono's print dialog leaves its controller on the document
                 End With
             End If
             Me.Cursor = Cursors.Default

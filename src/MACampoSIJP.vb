@@ -100,6 +100,7 @@ Friend Class MACampoSIJP
                     .Text = "TelteRix LanbeRen 2010"
                     .Icon = New System.Drawing.Icon(Application.StartupPath & "\TelteRix.ico")
                     .ShowDialog()
+                    .Document.PrintController = New StandardPrintController ' Mono keeps the preview's controller on the document
                 End With
             Else 'Imprimimos el informe en papel
                 ImpDialog = New System.Windows.Forms.PrintDialog()
@@ -109,6 +110,7 @@ Friend Class MACampoSIJP
                     If .ShowDialog() = Windows.Forms.DialogResult.OK Then
                         PrintDocumento.Print()
                     End If
+                    .Document.PrintController = New StandardPrintController ' Mono's print dialog leaves its controller on the document
                 End With
             End If
             Me.Cursor = Cursors.Default
