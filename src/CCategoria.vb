@@ -188,7 +188,9 @@ Friend Class CCategoria
 				
 			End While
 			
-			If LanbeRen.TmrBloqueo.Enabled = True Then LanbeRen.TmrBloqueo.Stop()
+			Dim BloqueoActivo As Boolean = LanbeRen.TmrBloqueo.Enabled
+			
+			If BloqueoActivo Then LanbeRen.TmrBloqueo.Stop()
 			
 			If PrintDocumento.PrinterSettings.PrintRange = Printing.PrintRange.AllPages Then
 				
@@ -225,13 +227,21 @@ Friend Class CCategoria
 				
 			End If
 			
-			If LanbeRen.TmrBloqueo.Enabled = True Then LanbeRen.TmrBloqueo.Start()
+			If BloqueoActivo Then LanbeRen.TmrBloqueo.Start()
 			
 		Catch ex As Exception
+			
+			_CImpresion = 0
+			
+			_Pagina = 0
 			
 			MessageBox.Show(ex.Message, "TelteRix LanbeRen 2010", MessageBoxButtons.OK, MessageBoxIcon.Error)
 			
 		End Try
+		
+		fuente.Dispose()
+		
+		fuente2.Dispose()
 		
 	End Sub
 	

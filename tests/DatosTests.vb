@@ -217,18 +217,27 @@ Public Class DatosTests
     End Sub
 
     <Fact>
-    Public Sub ListadosTrasLaVistaPreviaVuelvenAlControladorDeImpresionEstandar()
+    Public Sub ListadosTrasLaVistaPreviaVuelvenAlControladorDeImpresionEstandarYAlBloqueo()
         ' Mono deja el controlador de la vista previa en el documento: luego Print() no llegaría a la impresora.
-        Dim Datos As Menu.MenuItemCollection = Principal().MainMenu.MenuItems(2).MenuItems
-        For Each Caso In {(Datos(2).MenuItems(0), {""}), (Datos(4).MenuItems(0), {""}), (Datos(5).MenuItems(0), {""}), (Datos(0).MenuItems(0), {"P", "E", "F"}),
-                          (Datos(0).MenuItems(4), {""}), (Datos(9).MenuItems(1), {""}), (Datos(9).MenuItems(3), {""})}
-            Dim Forma As Form = AbrirMenu(Of Form)(Caso.Item1)
-            For Each Sufijo As String In Caso.Item2
-                CType(Forma.Controls.Find("ChcPrevisualizar" & Sufijo, True)(0), CheckBox).Checked = True
-                Dialogos8(Sub() Pulsar(Forma.Controls.Find("BtnListado" & Sufijo, True)(0)))
-                Assert.IsType(Of Drawing.Printing.StandardPrintController)(Privado(Forma, "_PrintDocumento" & If(Sufijo = "P", "", Sufijo)).PrintController)
+        ' Cada página detiene el bloqueo automático mientras se imprime; después debe seguir corriendo.
+        Dim P As LanbeRen = Principal()
+        Dim Datos As Menu.MenuItemCollection = P.MainMenu.MenuItems(2).MenuItems
+        P.TmrBloqueo.Interval = 600000
+        P.TmrBloqueo.Start()
+        Try
+            For Each Caso In {(Datos(2).MenuItems(0), {""}), (Datos(4).MenuItems(0), {""}), (Datos(5).MenuItems(0), {""}), (Datos(0).MenuItems(0), {"P", "E", "F"}),
+                              (Datos(0).MenuItems(4), {""}), (Datos(9).MenuItems(1), {""}), (Datos(9).MenuItems(3), {""})}
+                Dim Forma As Form = AbrirMenu(Of Form)(Caso.Item1)
+                For Each Sufijo As String In Caso.Item2
+                    CType(Forma.Controls.Find("ChcPrevisualizar" & Sufijo, True)(0), CheckBox).Checked = True
+                    Dialogos8(Sub() Pulsar(Forma.Controls.Find("BtnListado" & Sufijo, True)(0)))
+                    Assert.IsType(Of Drawing.Printing.StandardPrintController)(Privado(Forma, "_PrintDocumento" & If(Sufijo = "P", "", Sufijo)).PrintController)
+                    Assert.True(P.TmrBloqueo.Enabled, Forma.Name & Sufijo)
+                Next
+                Dialogos8(Sub() Forma.Close())
             Next
-            Dialogos8(Sub() Forma.Close())
-        Next
+        Finally
+            P.TmrBloqueo.Stop()
+        End Try
     End Sub
 End Class
