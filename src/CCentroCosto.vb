@@ -183,6 +183,7 @@ Public Class CCentroCosto
         Dim objRect As RectangleF
         Dim objFormat As StringFormat
         Dim CaracterComp, LineasComp As Integer
+        Dim BloqueoActivo As Boolean = False
 
         Try
             ' Coonfigura el tamaño de la página a imprimir.
@@ -241,7 +242,8 @@ Public Class CCentroCosto
             Loop
 
             ' Controla el Tmr Bloqueo
-            If LanbeRen.TmrBloqueo.Enabled Then LanbeRen.TmrBloqueo.Stop()
+            BloqueoActivo = LanbeRen.TmrBloqueo.Enabled
+            If BloqueoActivo Then LanbeRen.TmrBloqueo.Stop()
 
             ' hace la pregunta del if hacia abajo para saber cuando fin imprimir todos los caracteres.
             If PrintDocumento.PrinterSettings.PrintRange = PrintRange.AllPages Then
@@ -265,10 +267,15 @@ Public Class CCentroCosto
                 End If
             End If
 
-            If LanbeRen.TmrBloqueo.Enabled Then LanbeRen.TmrBloqueo.Start()
+            If BloqueoActivo Then LanbeRen.TmrBloqueo.Start()
         Catch ex As Exception
+            intCurrentChar = 0
+            PageNumber = 0
             MessageBox.Show(ex.Message, "TelteRix LanbeRen 2010", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            If LanbeRen.TmrBloqueo.Enabled Then LanbeRen.TmrBloqueo.Start()
+            If BloqueoActivo Then LanbeRen.TmrBloqueo.Start()
+        Finally
+            objFont.Dispose()
+            objFontTitulo.Dispose()
         End Try
     End Sub
 
