@@ -38,9 +38,8 @@ Partial Class CEmpleado
                     InformacionImpresion = InformacionImpresion & "          __________________________________________________________________________________________           " & vbCrLf & vbTab
                     ' Courier New is monospaced, so padding to 37, 8 and 14 characters lines up
                     ' with the column header drawn on each page. A value longer than its column
-                    ' makes Space get a negative count and raise an error. The Catch then ends the
-                    ' whole listing.
-                    InformacionImpresion = InformacionImpresion & TblHijo.Item("ApellidoNombreHijo").ToString & Microsoft.VisualBasic.Space(37 - Microsoft.VisualBasic.Len(TblHijo.Item("ApellidoNombreHijo").ToString)) & TblHijo.Item("DocumentoHijo").ToString & Microsoft.VisualBasic.Space(8 - Microsoft.VisualBasic.Len(TblHijo.Item("DocumentoHijo").ToString)) & TblHijo.Item("NumeroHijo").ToString & Microsoft.VisualBasic.Space(14 - Microsoft.VisualBasic.Len(TblHijo.Item("NumeroHijo").ToString)) & TblHijo.Item("NacimientoHijo").ToString & vbCrLf & vbTab
+                    ' gets no padding.
+                    InformacionImpresion = InformacionImpresion & TblHijo.Item("ApellidoNombreHijo").ToString & Microsoft.VisualBasic.Space(Math.Max(0, 37 - Microsoft.VisualBasic.Len(TblHijo.Item("ApellidoNombreHijo").ToString))) & TblHijo.Item("DocumentoHijo").ToString & Microsoft.VisualBasic.Space(Math.Max(0, 8 - Microsoft.VisualBasic.Len(TblHijo.Item("DocumentoHijo").ToString))) & TblHijo.Item("NumeroHijo").ToString & Microsoft.VisualBasic.Space(Math.Max(0, 14 - Microsoft.VisualBasic.Len(TblHijo.Item("NumeroHijo").ToString))) & TblHijo.Item("NacimientoHijo").ToString & vbCrLf & vbTab
                 Next
 
             Next Ciclo
@@ -58,6 +57,8 @@ Partial Class CEmpleado
                     .Icon = New Icon(Application.StartupPath & "\TelteRix.ico")
                     .ShowDialog()
                     .Document.PrintController = New StandardPrintController ' Mono keeps the preview's controller on the document
+                    .Icon.Dispose()
+                    .Dispose()
                 End With
             Else
                 Dim Ventana1 As New PrintDialog
@@ -141,7 +142,7 @@ Partial Class CEmpleado
                 ' in Ancho x Alto. That count is how far Caracter moves for this page.
                 e.Graphics.MeasureString(Microsoft.VisualBasic.Mid(InformacionImpresion, Caracter + 1), FuenteTabla, New SizeF(Ancho, Alto), Formato, CantidadDeCaracteres, CantidadDeLineas)
 
-                If (Pagina >= PrintDocumento.PrinterSettings.FromPage And Pagina <= PrintDocumento.PrinterSettings.ToPage) Or PrintDocumento.PrinterSettings.PrintRange = Printing.PrintRange.AllPages Then
+                If (Pagina >= PrintDocumentoF.PrinterSettings.FromPage And Pagina <= PrintDocumentoF.PrinterSettings.ToPage) Or PrintDocumentoF.PrinterSettings.PrintRange = Printing.PrintRange.AllPages Then
                     ' The header is read again for each printed page. It takes Empleador from the
                     ' first SCategoria row, and an empty table raises an error that the Catch
                     ' shows.
@@ -170,7 +171,7 @@ Partial Class CEmpleado
 
             ' When printing all pages, more pages follow while text remains. For a page range,
             ' printing also stops once Pagina reaches ToPage.
-            If PrintDocumento.PrinterSettings.PrintRange = Printing.PrintRange.AllPages Then
+            If PrintDocumentoF.PrinterSettings.PrintRange = Printing.PrintRange.AllPages Then
 
                 If Caracter < InformacionImpresion.Length Then
                     e.HasMorePages = True
@@ -181,7 +182,7 @@ Partial Class CEmpleado
                 End If
             Else
 
-                If Caracter < InformacionImpresion.Length And Pagina < PrintDocumento.PrinterSettings.ToPage Then
+                If Caracter < InformacionImpresion.Length And Pagina < PrintDocumentoF.PrinterSettings.ToPage Then
                     e.HasMorePages = True
                 Else
                     e.HasMorePages = False
@@ -191,7 +192,12 @@ Partial Class CEmpleado
             End If
 
         Catch ex As Exception
+            Caracter = 0
+            Pagina = 0
             MessageBox.Show(ex.Message, "TelteRix LanbeRen 2010", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            FuenteTabla.Dispose()
+            FuenteTitulo.Dispose()
         End Try
     End Sub
 
@@ -235,6 +241,8 @@ Partial Class CEmpleado
                     .Icon = New Icon(Application.StartupPath & "\TelteRix.ico")
                     .ShowDialog()
                     .Document.PrintController = New StandardPrintController ' Mono keeps the preview's controller on the document
+                    .Icon.Dispose()
+                    .Dispose()
                 End With
             Else
                 Dim Ventana1 As New PrintDialog
@@ -267,6 +275,7 @@ Partial Class CEmpleado
 
         Static Pagina As Integer
         Static Caracter As Integer
+        Dim BloqueoActivo As Boolean = False
 
         Try
 
@@ -303,7 +312,7 @@ Partial Class CEmpleado
 
                 e.Graphics.MeasureString(Microsoft.VisualBasic.Mid(InformacionImpresion, Caracter + 1), FuenteTabla, New SizeF(Ancho, Alto), Formato, CantidadDeCaracteres, CantidadDeLineas)
 
-                If (Pagina >= PrintDocumento.PrinterSettings.FromPage And Pagina <= PrintDocumento.PrinterSettings.ToPage) Or PrintDocumento.PrinterSettings.PrintRange = Printing.PrintRange.AllPages Then
+                If (Pagina >= PrintDocumentoE.PrinterSettings.FromPage And Pagina <= PrintDocumentoE.PrinterSettings.ToPage) Or PrintDocumentoE.PrinterSettings.PrintRange = Printing.PrintRange.AllPages Then
                     SubAbrirTblBD3("SELECT * FROM SCategoria")
                     Dim TblCategoria As DataRow = TTbl3.Rows(0)
                     e.Graphics.DrawString("Listado de datos del empleado", FuenteTitulo, Brushes.Blue, 210, 60)
@@ -323,9 +332,10 @@ Partial Class CEmpleado
 
             End While
 
-            If My.Forms.LanbeRen.TmrBloqueo.Enabled = True Then My.Forms.LanbeRen.TmrBloqueo.Stop()
+            BloqueoActivo = My.Forms.LanbeRen.TmrBloqueo.Enabled
+            If BloqueoActivo Then My.Forms.LanbeRen.TmrBloqueo.Stop()
 
-            If PrintDocumento.PrinterSettings.PrintRange = Printing.PrintRange.AllPages Then
+            If PrintDocumentoE.PrinterSettings.PrintRange = Printing.PrintRange.AllPages Then
 
                 If Caracter < InformacionImpresion.Length Then
                     e.HasMorePages = True
@@ -336,7 +346,7 @@ Partial Class CEmpleado
                 End If
             Else
 
-                If Caracter < InformacionImpresion.Length And Pagina < PrintDocumento.PrinterSettings.ToPage Then
+                If Caracter < InformacionImpresion.Length And Pagina < PrintDocumentoE.PrinterSettings.ToPage Then
                     e.HasMorePages = True
                 Else
                     e.HasMorePages = False
@@ -344,20 +354,25 @@ Partial Class CEmpleado
                     Pagina = 0
                 End If
             End If
-            If My.Forms.LanbeRen.TmrBloqueo.Enabled = True Then My.Forms.LanbeRen.TmrBloqueo.Start()
+            If BloqueoActivo Then My.Forms.LanbeRen.TmrBloqueo.Start()
         Catch ex As Exception
+            Caracter = 0
+            Pagina = 0
 
             MessageBox.Show(ex.Message, "TelteRix LanbeRen 2010", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
-            If My.Forms.LanbeRen.TmrBloqueo.Enabled = True Then My.Forms.LanbeRen.TmrBloqueo.Start()
+            If BloqueoActivo Then My.Forms.LanbeRen.TmrBloqueo.Start()
+        Finally
+            FuenteTabla.Dispose()
+            FuenteTitulo.Dispose()
         End Try
     End Sub
 
 #End Region
 
     ''' <summary>
-    ''' Page settings chosen here go into PrintDocumento, whose DefaultPageSettings and
-    ''' PrinterSettings both PrintPage handlers read.
+    ''' Page settings chosen here go into PrintDocumento, whose DefaultPageSettings both
+    ''' PrintPage handlers read.
     ''' </summary>
     Private Sub BtnCImpresion_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnCImpresion.Click
         Try
