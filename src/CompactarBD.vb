@@ -252,7 +252,7 @@ Friend Class CompactarBD
 
         Catch err As Exception
 
-            MessageBox.Show(err.Message, "TelteRix LanbeRen 2010", MessageBoxButtons.OK, MessageBoxIcon.Stop)
+            Throw
 
         End Try
 

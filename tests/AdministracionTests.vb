@@ -132,6 +132,23 @@ Public Class AdministracionTests
         Assert.True(P.MainMenu.MenuItems(2).MenuItems(12).Enabled)
     End Sub
 
+    ' Una empresa que no se puede abrir se salta con su mensaje: no se compactan en su lugar las bases de la anterior.
+    <Fact>
+    Public Sub CompactarTodasSaltaLaEmpresaQueNoSePuedeAbrir()
+        Bases.Nuevas()
+        Dim P As LanbeRen = VentanaPrincipal()
+        ' Los marcadores que guarda Crear en una empresa nueva.
+        SubAbrirEmpresasGral("SELECT * FROM Empresas")
+        TEmpresas.Rows.Add("NUEVA S.R.L.", Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, "1", "<valores>", "<valores-empleado>")
+        BDEmpresas.Update(TEmpresas)
+        Dim C As CompactarBD = AbrirMenu(Of CompactarBD)(P.MainMenu.MenuItems(2).MenuItems(12))
+        C.ChcEmpresa.Checked = True
+        Dim Textos As List(Of String) = Mensajes(Sub() Pulsar(C.BtnCompactar))
+        C.Close()
+        Assert.Equal(2, Textos.Count)
+        Assert.Contains("sueldos.mdb de la empresa EMPRESA MODELO S.A.", Textos(0))
+    End Sub
+
     <Fact>
     Public Sub TransferirCopiaLosDatosConElEmpleadorDestino()
         Bases.Nuevas()
