@@ -102,10 +102,10 @@ Friend Class Configuracion
         ActualizacionSoftwareSi = A : ActualizacionVersionSi = V
 
         CantidadUpdateSoftware = CantidadUpdateSoftware + 1
-        ' Tmp and TimeOfDay.Minute are both minutes within the hour, so a first click at 10:50 and
-        ' a fifth at 11:05 gives 5 - 50 = -45, which is under 15. The limit is tested only when
-        ' the counter equals exactly 5.
-        If CantidadUpdateSoftware = 5 And TimeOfDay.Minute - Tmp < 15 Then
+        ' Tmp and TimeOfDay.Minute are both minutes within the hour, so the difference is taken
+        ' modulo 60: a first click at 10:50 and a fifth at 11:05 gives 15. The limit is tested
+        ' from the fifth click on.
+        If CantidadUpdateSoftware >= 5 And (TimeOfDay.Minute - Tmp + 60) Mod 60 < 15 Then
             MessageBox.Show("Demasiadas consultas de ""actualización de software"" en un corto plazo de tiempo.", "TelteRix LanbeRen 2010", MessageBoxButtons.OK, MessageBoxIcon.Information)
             BtnSoftware.Enabled = False
         End If
@@ -127,7 +127,7 @@ Friend Class Configuracion
         ActualizacionVersionSi = V : ActualizacionSoftwareSi = A
 
         CantidadUpdateVersion = CantidadUpdateVersion + 1
-        If CantidadUpdateVersion = 5 And TimeOfDay.Minute - Tmp < 15 Then
+        If CantidadUpdateVersion >= 5 And (TimeOfDay.Minute - Tmp + 60) Mod 60 < 15 Then
             MessageBox.Show("Demasiadas consultas de ""actualización de versión"" en un corto plazo de tiempo.", "TelteRix LanbeRen 2010", MessageBoxButtons.OK, MessageBoxIcon.Information)
             BtnVersion.Enabled = False
         End If
@@ -140,22 +140,26 @@ Friend Class Configuracion
             Tmp = CInt(TimeOfDay.Minute)
         End If
 
-        Dim Reemplazo As String = FnRetHTML("http://www.telterix.com.ar/versionsoftwareactual.txt")
-        ' The help-file date is the text between the 18-character tag and the first ";" at or
-        ' after position 180. Substring(19) skips the tag and one separator before the date.
-        Dim VERAyuda As String = Reemplazo.Substring(Reemplazo.IndexOf("ST2010VB2010EXPHLP"), (Reemplazo.IndexOf(";", 180) - Reemplazo.IndexOf("ST2010VB2010EXPHLP")))
-        ' Only the date part of the help file's last-write time is compared, so a file written
-        ' later on the same day as the published date counts as current.
-        If CDate(FormatDateTime(FechaArchivoAyuda, DateFormat.ShortDate)) < CDate(VERAyuda.Substring(19)) Then
-            If MessageBox.Show("En la actualidad se encuentra disponible al menos una actualización dela información del archivo formato CHM de la ""Ayuda"" de LanbeRen 2010." & vbNewLine & vbNewLine & "¿Desea consultar las actualizaciones disponibles en http://www.telterix.com.ar?", "TelteRix LanbeRen 2010", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = DialogResult.Yes Then
-                Process.Start("http://www.telterix.com.ar/lanberenactualizacion.htm")
+        Try
+            Dim Reemplazo As String = FnRetHTML("http://www.telterix.com.ar/versionsoftwareactual.txt")
+            ' The help-file date is the text between the 18-character tag and the first ";" at or
+            ' after position 180. Substring(19) skips the tag and one separator before the date.
+            Dim VERAyuda As String = Reemplazo.Substring(Reemplazo.IndexOf("ST2010VB2010EXPHLP"), (Reemplazo.IndexOf(";", 180) - Reemplazo.IndexOf("ST2010VB2010EXPHLP")))
+            ' Only the date part of the help file's last-write time is compared, so a file written
+            ' later on the same day as the published date counts as current.
+            If CDate(FormatDateTime(FechaArchivoAyuda, DateFormat.ShortDate)) < CDate(VERAyuda.Substring(19)) Then
+                If MessageBox.Show("En la actualidad se encuentra disponible al menos una actualización dela información del archivo formato CHM de la ""Ayuda"" de LanbeRen 2010." & vbNewLine & vbNewLine & "¿Desea consultar las actualizaciones disponibles en http://www.telterix.com.ar?", "TelteRix LanbeRen 2010", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = DialogResult.Yes Then
+                    Process.Start("http://www.telterix.com.ar/lanberenactualizacion.htm")
+                End If
+            Else
+                MsgBox("En la actualidad no hay disponibles actualizaciones dela información del archivo formato CHM de la ""Ayuda"" de LanbeRen 2010.", MsgBoxStyle.Information, "TelteRix LanbeRen 2010")
             End If
-        Else
-            MsgBox("En la actualidad no hay disponibles actualizaciones dela información del archivo formato CHM de la ""Ayuda"" de LanbeRen 2010.", MsgBoxStyle.Information, "TelteRix LanbeRen 2010")
-        End If
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "TelteRix LanbeRen 2010", MessageBoxButtons.OK, MessageBoxIcon.Stop)
+        End Try
 
         CantidadUpdateAyuda = CantidadUpdateAyuda + 1
-        If CantidadUpdateAyuda = 5 And TimeOfDay.Minute - Tmp < 15 Then
+        If CantidadUpdateAyuda >= 5 And (TimeOfDay.Minute - Tmp + 60) Mod 60 < 15 Then
             MessageBox.Show("Demasiadas consultas de actualización de archivo de ""Ayuda"" en un corto plazo de tiempo.", "TelteRix LanbeRen 2010", MessageBoxButtons.OK, MessageBoxIcon.Information)
             BtnAyuda.Enabled = False
         End If

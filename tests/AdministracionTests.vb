@@ -96,6 +96,22 @@ Public Class AdministracionTests
         End Try
     End Sub
 
+    ' Con el servidor de actualizaciones caído, la consulta de la Ayuda avisa y el programa sigue.
+    <Fact>
+    Public Sub AyudaSinServidorAvisaDelError()
+        Bases.Nuevas()
+        Dim P As LanbeRen = VentanaPrincipal()
+        Dim C As Configuracion = AbrirMenu(Of Configuracion)(P.MainMenu.MenuItems(0).MenuItems(1))
+        Dim Proxy As Net.IWebProxy = Net.WebRequest.DefaultWebProxy
+        Try
+            Net.WebRequest.DefaultWebProxy = New Net.WebProxy("http://127.0.0.1:9")
+            Assert.Single(Mensajes(Sub() Pulsar(C.BtnAyuda)))
+        Finally
+            Net.WebRequest.DefaultWebProxy = Proxy
+            C.Close()
+        End Try
+    End Sub
+
     <Fact>
     Public Sub BloqueoPideLaClaveConSalir()
         Bases.Nuevas()
