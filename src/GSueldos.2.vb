@@ -71,6 +71,12 @@ Partial Friend Class GSueldos
                         FilaTblEmpleado = TTbl2.Rows(ListaI)
                         EstadoForm.EqtNombre.Text = FilaTblEmpleado("Legajo").ToString & Space(2) & FilaTblEmpleado("Apellido").ToString & Space(1) & FilaTblEmpleado("Nombre").ToString
                     Else
+                        If i > TTbl4.Rows.Count - 1 Then
+                            EstadoForm.Close()
+                            Me.Enabled = True
+                            MsgBox("No es posible realizar los cálculos de valores porque no hay conceptos de liquidación de sueldos para los empleados que cumplen con todas las condiciones necesarias.", MsgBoxStyle.Exclamation)
+                            Exit Sub
+                        End If
                         Do While i <= TTbl4.Rows.Count - 1
                             FilaTblFormula = TTbl4.Rows(i)
                             FilaTblEmpleado = TTbl2.Rows(ListaI)
@@ -236,6 +242,10 @@ Partial Friend Class GSueldos
                                     Exit Do
                                 End If
                             Else
+                                If i > TTbl4.Rows.Count - 1 Then
+                                    efecto2 = True
+                                    Exit Do
+                                End If
                                 Do While i <= TTbl4.Rows.Count - 1
                                     FilaTblFormula = TTbl4.Rows(i)
                                     FilaTblEmpleado = TTbl2.Rows(ListaI)
@@ -273,7 +283,7 @@ Partial Friend Class GSueldos
                         NumeroEscrito = ""
                     End If
                 Loop
-                ' If the search above ran out of employees, the last one was already closed before
+                ' If the search above ran out of employees or formula rows, the last one was already closed before
                 ' that search. Otherwise the loop ended because the formula rows ran out, and the
                 ' last employee still needs closing.
                 If Not efecto2 Then
