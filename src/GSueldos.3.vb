@@ -251,6 +251,7 @@ Partial Friend Class GSueldos
                                             ' usable FH concept is found or the employee rows run
                                             ' out.
                                             Do Until (EncontroEmpleado)
+                                                NuevoIngreso = False
                                                 ' OpnTodosEmpleado lists every employee,
                                                 ' OpnNoSeleccionEmpleado lists only those not
                                                 ' selected in ListaEmpleado, and otherwise only the
@@ -299,18 +300,18 @@ Partial Friend Class GSueldos
                                                 Else
                                                     NuevoIngreso = True
                                                     I = .Items.Count - 1
-                                                    .Items.Add(CStr(" " & Row.Item("Legajo").ToString & " " & Row.Item("Apellido").ToString & " " & Row.Item("Nombre").ToString), I)
+                                                    .Items.Add(CStr(" " & TTbl2.Rows(FilaTbl2).Item("Legajo").ToString & " " & TTbl2.Rows(FilaTbl2).Item("Apellido").ToString & " " & TTbl2.Rows(FilaTbl2).Item("Nombre").ToString), I)
                                                     .Items.Item(I + 1).SubItems.Add(CStr(""))
                                                     .Items.Item(I + 1).SubItems.Add(CStr(""))
                                                     .Items.Item(I + 1).SubItems.Add(CStr("Sí"))
                                                     FilaTblConcepto = CInt(FilaTblConcepto) + 1
                                                 End If
-                                                Do While j < (TTbl4.Rows.Count - 1) And NuevoIngreso
+                                                Do While j <= (TTbl4.Rows.Count - 1) And NuevoIngreso
                                                     Dim RowEmpleadoActual As DataRow
                                                     Dim RowConcepto As DataRow
                                                     RowConcepto = TTbl4.Rows(j)
                                                     RowEmpleadoActual = TTbl2.Rows(FilaTbl2)
-                                                    If RowEmpleadoActual.Item("Legajo").ToString = RowConcepto.Item("Legajo").ToString And RowConcepto.Item("Tipo").ToString = "FH" And Not CBool(RowConcepto.Item("Desactivado").ToString) And Not (CBool(RowConcepto.Item("Alternativo").ToString) And OpnNoAlternativo.Checked) Then
+                                                    If RowEmpleadoActual.Item("Legajo").ToString = RowConcepto.Item("Legajo").ToString And RowConcepto.Item("Tipo").ToString = "FH" And (RowConcepto.Item("Desactivado").ToString = "False" Or RowConcepto.Item("Desactivado").ToString = "Falso") And Not (CBool(RowConcepto.Item("Alternativo").ToString) And OpnNoAlternativo.Checked) Then
                                                         EncontroEmpleado = True
                                                         Exit Do
                                                     End If
