@@ -285,8 +285,8 @@ Partial Friend Class GSueldos
     Private Sub CalculoDemo()
         Dim FilaValor, FilaDato As Integer
         Dim Fuelle As Short
+        Dim FEstado As Estado = Nothing
         Try
-            Dim FEstado As Estado
             Dim NFTblSueldo, NFTblSueldo6, NFTblSueldo9, NFTblSueldo8, NFTblSueldo7, NFTblSueldo5, NFTblSueldo4 As DataRow
             ' These unfiltered queries load whole tables; new rows are added to them and saved
             ' through the matching adapters.
@@ -452,6 +452,8 @@ Partial Friend Class GSueldos
             Variable.BloqueoTbl = False
             MessageBox.Show("Finalizó la valorización de datos de la liquidación de sueldos, puede proceder a la consulta e impresión de recibos de sueldos.", "TelteRix LanbeRen 2010", MessageBoxButtons.OK, MessageBoxIcon.Information)
         Catch ex As Exception
+            If FEstado IsNot Nothing Then FEstado.Close()
+            Me.Enabled = True
             MessageBox.Show(ex.Message, "TelteRix LanbeRen 2010", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
