@@ -32,14 +32,14 @@ Partial Friend Class GSueldos
                     If ResultadoFormulaCondicional Then
                         ' The true branch starts after "#SI[", the condition and its ";". For
                         ' "#SI[a<b;1;2]" the condition length is 3, so it starts at 9 and ends
-                        ' before the second ";".
+                        ' before the next ";" outside brackets.
                         Aux = Len(Formula_cond) + 6
-                        Formula_cond = Mid(Formula, Aux, InStr(Len(Formula_cond) + 6, Formula, ";") - Len(Formula_cond) - 6)
+                        Formula_cond = Mid(Formula, Aux, BuscarSeparador(Formula, Aux) - Aux)
                     Else
                         Aux = InStr(Formula, ";")
                         ' The false branch runs from after the second ";" to one character before
                         ' the end, which drops the closing "]". For "#SI[a<b;1;2]" this gives "2".
-                        Formula_cond = Mid(Formula, InStr(Aux + 1, Formula, ";") + 1, Len(Formula) - InStr(Aux + 1, Formula, ";") - 1)
+                        Formula_cond = Mid(Formula, BuscarSeparador(Formula, Aux + 1) + 1, Len(Formula) - BuscarSeparador(Formula, Aux + 1) - 1)
                     End If
 
                     If InStr(Formula_cond, "#SI[") Then

@@ -260,16 +260,15 @@ Partial Friend Class ISueldos
                 ' Caso de existir una fórmula condicional se debe extraer la fórmula verdadera o falsa y reevaluar el cálculo
                 If ResultadoFormulaCondicional = True Then
                     ' For "#SI[A>1;B;C]" the condition is "A>1". The true branch starts at 3 + 6 =
-                    ' 9 and runs to the next ';', which gives "B".
+                    ' 9 and runs to the next ';' outside brackets, which gives "B".
                     ValorCadena = Len(FormulaCondicional) + 6
-                    FormulaCondicional = Mid(Formula, ValorCadena, InStr(Len(FormulaCondicional) + 6, Formula, ";") - Len(FormulaCondicional) - 6)
+                    FormulaCondicional = Mid(Formula, ValorCadena, BuscarSeparador(Formula, ValorCadena) - ValorCadena)
                 Else
                     ValorCadena = InStr(Formula, ";")
                     ' The false branch runs from after the second ';' and drops the last
-                    ' character, which gives "C" in the same example. A nested condition is taken
-                    ' whole only in the false branch, because the true branch ends at the first
-                    ' ';' inside it.
-                    FormulaCondicional = Mid(Formula, InStr(ValorCadena + 1, Formula, ";") + 1, Len(Formula) - InStr(ValorCadena + 1, Formula, ";") - 1)
+                    ' character, which gives "C" in the same example. Either branch may hold a
+                    ' nested condition.
+                    FormulaCondicional = Mid(Formula, BuscarSeparador(Formula, ValorCadena + 1) + 1, Len(Formula) - BuscarSeparador(Formula, ValorCadena + 1) - 1)
                 End If
                 If InStr(FormulaCondicional, "#SI[") <> 0 Then
                     SubCalculoFormula(FormulaCondicional, NombreConcepto)

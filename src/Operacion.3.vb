@@ -15,8 +15,8 @@ Partial Module Operacion
             ' and its ";". Example: "#SI[a>1;2;3]" gives condition "a>1", Hasta 9, true part "2"
             ' and false part "3".
             Hasta = FormulaParcial.Length + 6
-            ' The true part ends at the first ";" after the condition.
-            FormulaParcial = Mid(Formula, Hasta, InStr(Len(FormulaParcial) + 6, Formula, ";") - Len(FormulaParcial) - 6) 'Si es la parte verdadera de la condicional
+            ' The true part ends at the next ";" outside brackets, so it may hold a conditional.
+            FormulaParcial = Mid(Formula, Hasta, BuscarSeparador(Formula, Hasta) - Hasta) 'Si es la parte verdadera de la condicional
 
             If InStr(FormulaParcial, "#SI[") <> 0 Then
                 Call SubRecursivoCondicional(FormulaParcial, ListaConcepto)
@@ -40,6 +40,22 @@ Partial Module Operacion
             Cancelar = True
         End Try
     End Sub
+
+    Function BuscarSeparador(ByVal Formula As String, ByVal Inicio As Integer) As Integer
+        'Devuelve la posicion del ";" del mismo nivel, saltando los condicionales anidados.
+        Dim Nivel As Integer = 0
+        For i As Integer = Inicio To Len(Formula)
+            Select Case Mid(Formula, i, 1)
+                Case "["
+                    Nivel += 1
+                Case "]"
+                    Nivel -= 1
+                Case ";"
+                    If Nivel = 0 Then Return i
+            End Select
+        Next
+        Return 0
+    End Function
 
     Private Sub SubEvaluacionFormulaCondicional(ByRef ListaConcepto As ListBox, ByVal FormulaValor As String)
         ' A condition needs at least one "<", ">" or "=". An empty condition also fails here.

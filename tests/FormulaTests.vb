@@ -35,6 +35,8 @@ Public Class FormulaTests
         Dim Lista As New ListBox, Verdadera As Boolean
         Assert.Empty(Mensajes(Sub() Operacion.SubComputoFormula("#SI[10>2*3;1;(2+3)*4]", Lista)))
         Assert.False(Cancelar)
+        Assert.Empty(Mensajes(Sub() Operacion.SubComputoFormula("#SI[10>2;#SI[1>2;5;6];7]", Lista)))
+        Assert.False(Cancelar)
         Operacion.SubCalculoEcuacionCondicional("10>=2*5", Verdadera)
         Assert.True(Verdadera)
         Operacion.SubCalculoEcuacionCondicional("2*3<5", Verdadera)
