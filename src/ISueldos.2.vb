@@ -141,6 +141,7 @@ Partial Friend Class ISueldos
                                 ' start out cancelled.
                                 If Cancelar = True Then
                                     Cancelar = False
+                                    FileClose(1)
                                     Me.Cursor = Cursors.Default
                                     Exit Sub
                                 End If
