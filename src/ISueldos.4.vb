@@ -127,9 +127,9 @@ Partial Friend Class ISueldos
                     MsgBox("Para confirmar una liquidación de sueldos, antes debe ser seleccionada.", MsgBoxStyle.Critical)
                     CambioInterno = True
                     If ChcConfirmada.Checked = True Then
-                        ChcConfirmada.Checked = True
-                    Else
                         ChcConfirmada.Checked = False
+                    Else
+                        ChcConfirmada.Checked = True
                     End If
                     CambioInterno = False
                 Else
