@@ -46,6 +46,8 @@ Partial Friend Class ISueldos
             End If
         Catch exc As Exception
             MessageBox.Show(exc.Message, "TelteRix LanbeRen 2010", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            Me.Cursor = Cursors.Default
         End Try
     End Sub
 
