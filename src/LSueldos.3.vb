@@ -62,14 +62,16 @@ Partial Friend Class LSueldos
                         ' Left up to InStr keeps the legajo plus one trailing space. For "123
                         ' Perez", InStr gives 4 and Left gives "123 ".
                         SubAbrirTblBDSueldo3("SELECT * FROM Resultado WHERE Legajo = " & Strings.Left(EmpleadoActual, InStr(EmpleadoActual, Space(3))))
-                        ' Only the first Resultado row for the legajo is read.
-                        Dim RowResultado As DataRow = TTblSueldo3.Rows(0)
-                        InformacionImpresion &= "           ____________________________________________________________________________" & vbCrLf & vbTab
-                        InformacionImpresion &= "  Total Bruto : " & FormatNumber(RowResultado("Bruto").ToString, 2) & "        Total Adicional : " & _
-                        FormatNumber(RowResultado("Adicional").ToString, 2) & "         Total Deducción : " & FormatNumber(RowResultado("Deduccion").ToString, 2) & vbCrLf & vbTab
-                        InformacionImpresion &= "                 Total Neto : " & FormatNumber(RowResultado("Neto").ToString, 2) & "         Total Invisible : " & FormatNumber(RowResultado("Invisible").ToString, 2) & vbCrLf & vbTab
+                        ' Only the legajo's row of this payroll is read; without one the block is
+                        ' skipped.
+                        For Each RowResultado As DataRow In TTblSueldo3.Select("NombreSueldo = '" & Replace(SueldoActual, "'", "''") & "'")
+                            InformacionImpresion &= "           ____________________________________________________________________________" & vbCrLf & vbTab
+                            InformacionImpresion &= "  Total Bruto : " & FormatNumber(RowResultado("Bruto").ToString, 2) & "        Total Adicional : " & _
+                            FormatNumber(RowResultado("Adicional").ToString, 2) & "         Total Deducción : " & FormatNumber(RowResultado("Deduccion").ToString, 2) & vbCrLf & vbTab
+                            InformacionImpresion &= "                 Total Neto : " & FormatNumber(RowResultado("Neto").ToString, 2) & "         Total Invisible : " & FormatNumber(RowResultado("Invisible").ToString, 2) & vbCrLf & vbTab
 
-                        InformacionImpresion &= "    _____________________________________________________________________________________________" & vbCrLf & vbTab
+                            InformacionImpresion &= "    _____________________________________________________________________________________________" & vbCrLf & vbTab
+                        Next
                     End If
                     SumaEmpleadoMultiplicador = 0
                     SumaEmpleadoResultado = 0
@@ -94,12 +96,13 @@ Partial Friend Class LSueldos
                     Space(12 - Len(FormatNumber(SumaEmpleadoResultado, 2))) & FormatNumber(SumaEmpleadoResultado, 2) & vbCrLf & vbTab
                     If ChcTotal.Checked = True Then
                         SubAbrirTblBDSueldo3("SELECT * FROM Resultado WHERE Legajo = " & Strings.Left(EmpleadoActual, InStr(EmpleadoActual, Space(3))))
-                        Dim RowResultado As DataRow = TTblSueldo3.Rows(0)
-                        InformacionImpresion &= "           ____________________________________________________________________________" & vbCrLf & vbTab
-                        InformacionImpresion &= "Total Bruto : " & FormatNumber(RowResultado("Bruto").ToString, 2) & "        Total Adicional : " & _
-                                        FormatNumber(RowResultado("Adicional").ToString, 2) & "         Total Deducción : " & FormatNumber(RowResultado("Deduccion").ToString, 2) & vbCrLf & vbTab
-                        InformacionImpresion &= "               Total Neto : " & FormatNumber(RowResultado("Neto").ToString, 2) & "         Total Invisible : " & FormatNumber(RowResultado("Invisible").ToString, 2) & vbCrLf & vbTab
-                        InformacionImpresion &= "_________________________________________________________________________________________________" & vbCrLf & vbTab
+                        For Each RowResultado As DataRow In TTblSueldo3.Select("NombreSueldo = '" & Replace(SueldoActual, "'", "''") & "'")
+                            InformacionImpresion &= "           ____________________________________________________________________________" & vbCrLf & vbTab
+                            InformacionImpresion &= "Total Bruto : " & FormatNumber(RowResultado("Bruto").ToString, 2) & "        Total Adicional : " & _
+                                            FormatNumber(RowResultado("Adicional").ToString, 2) & "         Total Deducción : " & FormatNumber(RowResultado("Deduccion").ToString, 2) & vbCrLf & vbTab
+                            InformacionImpresion &= "               Total Neto : " & FormatNumber(RowResultado("Neto").ToString, 2) & "         Total Invisible : " & FormatNumber(RowResultado("Invisible").ToString, 2) & vbCrLf & vbTab
+                            InformacionImpresion &= "_________________________________________________________________________________________________" & vbCrLf & vbTab
+                        Next
                     End If
                     SumaEmpleadoMultiplicador = 0
                     SumaEmpleadoResultado = 0
