@@ -68,9 +68,12 @@ Partial Friend Class LSueldos
                 LanbeRen.TmrBloqueo.Stop()
                 LanbeRen.TmrBloqueo.Start()
             End If
-            ' Runs on every activation. The lists are refilled from scratch, so any earlier
-            ' selection is lost and the employee and concept lists stay empty until a pay run is
-            ' picked again.
+            ' Runs on every activation, so a company or pay run changed in another window is
+            ' listed. The pay runs, employees and concepts selected before, if still listed, are
+            ' selected again.
+            Dim Elegidos As New ArrayList(ListaSueldo.SelectedItems)
+            Elegidos.AddRange(ListaEmpleado.SelectedItems)
+            Elegidos.AddRange(ListaConcepto.SelectedItems)
             SubAbrirTblBDSueldo("SELECT * FROM Descripcion ORDER BY FechaPeriodoDerecho, NombreSueldo")
             ListaEmpleado.Items.Clear()
             ListaConcepto.Items.Clear()
@@ -79,6 +82,11 @@ Partial Friend Class LSueldos
                 With TTblSueldo.Rows(Ciclo)
                     ListaSueldo.Items.Add(.Item("NombreSueldo").ToString)
                 End With
+            Next
+            For Each Lista As ListBox In New ListBox() {ListaSueldo, ListaEmpleado, ListaConcepto}
+                For Indice As Integer = 0 To Lista.Items.Count - 1
+                    If Elegidos.Contains(Lista.Items(Indice)) Then Lista.SetSelected(Indice, True)
+                Next
             Next
         Catch ex As Exception
             MessageBox.Show(ex.Message, "TelteRix LanbeRen 2010", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -145,7 +153,7 @@ Partial Friend Class LSueldos
                                 If ListaEmpleado.Items.Count = CicloR Then
                                     Seleccionado = False
                                     Exit Do
-                                ElseIf .Item("Legajo").ToString.Trim & Space(3) & .Item("Apellido").ToString.Trim & Space(2) & .Item("Nombre").ToString.Trim = ListaEmpleado.Items.Item(CicloR).ToString Then
+                                ElseIf .Item("Legajo").ToString & Space(3) & .Item("Apellido").ToString & Space(2) & .Item("Nombre").ToString = ListaEmpleado.Items.Item(CicloR).ToString Then
                                     Seleccionado = True
                                     Exit Do
                                 End If
@@ -192,9 +200,10 @@ Partial Friend Class LSueldos
             BtnExportarExcel.Enabled = True
             ChcPrevisualizar.Enabled = True
             ListaEmpleado.Enabled = True
-            ' Under OpnTotal the concept controls stay disabled, as in OpnTotal_CheckedChanged.
+            ' Under OpnTotal the concept controls stay disabled, as in OpnTotal_CheckedChanged, and
+            ' the concept list under centre totals, as in ChcTotal_CheckedChanged.
             If OpnTotal.Checked = False Then
-                ListaConcepto.Enabled = True
+                ListaConcepto.Enabled = Not (OpnCentro.Checked And ChcTotal.Checked)
                 OpnSeleccionConcepto.Enabled = True
                 OpnNoseleccionConcepto.Enabled = True
                 OpnRetencion.Enabled = True
@@ -372,6 +381,7 @@ Partial Friend Class LSueldos
                         J = J + Caracteres
                     End If
                 Loop
+                ParagraphProperties.Dispose()
                 If PrintDocumento.PrinterSettings.PrintRange = System.Drawing.Printing.PrintRange.AllPages Then
                     If J < InformacionImpresion.Length Then
                         e.HasMorePages = True
@@ -392,7 +402,12 @@ Partial Friend Class LSueldos
                 End If
             End With
         Catch ex As Exception
+            J = 0
+            I = 0
             MessageBox.Show(ex.Message, "TelteRix LanbeRen 2010", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            PrintFont.Dispose()
+            FontLetra.Dispose()
         End Try
     End Sub
 
