@@ -90,6 +90,7 @@ Partial Friend Class LSueldos
         Condicion = ""
 
         Dim Flag As Boolean
+        Dim BloqueoActivo As Boolean = False
 
         Try
 
@@ -109,7 +110,8 @@ Partial Friend Class LSueldos
             TblExportacion.Items.Clear()
 
             ' The lock timer is stopped before the listing is built.
-            If LanbeRen.TmrBloqueo.Enabled Then LanbeRen.TmrBloqueo.Stop()
+            BloqueoActivo = LanbeRen.TmrBloqueo.Enabled
+            If BloqueoActivo Then LanbeRen.TmrBloqueo.Stop()
 
             With TblExportacion
 
@@ -319,9 +321,9 @@ Partial Friend Class LSueldos
                             'Total por tablas de Tbl-Resultado
                             Call Operacion.SubAbrirTblBDSueldo2("SELECT * FROM Resultado WHERE Legajo = " & Encabezado.Substring(0, InStr(Encabezado, Space(3))))
 
-                            ' Rows(0) throws when the query returns no row. That error goes to the
-                            ' Catch below and nothing is exported.
-                            FilaTotal = Variable.TTblSueldo2.Rows(0)
+                            ' The row of the listed payroll is taken. (0) throws when there is none;
+                            ' that error goes to the Catch below and nothing is exported.
+                            FilaTotal = Variable.TTblSueldo2.Select("NombreSueldo = '" & NombreApellido.Replace("'", "''") & "'")(0)
                             Call SubImpresionLineaExcel(TblExportacion)
 
                             i = .Items.Count - 1
@@ -385,6 +387,7 @@ Partial Friend Class LSueldos
                                 ' header for that row.
                                 If Punto1 <> Fila.Item("CentroCosto").ToString() Then
                                     Punto1 = Fila.Item("CentroCosto").ToString()
+                                    NombreApellido = ""
                                     Call SubImpresionLineaExcel(TblExportacion)
                                     i = .Items.Count - 1
                                     .Items.Add("Centro de costos :", i)
@@ -446,7 +449,7 @@ Partial Friend Class LSueldos
                                     Exit For
                                 Else
                                     FilaSiguiente = Variable.TTblSueldo.Rows.Item(Variable.Ciclo + 1)
-                                    If NombreApellido <> FilaSiguiente.Item("NombreSueldo").ToString() Then
+                                    If NombreApellido <> FilaSiguiente.Item("NombreSueldo").ToString() Or Punto1 <> FilaSiguiente.Item("CentroCosto").ToString() Then
                                         Call SubImpresionEspacioExcel(TblExportacion)
                                         i = .Items.Count - 1
                                         .Items.Add("Totales del Sueldo :", i)
@@ -643,7 +646,7 @@ Partial Friend Class LSueldos
                             'Total por tablas de Tbl-Resultado
                             Call Operacion.SubAbrirTblBDSueldo2("SELECT * FROM Resultado WHERE Legajo = " & Encabezado.Substring(0, InStr(Encabezado, Space(3))))
 
-                            FilaTotal = Variable.TTblSueldo2.Rows(0)
+                            FilaTotal = Variable.TTblSueldo2.Select("NombreSueldo = '" & NombreApellido.Replace("'", "''") & "'")(0)
                             Call SubImpresionLineaExcel(TblExportacion)
 
                             i = .Items.Count - 1
@@ -941,7 +944,7 @@ Partial Friend Class LSueldos
             Flag = FnExportarExcel(TblExportacion, ProgressBar, 1)
 
             'Final de animación de MousePointer
-            If LanbeRen.TmrBloqueo.Enabled Then LanbeRen.TmrBloqueo.Start()
+            If BloqueoActivo Then LanbeRen.TmrBloqueo.Start()
             Me.Cursor = Cursors.Default
 
         Catch ex As Exception
@@ -949,6 +952,7 @@ Partial Friend Class LSueldos
             ' message is shown. If the error came before FnExportarExcel, nothing is exported and
             ' TblExportacion keeps the partial listing.
             Me.Cursor = Cursors.Default
+            If BloqueoActivo Then LanbeRen.TmrBloqueo.Start()
             MessageBox.Show(ex.Message, "TelteRix LanbeRen 2010", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 

@@ -272,6 +272,56 @@ Public Class SueldosTests
         Assert.True(Ventana.MainMenu.MenuItems(1).MenuItems(2).Enabled)
     End Sub
 
+    ' Con dos liquidaciones, los totales del empleado son los de la liquidación listada, en la vista
+    ' previa y en Excel, no los de la primera fila de Resultado del legajo.
+    <Fact>
+    Public Sub ListadoConLosTotalesDeLaLiquidacionListada()
+        Dim Ventana As LanbeRen = Principal()
+        Generar(Ventana, "FEBRERO 2025").Close()
+        For Each Fila As DataRow In Filas("Resultado", "FEBRERO 2025")
+            Fila("Neto") = 1000 + CInt(Fila("Legajo"))
+        Next
+        BDTblSueldo9.Update(TTblSueldo9)
+        Dialogos8(Sub() Menu(Ventana, 2))
+        Dim Listado As LSueldos = Ventana.MdiChildren.OfType(Of LSueldos).Last(Function(f) f.Visible)
+        Listado.ListaSueldo.SetSelected(Listado.ListaSueldo.Items.IndexOf("FEBRERO 2025"), True)
+        Listado.OpnSueldo.Checked = True
+        Listado.ChcTotal.Checked = True
+        Listado.OpnNoseleccionConcepto.Checked = True
+        Listado.ChcPrevisualizar.Checked = True
+        Dialogos8(Sub() Listado.BtnImprimirLista.PerformClick())
+        Dim Texto As String = Privado(Listado, "InformacionImpresion")
+        Assert.Contains("Total Neto : 1.001,00", Texto)
+        Assert.Contains("Total Neto : 1002", Texto)
+        Dialogos8(Sub() Listado.BtnExportarExcel.PerformClick())
+        Dim Hoja As String = File.ReadAllText(Path.Combine(Ruta, "Excel.csv"))
+        Assert.Contains("""Total Neto :"";""1001""", Hoja)
+        Assert.Contains("""Total Neto :"";""1002""", Hoja)
+        Listado.Close()
+    End Sub
+
+    ' El listado y la exportación detienen el bloqueo mientras trabajan y después lo reanudan.
+    <Fact>
+    Public Sub ListadoYExportacionReanudanElBloqueo()
+        Dim Ventana As LanbeRen = Principal()
+        Dialogos8(Sub() Menu(Ventana, 2))
+        Dim Listado As LSueldos = Ventana.MdiChildren.OfType(Of LSueldos).Last(Function(f) f.Visible)
+        Listado.ListaSueldo.SetSelected(0, True)
+        Listado.OpnTotal.Checked = True
+        Listado.ChcPrevisualizar.Checked = True
+        Ventana.TmrBloqueo.Interval = 600000
+        Try
+            Ventana.TmrBloqueo.Start()
+            Dialogos8(Sub() Listado.BtnImprimirLista.PerformClick())
+            Assert.True(Ventana.TmrBloqueo.Enabled)
+            Dialogos8(Sub() Listado.BtnExportarExcel.PerformClick())
+            Assert.True(Ventana.TmrBloqueo.Enabled)
+        Finally
+            Ventana.TmrBloqueo.Stop()
+        End Try
+        Listado.Close()
+    End Sub
+
     <Fact>
     Public Sub CertificadoEnDosCopiasYDobleClicAbreLaLiquidacion()
         Dim Ventana As LanbeRen = Principal()
