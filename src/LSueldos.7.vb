@@ -53,12 +53,17 @@ Partial Friend Class LSueldos
           TblAuxiliar.Items(IndexItem + 1).SubItems.Add("")
           TblAuxiliar.Items(IndexItem + 1).SubItems.Add("")
 
+          ' The sums are ByRef, so resetting them here starts the caller's next employee group at
+          ' zero.
+          SumaEmpleadoMultiplicador = 0
+          SumaEmpleadoResultado = 0
+
           If ChcTotal.Checked = True Then
             ' Gets the legajo back from the key. For "125   Perez", InStr gives 4, Left gives "125
             ' ", and Val gives 125.
             Call SubAbrirTblBDSueldo3("SELECT * FROM Resultado WHERE Legajo = " & Val(Microsoft.VisualBasic.Left(EmpleadoActual, InStr(EmpleadoActual, Space(3)))))
-            ' Only the first matching Resultado row is used for the net totals.
-            BuscarRegistroNeto = TTblSueldo3.Rows(0)
+            ' The legajo's row of this payroll gives the net totals.
+            BuscarRegistroNeto = TTblSueldo3.Select("NombreSueldo = '" & Replace(SueldoActual, "'", "''") & "'")(0)
 
             Call SubImpresionLineaExcel(TblExportacion)
 
@@ -84,11 +89,6 @@ Partial Friend Class LSueldos
 
             Call SubImpresionLineaExcel(TblExportacion)
           End If
-
-          ' The sums are ByRef, so resetting them here starts the caller's next employee group at
-          ' zero.
-          SumaEmpleadoMultiplicador = 0
-          SumaEmpleadoResultado = 0
 
         End If
 
@@ -138,9 +138,12 @@ Partial Friend Class LSueldos
           TblAuxiliar.Items(IndexItem + 1).SubItems.Add("")
           TblAuxiliar.Items(IndexItem + 1).SubItems.Add("")
 
+          SumaEmpleadoMultiplicador = 0
+          SumaEmpleadoResultado = 0
+
           If ChcTotal.Checked = True Then
             Call SubAbrirTblBDSueldo3("SELECT * FROM Resultado WHERE Legajo = " & Val(Microsoft.VisualBasic.Left(EmpleadoActual, InStr(EmpleadoActual, Space(3)))))
-            BuscarRegistroNeto = TTblSueldo3.Rows(0)
+            BuscarRegistroNeto = TTblSueldo3.Select("NombreSueldo = '" & Replace(SueldoActual, "'", "''") & "'")(0)
 
             Call SubImpresionLineaExcel(TblExportacion)
 
@@ -166,9 +169,6 @@ Partial Friend Class LSueldos
 
             Call SubImpresionLineaExcel(TblExportacion)
           End If
-
-          SumaEmpleadoMultiplicador = 0
-          SumaEmpleadoResultado = 0
 
         End If
 
@@ -355,6 +355,13 @@ Partial Friend Class LSueldos
       Return True
     Catch ex As Exception
       MessageBox.Show(ex.Message, "TelteRix LanbeRen 2010", MessageBoxButtons.OK, MessageBoxIcon.Error)
+      If ObjetoApp IsNot Nothing Then
+        Try
+          ObjetoApp.DisplayAlerts = False
+          ObjetoApp.Quit()
+        Catch
+        End Try
+      End If
       ObjetoWorkbook = Nothing
       ObjetoApp = Nothing
       ' On error the bar is reset to zero, so the next run starts its count from the beginning.
@@ -377,7 +384,7 @@ Partial Friend Class LSueldos
       ChcDatoEmpleado.Checked = False
       ChcTotal.Enabled = True
 
-      ListaConcepto.Enabled = True
+      ListaConcepto.Enabled = Not ChcTotal.Checked
       OpnNoseleccionConcepto.Enabled = True
       OpnSeleccionConcepto.Enabled = True
       OpnRetencion.Enabled = True

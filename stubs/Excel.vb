@@ -1,12 +1,19 @@
 ' Stand-in for Microsoft Excel, the COM server "Excel.Application" that LSueldos' export makes with
 ' CreateObject: only the members the code calls (Workbooks.Add, Sheets(n), Cells(row, col) = text,
-' Visible). Mono's CreateObject finds this class by its ProgId in the program's own assembly. Made
-' visible, it writes the cells of the last workbook to Excel.csv in Ruta (";"-separated, quoted).
+' Visible; DisplayAlerts and Quit when the export fails). Mono's CreateObject finds this class by its
+' ProgId in the program's own assembly. Made visible, it writes the cells of the last workbook to
+' Excel.csv in Ruta (";"-separated, quoted).
 Namespace Excel
 
     <Runtime.InteropServices.ProgId("Excel.Application")>
     Public Class Aplicacion
         Public ReadOnly Property Workbooks As New Libros
+        Public Property DisplayAlerts As Boolean = True
+
+        ' Closes without saving: the workbook is dropped, so nothing is written.
+        Public Sub Quit()
+            Workbooks.Ultimo = Nothing
+        End Sub
 
         Public WriteOnly Property Visible As Boolean
             Set(ByVal valor As Boolean)
