@@ -117,6 +117,9 @@ Partial Friend Class GSueldos
 			' does not insert it a second time.
 			BDTblSueldo.Update(TTblSueldo)
 			TTblSueldo.AcceptChanges()
+			ValoresRealizado = True
+			OperacionCancelar = False
+			CalculoRealizado = False
 
 			' In demo state no field layout is copied. In evaluation mode it is copied only when
 			' FnDiasPrueba gives 1 to 32 for both the run date and the period date; CDate throws
