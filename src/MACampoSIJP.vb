@@ -261,8 +261,8 @@ Friend Class MACampoSIJP
                 If Err.Number Then
                     Call SubLimpiarTex()
                     TblCampo.Items.Clear()
+                    DatosNoGuardados = False
                 End If
-                DatosNoGuardados = False
             End If
         Catch ex As Exception
             MessageBox.Show(ex.Message, "TelteRix LanbeRen 2010", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -427,6 +427,9 @@ Friend Class MACampoSIJP
         Catch ex As Exception
             MessageBox.Show(ex.Message, "TelteRix LanbeRen 2010", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
+        Finally
+            oFont.Dispose()
+            oFont13.Dispose()
         End Try
     End Sub
     Private Sub BtnCImpresion_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnCImpresion.Click
