@@ -65,7 +65,9 @@ Public Class MCentroCosto
                 ' After a rename the list still shows the old name, so the fields are cleared and
                 ' the list is reloaded from the database.
                 If BorrarDatoNuevoRegistro = True Or Not TexNombre.Text = CentroSeleccionado Then
+                    CentroSeleccionado = Trim(TexNombre.Text)
                     Call SubLimpiarTex()
+                    DatosNoGuardados = False
                     Call MCentroCosto_Activated(Me, New System.EventArgs())
                 End If
                 ' This must follow SubLimpiarTex, because clearing the boxes fires TextChanged,
@@ -96,7 +98,6 @@ Public Class MCentroCosto
                 ' Setting Text reselects the entry and fires SelectedIndexChanged, which reloads
                 ' the fields.
                 CmbSeleccion.Text = CentroSeleccionado
-                DatosNoGuardados = False
             End If
         Catch ex As Exception
             MessageBox.Show(ex.Message, "TelteRix LanbeRen 2010", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -116,8 +117,12 @@ Public Class MCentroCosto
         Try
             If Not CmbSeleccion.Text = "" Then
                 If DatosNoGuardados = True Then
-                    ' Answering Yes skips the load, so the edited values stay in the boxes.
+                    ' Answering Yes skips the load, so the edited values stay in the boxes, and the
+                    ' list goes back to the entry those values belong to.
                     If (MessageBox.Show("Realizó cambios en datos que no guardó en las BDs. ¿Desea guardar los cambios de los datos en las BDs?", "TelteRix LanbeRen 2010", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.Yes) Then
+                        RemoveHandler CmbSeleccion.SelectedIndexChanged, AddressOf CmbSeleccion_SelectedIndexChanged
+                        CmbSeleccion.Text = CentroSeleccionado
+                        AddHandler CmbSeleccion.SelectedIndexChanged, AddressOf CmbSeleccion_SelectedIndexChanged
                         Exit Sub
                     End If
                 End If

@@ -58,6 +58,50 @@ Public Class DatosTests
     End Sub
 
     <Fact>
+    Public Sub CambiosSinGuardarSeGuardanEnElCentroYLaCategoriaEditadosAunqueSeElijaOtroYSeRespondaSi()
+        Bases.Nuevas()
+        For Each Centro In {"Compras", "Ventas"}
+            Dim Nuevo As New NCentroCosto
+            Nuevo.TexNombre.Text = Centro
+            Mensajes(Sub() Privado(Nuevo, "BtnGuarDat_Click"))
+        Next
+        Dim Centros As New MCentroCosto
+        Privado(Centros, "MCentroCosto_Activated")
+        Centros.CmbSeleccion.SelectedItem = "Compras"
+        Centros.TexObservacion.Text = "Depósito"
+        Mensajes(Sub() Centros.CmbSeleccion.SelectedItem = "Ventas", DialogResult.Yes)
+        Mensajes(Sub() Privado(Centros, "BtnGuarDat_Click"))
+        Assert.Equal({"EMPRESA MODELO S.A.||Compras|Depósito", "EMPRESA MODELO S.A.||Ventas|"}, Valores("SELECT * FROM SCentroCosto WHERE CentroCosto <> 'Sin Centro de costos' ORDER BY CentroCosto"))
+
+        Dim Categorias As New MCategoria
+        Privado(Categorias, "MCategoria_Activated")
+        Categorias.CmbCategoria.SelectedItem = "Administrativo"
+        Privado(Categorias, "TexObservacion_KeyPress", Categorias.TexObservacion, New KeyPressEventArgs("."c))
+        Categorias.TexObservacion.Text = "Oficina"
+        Mensajes(Sub() Categorias.CmbCategoria.SelectedItem = "Operario", DialogResult.Yes)
+        Mensajes(Sub() Privado(Categorias, "BtnGuarDat_Click"))
+        Assert.Equal({"EMPRESA MODELO S.A.|Administrativo|Oficina", "EMPRESA MODELO S.A.|Operario|Personal jornalizado"}, Valores("SELECT * FROM SCategoria WHERE Categoria <> 'Sin Categoría' ORDER BY Categoria"))
+    End Sub
+
+    <Fact>
+    Public Sub ConceptoNuevoConservaLaCategoriaAlVolverALaVentanaYElAutomaticoSeEnlazaConOrdenMayorA32767()
+        Bases.Nuevas()
+        Dim Nuevo As New NConcepto
+        Privado(Nuevo, "NConcepto_Activated")
+        Nuevo.OpnFHorario.Checked = True
+        Nuevo.CmbCategoriaHorario.SelectedItem = "Operario"
+        Privado(Nuevo, "NConcepto_Activated") ' vuelve de otra ventana
+        Nuevo.TexNombreFormula.Text = "Extra" : Nuevo.TexOrden.Text = "12" : Nuevo.TexExpresionFormula.Text = "10"
+        Mensajes(Sub() Privado(Nuevo, "BtnGuarDat_Click"))
+        Assert.Equal({"12|EMPRESA MODELO S.A.|Extra|Operario|FH|10||False|False|"}, Valores("SELECT * FROM SConceptos WHERE Concepto = 'Extra'"))
+
+        Nuevo.OpnFFijo.Checked = True : Nuevo.ChcGeneralFormula.Checked = True
+        Nuevo.TexNombreFormula.Text = "Premio" : Nuevo.TexOrden.Text = "40000" : Nuevo.TexExpresionFormula.Text = "100"
+        Mensajes(Sub() Privado(Nuevo, "BtnGuarDat_Click"))
+        Assert.Equal(2, Valores("SELECT * FROM SEmpleadosConceptos WHERE Concepto = 'Premio' AND Orden = 40000").Length)
+    End Sub
+
+    <Fact>
     Public Sub ConceptoNuevoSeVerificaYSeEnlazaATodosLosEmpleados()
         Bases.Nuevas()
         Dim Nuevo As New NConcepto
