@@ -57,13 +57,13 @@ Partial Friend Class MEmpleado
                 OpnConyuge2.Checked = False
                 OpnConyuge3.Checked = False
                 Me.Cursor = System.Windows.Forms.Cursors.Default
+                ' These flags are cleared only when the user confirmed the delete.
+                DatosNoGuardados = False
+                DatosNoGuardadosHijo = False
+                DatosNoGuardadosConcepto = False
+                DatosNoGuardadosCampo = False
+                DatosNoGuardadosModifConcepto = False
             End If
-            ' These flags are cleared whether or not the user confirmed the delete.
-            DatosNoGuardados = False
-            DatosNoGuardadosHijo = False
-            DatosNoGuardadosConcepto = False
-            DatosNoGuardadosCampo = False
-            DatosNoGuardadosModifConcepto = False
         Catch ex As Exception
             Me.Cursor = System.Windows.Forms.Cursors.Default
             ' The message assumes the failure comes from linked concept or child rows. ex.Message
@@ -417,9 +417,13 @@ Partial Friend Class MEmpleado
                 End If
                 .Item("NumeroHijo") = TexNumeroHijo.Text
                 ' The date is written when the box has text or differs from column 3 of the
-                ' selected child. An empty box against a non-empty list value sends "" to
-                ' FormatDateTime.
-                If TexNacimientoHijo.Text.Length <> 0 Or TexNacimientoHijo.Text <> TblHijo.SelectedItems(0).SubItems(3).Text Then .Item("NacimientoHijo") = FormatDateTime(TexNacimientoHijo.Text, DateFormat.ShortDate)
+                ' selected child. An empty box against a non-empty list value clears the stored
+                ' date.
+                If TexNacimientoHijo.Text.Length <> 0 Then
+                    .Item("NacimientoHijo") = FormatDateTime(TexNacimientoHijo.Text, DateFormat.ShortDate)
+                ElseIf TexNacimientoHijo.Text <> TblHijo.SelectedItems(0).SubItems(3).Text Then
+                    .Item("NacimientoHijo") = DBNull.Value
+                End If
                 If TexObservacionHijo.Text.Length <> 0 Or TexObservacionHijo.Text <> TblHijo.SelectedItems(0).SubItems(4).Text Then .Item("ObservacionHijo") = TexObservacionHijo.Text
                 BDTbl.Update(TTbl)
                 TTbl.AcceptChanges()

@@ -155,9 +155,10 @@ Public Class EmpleadoTests
             Elegir(F.TblHijo, "GÓMEZ Martín")
             F.OpnHijo1.Checked = True
             F.TexNumeroHijo.Text = "45123457"
+            F.TexNacimientoHijo.Text = ""
             Assert.True(CBool(Privado(F, "DatosNoGuardadosHijo")))
             Assert.Empty(Mensajes(Sub() Privado(F, "BtnGuarDatHijo_Click")))
-            Assert.Equal({"L.E.", "45123457"}, Valores("SELECT * FROM SHijos", "DocumentoHijo", "NumeroHijo"))
+            Assert.Equal({"L.E.", "45123457", ""}, Valores("SELECT * FROM SHijos", "DocumentoHijo", "NumeroHijo", "NacimientoHijo"))
             Assert.Single(Mensajes(Sub() Privado(F, "BtnElimnarHijo_Click"), DialogResult.Yes))
             Assert.Empty(Valores("SELECT * FROM SHijos", "Legajo"))
 
@@ -170,6 +171,21 @@ Public Class EmpleadoTests
             F.TexValorNumerico.Text = "2"
             Assert.Empty(Mensajes(Sub() Privado(F, "BtnGuarDatCampo_Click")))
             Assert.Equal({"2"}, Valores("SELECT * FROM SEmpleadosCampoSIJP WHERE Legajo = 1 AND NombreCampo = 'Cantidad de adherentes'", "Valor"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ModificarEmpleadoSinEliminarPreguntaPorLosCambiosAlCambiarDeEmpleado()
+        Bases.Nuevas()
+        Using F As New MEmpleado
+            Abrir(F)
+            Assert.Empty(Mensajes(Sub() F.CmbEmpleado.SelectedIndex = 0))
+            F.TexApellido.Text = "GÓMEZ PAZ"
+            Assert.Single(Mensajes(Sub() Privado(F, "BtnEliminar_Click"), DialogResult.No))
+            Dim Aviso As String = Assert.Single(Mensajes(Sub() F.CmbEmpleado.SelectedIndex = 1, DialogResult.Yes))
+            Assert.StartsWith("Yes No", Aviso)
+            Assert.Contains("¿Desea guardar", Aviso)
+            Assert.Equal({"0", "GÓMEZ PAZ"}, {CStr(F.CmbEmpleado.SelectedIndex), F.TexApellido.Text})
         End Using
     End Sub
 
