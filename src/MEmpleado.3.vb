@@ -90,9 +90,10 @@ Partial Friend Class MEmpleado
             Me.Cursor = Windows.Forms.Cursors.WaitCursor
 
             If DatosNoGuardadosCampo = True Or DatosNoGuardadosHijo = True Or DatosNoGuardados = True Or DatosNoGuardadosConcepto = True Or DatosNoGuardadosModifConcepto = True Then
-                If MessageBox.Show(CmtNoGuardoDato, "TelteRix LanbeRen 2010", MessageBoxButtons.OK, MessageBoxIcon.Information) = Windows.Forms.DialogResult.Yes Then
+                If MessageBox.Show(CmtNoGuardado, "TelteRix LanbeRen 2010", MessageBoxButtons.YesNo, MessageBoxIcon.Information) = Windows.Forms.DialogResult.Yes Then
                     CancelarCmb = True
                     CmbEmpleado.Text = SeleccionEmpleado
+                    Me.Cursor = Windows.Forms.Cursors.Default
                     Exit Sub
                 End If
             End If
@@ -434,7 +435,7 @@ Partial Friend Class MEmpleado
 
         Catch exceptionobject As Exception
             Me.Cursor = Windows.Forms.Cursors.Default
-            MessageBox.Show("No es posible desenlazar el concepto " & UCase(TblConceptoActual.SelectedItems(Item).SubItems(1).Text) & "." & vbCrLf & vbCrLf & exceptionobject.Message, "TelteRix LanbeRen 2010", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            MessageBox.Show("No es posible desenlazar el concepto " & UCase(If(Item < TblConceptoActual.SelectedItems.Count, TblConceptoActual.SelectedItems(Item).SubItems(1).Text, "")) & "." & vbCrLf & vbCrLf & exceptionobject.Message, "TelteRix LanbeRen 2010", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
