@@ -790,6 +790,7 @@ Partial Friend Class MEmpleado
     Private Sub TexNacimiento_KeyUp(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles TexNacimiento.KeyUp
 
         DatosNoGuardados = True
+        Call SubCondicionFecha(TexNacimiento, eventArgs.KeyCode)
         
     End Sub
     Private Sub TexNacimientoConyuge_KeyUp(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles TexNacimientoConyuge.KeyUp
