@@ -208,6 +208,7 @@ Partial Friend Class MEmpleado
         TexMultiActual.Text = ""
         EqtMultiActual.Enabled = False
         ChcDesactivadoActual.Checked = False
+        ChcAlternativoActual.Checked = False
         TexOrdenConceptoActual.Text = ""
         TexValorActual.Text = ""
 
