@@ -107,11 +107,12 @@ Friend Class MHijo
 		Try
 			If CambioInterno = False Then
 				If DatosNoGuardados = True Then
-					' This branch does not load the children of the employee just chosen.
+					' After the prompt the children of the employee just chosen are loaded below.
 					If MessageBox.Show("Realizó cambios en datos que no guardó en las BDs. ¿Desea guardar los cambios de los datos en las BDs?", "TelteRix LanbeRen 2010", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = System.Windows.Forms.DialogResult.Yes Then
 						BtnGuarDatHijo_Click(BtnGuarDatHijo, New System.EventArgs())
 					End If
-				Else
+					DatosNoGuardados = False
+				End If
 					Me.Cursor = System.Windows.Forms.Cursors.WaitCursor
 					SubAbrirTblBD("SELECT * FROM SHijos WHERE Legajo = " & Val(Microsoft.VisualBasic.Left(CmbEmpleado.Text, InStr(2, CmbEmpleado.Text, " "))))
 					TblHijo.Items.Clear()
@@ -137,7 +138,6 @@ Friend Class MHijo
 					' can restore the choice.
 					SeleccionEmpleado = CmbEmpleado.Text
 					Me.Cursor = System.Windows.Forms.Cursors.Default
-				End If
 			End If
 		Catch ex As Exception 
 			Me.Cursor = System.Windows.Forms.Cursors.Default
