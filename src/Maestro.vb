@@ -116,7 +116,7 @@ Friend Class Maestro
         Dim frmIClave As IClave
 
 
-        If Not FnRestriccionVentanaGSueldos("Consulta/Impresión de sueldos") Or _
+        If Not FnRestriccionVentanaGSueldos("Consulta/Impresión de sueldos") And _
                 Not FnRestriccionVentana("Consulta/Impresión de sueldos") Then
 
             frmIClave = New IClave

@@ -247,6 +247,10 @@ Public Class AdministracionTests
                 Assert.Contains("""Empresa""", Textos(0))
                 Assert.Contains("""Compactar BDs""", Textos(1))
                 Assert.Contains("liquidación de sueldos", Textos(2))
+                ' Con sólo "Empresa" abierta, el botón del Maestro tampoco pide la clave de Consulta/Impresión.
+                .MenuItems(12).Enabled = True : BloqueoTbl = False : BotonClave = ""
+                Assert.Contains("""Empresa""", String.Join("|", ConClave(Nothing, Sub() Pulsar(frmMaestro.BtnISueldo))))
+                Assert.Equal("", BotonClave)
             Finally
                 .MenuItems(6).Enabled = True : .MenuItems(12).Enabled = True : BloqueoTbl = False
             End Try
