@@ -10,7 +10,7 @@ Friend Class NCategoria
         Dim TblSFila As DataRow
 
         Try
-            If TexNombre.Text = "" Then
+            If Trim(TexNombre.Text) = "" Then
                 MessageBox.Show("Faltan datos requeridos.", "TelteRix LanbeRen 2010", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Exit Sub
             End If
