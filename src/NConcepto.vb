@@ -88,15 +88,13 @@ Friend Class NConcepto
               ' box, but a state left checked is still saved in General.
               If ChcGeneralFormula.Checked Then
                 If OpnFFijo.Checked Then
-                  ' An order above 32767 makes CShort throw here, after the row is already
-                  ' written. The Catch shows the error and DatosNoGuardados stays True.
-                  Call Operacion.SubConceptoAutomatico("FF", TexNombreFormula.Text, TexExpresionFormula.Text, ChcAlternativo.Checked, CShort(TexOrden.Text))
+                  Call Operacion.SubConceptoAutomatico("FF", TexNombreFormula.Text, TexExpresionFormula.Text, ChcAlternativo.Checked, CInt(TexOrden.Text))
                 ElseIf OpnFAdicional.Checked Then
-                  Call Operacion.SubConceptoAutomatico("FA", TexNombreFormula.Text, TexExpresionFormula.Text, ChcAlternativo.Checked, CShort(TexOrden.Text))
+                  Call Operacion.SubConceptoAutomatico("FA", TexNombreFormula.Text, TexExpresionFormula.Text, ChcAlternativo.Checked, CInt(TexOrden.Text))
                 ElseIf OpnFInvisible.Checked Then
-                  Call Operacion.SubConceptoAutomatico("FI", TexNombreFormula.Text, TexExpresionFormula.Text, ChcAlternativo.Checked, CShort(TexOrden.Text))
+                  Call Operacion.SubConceptoAutomatico("FI", TexNombreFormula.Text, TexExpresionFormula.Text, ChcAlternativo.Checked, CInt(TexOrden.Text))
                 ElseIf OpnFDeduccion.Checked Then
-                  Call Operacion.SubConceptoAutomatico("FD", TexNombreFormula.Text, TexExpresionFormula.Text, ChcAlternativo.Checked, CShort(TexOrden.Text))
+                  Call Operacion.SubConceptoAutomatico("FD", TexNombreFormula.Text, TexExpresionFormula.Text, ChcAlternativo.Checked, CInt(TexOrden.Text))
                 End If
               End If
 
@@ -142,6 +140,7 @@ Friend Class NConcepto
 
     Private Sub NConcepto_Activated(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Activated
     Dim Categoria As DataRow
+    Dim CategoriaActual As String, Cambios As Boolean
 
         Try
       ' Stop then Start restarts the timer's interval, and only when it was already running.
@@ -154,11 +153,15 @@ Friend Class NConcepto
       ' rebuilt each time.
       Call Operacion.SubAbrirTblBD("SELECT * FROM SCategoria ORDER BY Categoria")
 
+      CategoriaActual = CmbCategoriaHorario.Text
+      Cambios = DatosNoGuardados
       CmbCategoriaHorario.Items.Clear()
       For Variable.Ciclo = 0 To Variable.TTbl.Rows.Count - 1
         Categoria = Variable.TTbl.Rows(Variable.Ciclo)
         If Categoria.Item("Categoria").ToString <> "Sin Categoría" Then CmbCategoriaHorario.Items.Add(Categoria.Item("Categoria").ToString)
       Next Variable.Ciclo
+      CmbCategoriaHorario.Text = CategoriaActual
+      DatosNoGuardados = Cambios
 
             Call Operacion.SubVariablesFormula(ListaConcepto)
 
@@ -207,7 +210,7 @@ Friend Class NConcepto
         TexExpresionFormula.Text = Strings.Left(TexExpresionFormula.Text, TexExpresionFormula.SelectionStart) & """" & ListaConcepto.Text & """" & Strings.Right(TexExpresionFormula.Text, Len(TexExpresionFormula.Text) - TexExpresionFormula.SelectionStart)
       End If
     ElseIf TexMultiFormula.Enabled = True Then
-      If TexExpresionFormula.Text = """ProporcionalSAC[   ]""" Then
+      If TexMultiFormula.Text = """ProporcionalSAC[   ]""" Then
         TexMultiFormula.Text = Strings.Left(TexMultiFormula.Text, TexMultiFormula.SelectionStart) & ListaConcepto.Text & Strings.Right(TexMultiFormula.Text, Len(TexMultiFormula.Text) - TexMultiFormula.SelectionStart)
       Else
         TexMultiFormula.Text = Strings.Left(TexMultiFormula.Text, TexMultiFormula.SelectionStart) & """" & ListaConcepto.Text & """" & Strings.Right(TexMultiFormula.Text, Len(TexMultiFormula.Text) - TexMultiFormula.SelectionStart)
