@@ -10,9 +10,11 @@ Partial Module Operacion
 
         If ControlTex.ReadOnly = False Then
             ' Keys are filtered only while the text holds no separator: neither comma nor period,
-            ' or, with CambiarPunto set, no comma. Once a separator is present this block is
-            ' skipped and every key reaches the box.
-            If 0 = VB.Strings.InStr(ControlTex.Text, ",") And ((0 = VB.Strings.InStr(ControlTex.Text, ".") And CambiarPunto = False) Or (0 = VB.Strings.InStr(ControlTex.Text, ",") And CambiarPunto = True)) Then
+            ' or, with CambiarPunto set, no comma. Once a separator is present only digits,
+            ' enter, retroceso and esc reach the box. The selected text, which the key replaces,
+            ' does not count.
+            Dim TextoQueQueda As String = ControlTex.Text.Remove(ControlTex.SelectionStart, ControlTex.SelectionLength)
+            If 0 = VB.Strings.InStr(TextoQueQueda, ",") And ((0 = VB.Strings.InStr(TextoQueQueda, ".") And CambiarPunto = False) Or (0 = VB.Strings.InStr(TextoQueQueda, ",") And CambiarPunto = True)) Then
                 Select Case AscW(CodigoTecla)
                     Case 44, 46, 48 To 57, 13, 8, 27
                         'coma, punto, numeric, enter, retroceso, esc
@@ -21,6 +23,14 @@ Partial Module Operacion
                         VB.Interaction.MsgBox("Recuerde que los caracteres permitidos son ""números reales"".", MsgBoxStyle.Critical)
                         ' The caller gets ChrW(0) back through the ByRef argument in place of the
                         ' rejected key.
+                        CodigoTecla = ChrW(0)
+                End Select
+            Else
+                Select Case AscW(CodigoTecla)
+                    Case 48 To 57, 13, 8, 27
+                        'numeric, enter, retroceso, esc
+                    Case Else
+                        VB.Interaction.MsgBox("Recuerde que los caracteres permitidos son ""números reales"".", MsgBoxStyle.Critical)
                         CodigoTecla = ChrW(0)
                 End Select
             End If

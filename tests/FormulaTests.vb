@@ -8,6 +8,17 @@ Public Class FormulaTests
         Assert.Equal(4.0, Resultado, 3)
     End Sub
 
+    ' Tras el separador decimal sólo pasan cifras; lo seleccionado, que la tecla reemplaza, no cuenta.
+    <Fact>
+    Public Sub NumeroConDecimalRechazaLetrasTrasElSeparador()
+        Dim Caja As New TextBox With {.Text = "1,5"}, Tecla As Char = "a"c
+        Assert.Single(Mensajes(Sub() Operacion.SubCondicionNumeroConDecimal(Caja, Tecla)))
+        Assert.Equal(ChrW(0), Tecla)
+        Caja.SelectAll() : Tecla = ","c
+        Assert.Empty(Mensajes(Sub() Operacion.SubCondicionNumeroConDecimal(Caja, Tecla)))
+        Assert.NotEqual(ChrW(0), Tecla)
+    End Sub
+
     <Fact>
     Public Sub ConceptoEntreComillasSeVerificaEnLaListaYValeSuResultadoEnLaLiquidacion()
         Bases.Nuevas()
