@@ -99,10 +99,11 @@ Partial Module Operacion
     ''' </summary>
     Public Sub SubConceptoAutomatico(ByRef Tipo As String, ByRef NombreConcepto As String, ByRef Valor As String, ByRef AdicionalAlternativo As Boolean, ByRef Orden As Integer)
         Dim Estado As New Estado, EmpleadoSinConcepto As String
-        Dim TFil5 As DataRow, TFil5Nuevo As DataRow, TFil4 As DataRow, TFil6 As DataRow
+        Dim TFil5Nuevo As DataRow, TFil4 As DataRow, TFil6 As DataRow
 
         Try
             EmpleadoSinConcepto = ""
+            Cancelar = False
             Call SubAbrirTblBD4("SELECT * FROM SEmpleados")
             Call SubAbrirTblBD5("SELECT * FROM SEmpleadosConceptos")
             Call SubAbrirTblBD6("SELECT * FROM Empresa")
@@ -117,7 +118,6 @@ Partial Module Operacion
                 TFil4 = TTbl4.Rows(CInt(Ciclo)) ' Lo busco en la tabla de empleados
                 Estado.EqtNombre.Text = TFil4("Legajo").ToString & Space(2) & TFil4("Apellido").ToString & " " & TFil4("Nombre").ToString
                 TFil5Nuevo = TTbl5.NewRow ' Lo inserta.
-                TFil5 = TTbl5.Rows(0)
                 TFil5Nuevo("Empleador") = TFil6("Empleador").ToString
                 TFil5Nuevo("Legajo") = TFil4("Legajo").ToString
                 TFil5Nuevo("Orden") = Orden
@@ -140,7 +140,10 @@ Partial Module Operacion
                 ' Lets the status window repaint and pending UI events run before Cancelar is
                 ' checked.
                 Application.DoEvents()
-                If Cancelar Then Exit Sub
+                If Cancelar Then
+                    Estado.Close()
+                    Exit Sub
+                End If
 
             Next
             Estado.Close()
@@ -426,7 +429,7 @@ Partial Module Operacion
                                         ExpresionAccess = Trim(Str(ResultadoParcial))
                                     ElseIf I = Cierre And (Asc(Mid(ExpresionAccess, I, 1)) >= 48 And Asc(Mid(ExpresionAccess, I, 1)) <= 57 Or Asc(Mid(ExpresionAccess, I, 1)) = 44 Or Asc(Mid(ExpresionAccess, I, 1)) = 46) Then
                                         ExpresionAccess = ExpresionAccess.Substring(0, I2) & Trim(Str(ResultadoParcial))
-                                    ElseIf I2 = Apertura And (Asc(Mid(ExpresionAccess, I2, 1)) >= 48 And Asc(Mid(ExpresionAccess, I2, 1)) <= 57 Or Asc(Mid(ExpresionAccess, I2, 1)) = 44 Or Asc(Mid(ExpresionAccess, I2, 1)) = 46) Then
+                                    ElseIf I2 = Apertura And (Asc(Mid(ExpresionAccess, I2, 1)) >= 48 And Asc(Mid(ExpresionAccess, I2, 1)) <= 57 Or Asc(Mid(ExpresionAccess, I2, 1)) = 44 Or Asc(Mid(ExpresionAccess, I2, 1)) = 46 Or Mid(ExpresionAccess, I2, 1) = "-" And (Mid(ExpresionAccess, CierreExpresion, 1) = "(" And I2 <> CierreExpresion Or I2 = 1)) Then
                                         ExpresionAccess = Trim(Str(ResultadoParcial)) & ExpresionAccess.Substring(I - 1, LargoExpresion - I + 1)
                                     Else
                                         ExpresionAccess = ExpresionAccess.Substring(0, I2) & Trim(Str(ResultadoParcial)) & ExpresionAccess.Substring(I - 1, LargoExpresion - I + 1)

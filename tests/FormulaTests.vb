@@ -6,6 +6,11 @@ Public Class FormulaTests
         Operacion.SubInterpreteEcuacion(Expresion, Resultado)
         Assert.False(Cancelar)
         Assert.Equal(4.0, Resultado, 3)
+        ' Un número negativo al comienzo, seguido de más términos.
+        Expresion = "-2*3+10"
+        Operacion.SubInterpreteEcuacion(Expresion, Resultado)
+        Assert.False(Cancelar)
+        Assert.Equal(4.0, Resultado, 3)
     End Sub
 
     ' Tras el separador decimal sólo pasan cifras; lo seleccionado, que la tecla reemplaza, no cuenta.
