@@ -51,6 +51,8 @@ Friend Class CCategoria
 					
 					.ShowDialog()
 					.Document.PrintController = New StandardPrintController ' Mono keeps the preview's controller on the document
+					.Icon.Dispose()
+					.Dispose()
 					
 				End With
 				

@@ -124,6 +124,8 @@ Public Class CCentroCosto
                     .Icon = New Icon(Application.StartupPath & "\TelteRix.ico")
                     .ShowDialog()
                     .Document.PrintController = New StandardPrintController ' Mono keeps the preview's controller on the document
+                    .Icon.Dispose()
+                    .Dispose()
                 End With
             Else
                 Dim Impresion As New PrintDialog

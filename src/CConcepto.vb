@@ -54,6 +54,8 @@ Friend Class CConcepto
                     .Icon = New Icon(Application.StartupPath & "\TelteRix.ico")
                     .ShowDialog()
                     .Document.PrintController = New StandardPrintController ' Mono keeps the preview's controller on the document
+                    .Icon.Dispose()
+                    .Dispose()
                 End With
             Else
                 With New PrintDialog

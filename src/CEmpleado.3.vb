@@ -266,6 +266,8 @@ Partial Friend Class CEmpleado
                     .Icon = New Icon(Application.StartupPath & "\TelteRix.ico")
                     .ShowDialog()
                     .Document.PrintController = New StandardPrintController ' Mono keeps the preview's controller on the document
+                    .Icon.Dispose()
+                    .Dispose()
                 End With
             Else
                 Dim D2 As New System.Windows.Forms.PrintDialog

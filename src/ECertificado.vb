@@ -133,6 +133,8 @@ Public Class ECertificado
                         .ShowDialog()
                         ' Mono keeps the preview's controller on the document: put the standard one back.
                         .Document.PrintController = New StandardPrintController
+                        .Icon.Dispose()
+                        .Dispose()
                     End With
                 Else
                     Dim ventanadpi As New PrintDialog

@@ -62,6 +62,8 @@ Friend Class EDatosSIJP
                     .Icon = New System.Drawing.Icon(Application.StartupPath & "\TelteRix.ico")
                     .ShowDialog()
                     .Document.PrintController = New StandardPrintController ' Mono keeps the preview's controller on the document
+                    .Icon.Dispose()
+                    .Dispose()
                 End With
             Else ' El usuario imprime sin previsualizar el informe
                 Dim Imprimir As New PrintDialog

@@ -221,6 +221,8 @@ Public Class ILibro
                     .ShowDialog()
                     ' Mono keeps the preview's controller on the document: put the standard one back.
                     .Document.PrintController = New StandardPrintController
+                    .Icon.Dispose()
+                    .Dispose()
                 End With
             Else
                 Dim objPrint As New PrintDialog
@@ -451,6 +453,8 @@ Public Class ILibro
                     .ShowDialog()
                     ' Mono keeps the preview's controller on the document: put the standard one back.
                     .Document.PrintController = New StandardPrintController
+                    .Icon.Dispose()
+                    .Dispose()
                 End With
             Else
                 Dim objPrint As New PrintDialog

@@ -264,6 +264,8 @@ Partial Friend Class ISueldos
                     .ShowDialog()
                     ' Mono keeps the preview's controller on the document: put the standard one back.
                     .Document.PrintController = New StandardPrintController
+                    .Icon.Dispose()
+                    .Dispose()
                 End With
 
             Else

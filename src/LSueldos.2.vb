@@ -838,6 +838,8 @@ Partial Friend Class LSueldos
                         .ShowDialog()
                         ' Mono keeps the preview's controller on the document: put the standard one back.
                         .Document.PrintController = New StandardPrintController
+                        .Icon.Dispose()
+                        .Dispose()
                     End With
                 Else
                     Yimpresion = New System.Windows.Forms.PrintDialog

@@ -101,6 +101,8 @@ Friend Class MACampoSIJP
                     .Icon = New System.Drawing.Icon(Application.StartupPath & "\TelteRix.ico")
                     .ShowDialog()
                     .Document.PrintController = New StandardPrintController ' Mono keeps the preview's controller on the document
+                    .Icon.Dispose()
+                    .Dispose()
                 End With
             Else 'Imprimimos el informe en papel
                 ImpDialog = New System.Windows.Forms.PrintDialog()

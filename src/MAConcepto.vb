@@ -95,6 +95,7 @@ Friend Class MAConcepto
             previewDlg.Document = PrintDocumento
             previewDlg.ShowDialog()
             previewDlg.Document.PrintController = New StandardPrintController ' Mono keeps the preview's controller on the document
+            previewDlg.Dispose()
             Me.Cursor = Cursors.Default
         Catch excpt As Exception
             Me.Cursor = Cursors.Default
