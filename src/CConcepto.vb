@@ -261,6 +261,7 @@ Friend Class CConcepto
         'Requiere System.Drawing.Printing
         Dim Fuentedos As Font = New Font("Courier New", 8)
         Dim FuenteTres As Font = New Font("Times New Roman", 25, FontStyle.Bold)
+        Dim BloqueoActivo As Boolean = False
         ' Counts pages, not characters. The first page of a job is 1.
         Static Caracteres As Integer
         ' Zero-based offset into InformacionImpresion where the next page starts.
@@ -329,7 +330,8 @@ Friend Class CConcepto
                 End If
             Loop
             'Tiempo de bloqueo
-            If LanbeRen.TmrBloqueo.Enabled = True Then LanbeRen.TmrBloqueo.Stop()
+            BloqueoActivo = LanbeRen.TmrBloqueo.Enabled
+            If BloqueoActivo Then LanbeRen.TmrBloqueo.Stop()
             ' The reset is needed because Static values would otherwise carry into the next
             ' preview or print.
             If PrintDocumento.PrinterSettings.PrintRange = PrintRange.AllPages Then
@@ -350,10 +352,15 @@ Friend Class CConcepto
                     Caracteres = 0
                 End If
             End If
-            If LanbeRen.TmrBloqueo.Enabled = True Then LanbeRen.TmrBloqueo.Start()
+            If BloqueoActivo Then LanbeRen.TmrBloqueo.Start()
         Catch ex As Exception
+            de_Charpagina = 0
+            Caracteres = 0
             MessageBox.Show(ex.Message, "TelteRix LanbeRen 2010", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            If LanbeRen.TmrBloqueo.Enabled = True Then LanbeRen.TmrBloqueo.Start()
+            If BloqueoActivo Then LanbeRen.TmrBloqueo.Start()
+        Finally
+            Fuentedos.Dispose()
+            FuenteTres.Dispose()
         End Try
     End Sub
     Private Sub BtnCImpresion_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnCImpresion.Click

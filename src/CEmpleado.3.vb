@@ -307,6 +307,7 @@ Partial Friend Class CEmpleado
     Dim k, h As Integer
 #Region "EventosDispusoñarImprimir"
     Private Sub PrintDocumento_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocumento.PrintPage
+        Dim BloqueoActivo As Boolean = False
         Try
 
 #Region "DefinicionFuentes"
@@ -396,7 +397,8 @@ Partial Friend Class CEmpleado
             Loop
 #End Region
 #Region "ChequeoModoImpresion"
-            If LanbeRen.TmrBloqueo.Enabled Then LanbeRen.TmrBloqueo.Stop()
+            BloqueoActivo = LanbeRen.TmrBloqueo.Enabled
+            If BloqueoActivo Then LanbeRen.TmrBloqueo.Stop()
             ' In AllPages mode, pages continue until all the text is consumed. With a page range,
             ' they also stop once h reaches ToPage. With ToPage 2, the second page sets h to 2 and
             ' ends the job.
@@ -415,9 +417,13 @@ Partial Friend Class CEmpleado
                 k = 0
                 h = 0
             End If
-            If LanbeRen.TmrBloqueo.Enabled Then LanbeRen.TmrBloqueo.Start()
+            If BloqueoActivo Then LanbeRen.TmrBloqueo.Start()
+            Fuente_10.Dispose()
+            TituPrin.Dispose()
 #End Region
         Catch Eex As Exception
+            k = 0
+            h = 0
             MessageBox.Show(Eex.Message, "TelteRix LanbeRen 2010", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub

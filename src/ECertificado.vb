@@ -250,7 +250,12 @@ Public Class ECertificado
             End If
 
         Catch ex As Exception
+            p = 0
+            n = 0
             MessageBox.Show(ex.Message, "TelteRix LanbeRen 2010", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            Fuente.Dispose()
+            Fuente2.Dispose()
         End Try
     End Sub
 

@@ -428,6 +428,8 @@ Friend Class EDatosSIJP
                     End If
                 End If
             End With
+            Letra.Dispose()
+            Titulo.Dispose()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "TelteRix LanbeRen 2010", MessageBoxButtons.OK, MessageBoxIcon.Error)
 

@@ -75,6 +75,7 @@ Public Class ILibro
 
     Dim InformacionImpresion As String
     Private Sub BtnLibro_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnLibro.Click
+        Dim BloqueoActivo As Boolean = False
         Try
             If GlbListaSueldo = "" Then
                 MessageBox.Show("Antes debe seleccionar una Liquidación de Sueldos.", "TelteRix LanbeRen 2010", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -85,7 +86,8 @@ Public Class ILibro
             ' as is.
             InformacionImpresion = ""
             ' The timer is stopped while the text is built and printed.
-            If LanbeRen.TmrBloqueo.Enabled = True Then
+            BloqueoActivo = LanbeRen.TmrBloqueo.Enabled
+            If BloqueoActivo Then
                 LanbeRen.TmrBloqueo.Stop()
             End If
             If EstadoPrograma = "Demo" Then
@@ -237,13 +239,16 @@ Public Class ILibro
                     .Document.PrintController = New StandardPrintController ' Mono's print dialog leaves its controller on the document
                 End With
             End If
-            If LanbeRen.TmrBloqueo.Enabled = True Then
+            If BloqueoActivo Then
                 LanbeRen.TmrBloqueo.Start()
             End If
             Me.Cursor = Cursors.Default
         Catch ex As Exception
             Me.Cursor = Cursors.Default
             MessageBox.Show(ex.Message, "TelteRix LanbeRen 2010", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            If BloqueoActivo Then
+                LanbeRen.TmrBloqueo.Start()
+            End If
         End Try
     End Sub
     Private Sub TexNumeracion_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TexNumeracion.KeyPress
@@ -266,6 +271,7 @@ Public Class ILibro
         Dim Fuente As New Font("Courier New", 7.5F)
         Static NumeroPaginaImpresion As Integer
         Static ContadorCaracterImpresos As Integer
+        Dim BloqueoActivo As Boolean = False
         Try
             'Configura los margenes
             With PrintDocumento.DefaultPageSettings
@@ -354,7 +360,8 @@ Public Class ILibro
                 End If
             End While
             'Comprueba el estado de las página
-            If LanbeRen.TmrBloqueo.Enabled = True Then
+            BloqueoActivo = LanbeRen.TmrBloqueo.Enabled
+            If BloqueoActivo Then
                 LanbeRen.TmrBloqueo.Stop()
             End If
             ' With a page range, printing also stops once ToPage has been drawn, not only when the
@@ -376,11 +383,18 @@ Public Class ILibro
                     NumeroPaginaImpresion = 0
                 End If
             End If
-            If LanbeRen.TmrBloqueo.Enabled = True Then
+            If BloqueoActivo Then
                 LanbeRen.TmrBloqueo.Start()
             End If
         Catch ex As Exception
+            ContadorCaracterImpresos = 0
+            NumeroPaginaImpresion = 0
             MessageBox.Show(ex.Message, "TelteRix LanbeRen 2010", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            If BloqueoActivo Then
+                LanbeRen.TmrBloqueo.Start()
+            End If
+        Finally
+            Fuente.Dispose()
         End Try
     End Sub
 
@@ -428,13 +442,17 @@ Public Class ILibro
             End If
         Catch ex As Exception
             MessageBox.Show(ex.Message, "TelteRix LanbeRen 2010", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            Fuente.Dispose()
         End Try
     End Sub
 
     Private Sub BtnEncabezado_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnEncabezado.Click
+        Dim BloqueoActivo As Boolean = False
         Try
             Me.Cursor = Cursors.WaitCursor
-            If LanbeRen.TmrBloqueo.Enabled = True Then
+            BloqueoActivo = LanbeRen.TmrBloqueo.Enabled
+            If BloqueoActivo Then
                 LanbeRen.TmrBloqueo.Stop()
             End If
             ' NumeroHojaLibro is shared with the ledger document, so it is set again from this box
@@ -469,13 +487,16 @@ Public Class ILibro
                     .Document.PrintController = New StandardPrintController ' Mono's print dialog leaves its controller on the document
                 End With
             End If
-            If LanbeRen.TmrBloqueo.Enabled = True Then
+            If BloqueoActivo Then
                 LanbeRen.TmrBloqueo.Start()
             End If
             Me.Cursor = Cursors.Default
         Catch ex As Exception
             Me.Cursor = Cursors.Default
             MessageBox.Show(ex.Message, "TelteRix LanbeRen 2010", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            If BloqueoActivo Then
+                LanbeRen.TmrBloqueo.Start()
+            End If
         End Try
     End Sub
 

@@ -11,6 +11,7 @@ Partial Friend Class ISueldos
     ''' receipts per sheet; otherwise each page holds one copy.
     ''' </summary>
     Private Sub PrintDocumento2R_PrintPage(sender As Object, e As Printing.PrintPageEventArgs) Handles PrintDocumento2R.PrintPage
+        Dim BloqueoActivo As Boolean = LanbeRen.TmrBloqueo.Enabled
 
         'VERIFICO DONDE IMPRIMIR
 
@@ -218,6 +219,8 @@ Partial Friend Class ISueldos
                     PuntoIrt = PuntoIrt + MiCantCaracteFinal
 
                 End While
+                Fuente07.Dispose()
+                FuenteTitulo.Dispose()
 
                 ' Printing goes on while more than three characters remain. When it stops, the
                 ' position, page and receipt counters go back to zero, so the next print job
@@ -472,8 +475,10 @@ Partial Friend Class ISueldos
                     PuntoIrt = PuntoIrt + MiCantCaracteFinal
 
                 End While
+                Fuente08.Dispose()
+                FuenteTitulo2.Dispose()
 
-                If LanbeRen.TmrBloqueo.Enabled = True Then LanbeRen.TmrBloqueo.Stop()
+                If BloqueoActivo Then LanbeRen.TmrBloqueo.Stop()
 
                 If PrintDocumento2R.PrinterSettings.PrintRange = Printing.PrintRange.AllPages Then
 
@@ -660,8 +665,10 @@ Partial Friend Class ISueldos
                 PuntoIrt = PuntoIrt + MiCantCaracteFinal
 
             End While
+            Fuente07R.Dispose()
+            FuenteTituloR.Dispose()
 
-            If LanbeRen.TmrBloqueo.Enabled = True Then LanbeRen.TmrBloqueo.Stop()
+            If BloqueoActivo Then LanbeRen.TmrBloqueo.Stop()
 
             If PrintDocumento2R.PrinterSettings.PrintRange = Printing.PrintRange.AllPages Then
 
@@ -688,7 +695,7 @@ Partial Friend Class ISueldos
 
         End If
 
-        If LanbeRen.TmrBloqueo.Enabled = True Then LanbeRen.TmrBloqueo.Start()
+        If BloqueoActivo Then LanbeRen.TmrBloqueo.Start()
 
     End Sub
 

@@ -427,6 +427,7 @@ Friend Class MACampoSIJP
             End If
             Exit Sub
         Catch ex As Exception
+            Posicion = 0 : Caracter = 0
             MessageBox.Show(ex.Message, "TelteRix LanbeRen 2010", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
         Finally

@@ -559,7 +559,10 @@ Friend Class MAConcepto
             e.Graphics.DrawString(Mid(InformacionImpresion, ByteCounter + 1, 8000), Fuente, Brushes.Black, rectPrintingArea, fmt)
             ByteCounter += chars
             If ByteCounter < InformacionImpresion.Length Then e.HasMorePages = True Else e.HasMorePages = False : ByteCounter = 0 : Me.Cursor = Cursors.Default ' Indicates no more pages
+            Fuente.Dispose()
+            FuenteTitulo.Dispose()
         Catch excpt As Exception
+            ByteCounter = 0
             MessageBox.Show(excpt.Message, "TelteRix LanbeRen 2010", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
