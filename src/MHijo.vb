@@ -70,8 +70,8 @@ Friend Class MHijo
 					X.Item("DocumentoHijo") = OpnHijo3.Text
 				End If
 				X.Item("NumeroHijo") = TexNumeroHijo.Text
-				' A blank birth date leaves the stored date unchanged.
-				If TexNacimientoHijo.Text <> "" Then X.Item("NacimientoHijo") = TexNacimientoHijo.Text
+				' A blank birth date clears the stored date.
+				If TexNacimientoHijo.Text <> "" Then X.Item("NacimientoHijo") = TexNacimientoHijo.Text Else X.Item("NacimientoHijo") = DBNull.Value
 				' The notes are written only when they differ from the list cell.
 				If TexObservacionHijo.Text <> TblHijo.SelectedItems(0).SubItems(4).Text Then X.Item("ObservacionHijo") = TexObservacionHijo.Text
 				Variable.BDTbl.Update(Variable.TTbl)
