@@ -98,6 +98,7 @@ Partial Friend Class LSueldos
         Dim Hb As DataRow, J1 As DataRow, L1 As DataRow, M1 As DataRow, N1 As DataRow, O1 As DataRow, P1 As DataRow
         Dim Ximpresion As System.Windows.Forms.PrintPreviewDialog
         Dim Yimpresion As System.Windows.Forms.PrintDialog
+        Dim BloqueoActivo As Boolean = False
 
         Try
             ' Nothing is queried or printed unless the entered data passes
@@ -105,7 +106,8 @@ Partial Friend Class LSueldos
             If FnVerificacionDatoCorrecto() = True Then
                 Me.Cursor = System.Windows.Forms.Cursors.WaitCursor
                 ' The lock timer is stopped while the report is built and printed.
-                If My.Forms.LanbeRen.TmrBloqueo.Enabled = True Then
+                BloqueoActivo = My.Forms.LanbeRen.TmrBloqueo.Enabled
+                If BloqueoActivo Then
                     My.Forms.LanbeRen.TmrBloqueo.Stop()
                 End If
 
@@ -295,9 +297,9 @@ Partial Friend Class LSueldos
                                 ' The legajo is taken from Empleado as the characters up to the
                                 ' first three-space run, one trailing space included.
                                 SubAbrirTblBDSueldo2("SELECT * FROM Resultado WHERE Legajo = " & Microsoft.VisualBasic.Left(Empleado, InStr(Empleado, Space(3))))
-                                ' Rows(0) with no matching Resultado row throws, and the Catch
-                                ' shows the message instead of a report.
-                                Hb = Variable.TTblSueldo2.Rows(0)
+                                ' The row of the listed payroll is taken; with none, (0) throws,
+                                ' and the Catch shows the message instead of a report.
+                                Hb = Variable.TTblSueldo2.Select("NombreSueldo = '" & Replace(Sueldo, "'", "''") & "'")(0)
                                 '------------------------------------------------------------------------------------------------------
                                 InformacionImpresion = InformacionImpresion _
                                 & "           ____________________________________________________________________________" & vbCrLf & vbTab
@@ -357,6 +359,7 @@ Partial Friend Class LSueldos
                                         'Para total centro de costos
                                         If Centro <> TblSueldo("CentroCosto").ToString Then
                                             Centro = TblSueldo("CentroCosto").ToString
+                                            Sueldo = ""
                                             InformacionImpresion = InformacionImpresion & "_______________________________________________________________________________________________________________" & vbCrLf & vbTab
                                             InformacionImpresion = InformacionImpresion & "Centro de costos : " & TblSueldo("CentroCosto").ToString & vbCrLf & vbTab
                                             InformacionImpresion = InformacionImpresion & vbCrLf & vbTab
@@ -407,11 +410,9 @@ Partial Friend Class LSueldos
                                         TblSueldoB = Variable.TTblSueldo.Rows(Variable.Ciclo + 1)
                                         ' The payroll subtotal is tested before the centre
                                         ' subtotal. When both change on the same next row, the
-                                        ' inner (payroll) total prints first. If the centre
-                                        ' changes but the next payroll name is the same, the
-                                        ' payroll accumulators are not closed and carry into the
-                                        ' next centre.
-                                        If Sueldo <> TblSueldoB("NombreSueldo").ToString Then
+                                        ' inner (payroll) total prints first. A new centre also
+                                        ' closes the payroll, whose header is printed again in it.
+                                        If Sueldo <> TblSueldoB("NombreSueldo").ToString Or Centro <> TblSueldoB("CentroCosto").ToString Then
                                             '---------------------------------------------------------------------
                                             'Para totales del sueldo
                                             '---------------------------------------------------------------------
@@ -604,7 +605,7 @@ Partial Friend Class LSueldos
 
                                 If ChcTotal.Checked = True Then
                                     SubAbrirTblBDSueldo2("SELECT * FROM Resultado WHERE Legajo = " & Microsoft.VisualBasic.Left(Empleado, InStr(Empleado, Space(3))))
-                                    Hb = Variable.TTblSueldo2.Rows(0)
+                                    Hb = Variable.TTblSueldo2.Select("NombreSueldo = '" & Replace(Sueldo, "'", "''") & "'")(0)
                                     '------------------------------------------------------------------------------------------------------
                                     InformacionImpresion = InformacionImpresion _
                                     & "           ____________________________________________________________________________" & vbCrLf & vbTab
@@ -855,7 +856,7 @@ Partial Friend Class LSueldos
                         .Document.PrintController = New StandardPrintController ' Mono's print dialog leaves its controller on the document
                     End With
                 End If
-                If My.Forms.LanbeRen.TmrBloqueo.Enabled = True Then
+                If BloqueoActivo Then
                     My.Forms.LanbeRen.TmrBloqueo.Start()
                 End If
                 ' The cursor is also reset in the Catch, so it does not stay as a wait cursor
@@ -866,6 +867,7 @@ Partial Friend Class LSueldos
         Catch ex As Exception
             ' Detecta el error en la ejecución
             Me.Cursor = System.Windows.Forms.Cursors.Default
+            If BloqueoActivo Then My.Forms.LanbeRen.TmrBloqueo.Start()
             ' Any failure while building or printing, such as a negative Space count, an
             ' unparsable amount or a missing row, ends here with the message and no report.
             System.Windows.Forms.MessageBox.Show(ex.Message, "TelteRix LanbeRen 2010", System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Error)
