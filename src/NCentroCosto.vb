@@ -51,7 +51,7 @@ Public Class NCentroCosto
         Try
 
             'prevenir ingreso de datos obligatorios en blanco
-            If TexNombre.Text = "" Then
+            If Trim(TexNombre.Text) = "" Then
                 ' 16 shows the critical icon with only an OK button.
                 MsgBox("Faltan datos requeridos.", 16 + 0)
                 Exit Sub
