@@ -199,27 +199,25 @@ Friend Class MConcepto
 						BDTbl.Update(TTbl)
 						TTbl.AcceptChanges()
 						
-						' This runs after the row is already written. If CShort fails here (Orden
-						' above 32767), the exception is reported but the edit stays saved.
-						' Horario types never get here, because the Automático box is disabled for
-						' them.
+						' This runs after the row is already written. Horario types never get here,
+						' because the Automático box is disabled for them.
 						If ChcGeneralFormula.Checked = True Then
 							
 							If OpnFFijo.Checked = True Then
 								
-								SubConceptoAutomatico("FF", TexNombre.Text, TexExpresionFormula.Text, ChcAlternativo.Checked, CShort(TexOrden.Text))
+								SubConceptoAutomatico("FF", TexNombre.Text, TexExpresionFormula.Text, ChcAlternativo.Checked, CInt(TexOrden.Text))
 								
 							ElseIf OpnFAdicional.Checked = True Then
 								
-								SubConceptoAutomatico("FA", TexNombre.Text, TexExpresionFormula.Text, ChcAlternativo.Checked, CShort(TexOrden.Text))
+								SubConceptoAutomatico("FA", TexNombre.Text, TexExpresionFormula.Text, ChcAlternativo.Checked, CInt(TexOrden.Text))
 								
 							ElseIf OpnFInvisible.Checked = True Then
 								
-								SubConceptoAutomatico("FI", TexNombre.Text, TexExpresionFormula.Text, ChcAlternativo.Checked, CShort(TexOrden.Text))
+								SubConceptoAutomatico("FI", TexNombre.Text, TexExpresionFormula.Text, ChcAlternativo.Checked, CInt(TexOrden.Text))
 								
 							ElseIf OpnFDeduccion.Checked = True Then
 								
-								SubConceptoAutomatico("FD", TexNombre.Text, TexExpresionFormula.Text, ChcAlternativo.Checked, CShort(TexOrden.Text))
+								SubConceptoAutomatico("FD", TexNombre.Text, TexExpresionFormula.Text, ChcAlternativo.Checked, CInt(TexOrden.Text))
 								
 							End If
 							
@@ -631,7 +629,7 @@ Friend Class MConcepto
 
 		ElseIf TexMultiFormula.Enabled = True Then
 
-			If TexExpresionFormula.Text = """ProporcionalSAC[   ]""" Then
+			If TexMultiFormula.Text = """ProporcionalSAC[   ]""" Then
 			
 				TexMultiFormula.Text = Microsoft.VisualBasic.Left(TexMultiFormula.Text, TexMultiFormula.SelectionStart) & ListaConcepto.Text & Microsoft.VisualBasic.Right(TexMultiFormula.Text, Len(TexMultiFormula.Text) - TexMultiFormula.SelectionStart)
 				
