@@ -55,6 +55,7 @@ Friend Class MCategoria
 			' The combo item still holds the old name, so the list is rebuilt after a rename. The
 			' test is on the untrimmed text, so trailing spaces alone also trigger it.
 			If BorrarDatoNuevoRegistro Or TexNombre.Text <> SeleccionCategoria Then
+				SeleccionCategoria = Trim(TexNombre.Text)
 				SubLimpiarTex()
 				MCategoria_Activated(Me, New System.EventArgs())
 			End If
@@ -72,9 +73,13 @@ Friend Class MCategoria
 	Private Sub CmbCategoria_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CmbCategoria.SelectedIndexChanged
 		Try
 			' Answering Yes returns without reloading, so the boxes keep the unsaved text and the
-			' user can still press save. The flag stays set.
+			' user can still press save; the list goes back to the category that text belongs to.
+			' The flag stays set.
 			If DatosNoGuardados Then
 				If MsgBox("Realizó cambios en datos que no guardó en las BDs. ¿Desea guardar los cambios de los datos en las BDs?", MsgBoxStyle.YesNo, "TelteRix LanbeRen 2010") = MsgBoxResult.Yes Then
+					RemoveHandler CmbCategoria.SelectedIndexChanged, AddressOf CmbCategoria_SelectedIndexChanged
+					CmbCategoria.Text = SeleccionCategoria
+					AddHandler CmbCategoria.SelectedIndexChanged, AddressOf CmbCategoria_SelectedIndexChanged
 					Exit Sub
 				End If
 			End If
