@@ -98,8 +98,8 @@ Friend Class CCategoria
 	''' </summary>
 	Private Sub PrintDocumento_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocumento.PrintPage
 		
-		' Both statics persist across calls and across print jobs; they return to zero only when a
-		' page ends the job with HasMorePages False.
+		' Both statics persist across calls and across print jobs; they return to zero when a page
+		' ends the job with HasMorePages False, or fails.
 		Static _Pagina As Integer
 		
 		Static _CImpresion As Integer

@@ -168,8 +168,8 @@ Public Class CCentroCosto
 
     Private Sub PrintDocumento_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocumento.PrintPage
         ' Static values persist between PrintPage calls, so the position in the text and the page
-        ' count carry over from page to page. They are reset to 0 only after the last page of a
-        ' job.
+        ' count carry over from page to page. They are reset to 0 after the last page of a job,
+        ' or after a page that fails.
         Static intCurrentChar As Int32
 
         ' Counts pages, including those skipped because they fall outside the chosen range.

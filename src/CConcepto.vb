@@ -255,7 +255,7 @@ Friend Class CConcepto
     End Sub
     ''' <summary>
     ''' Prints InformacionImpresion one page per call. The two Static counters keep their values
-    ''' across calls within a job and are set back to 0 only when the last page is reached.
+    ''' across calls within a job and are set back to 0 when the last page is reached or a page fails.
     ''' </summary>
     Private Sub PrintDocumento_PrintPage(ByVal sender As Object, ByVal e As PrintPageEventArgs) Handles PrintDocumento.PrintPage
         'Requiere System.Drawing.Printing

@@ -89,8 +89,8 @@ Partial Class CEmpleado
         Dim FuenteTitulo As New Font("Times New Roman", 25, FontStyle.Bold)
 
         ' Static, so the page count and the text position survive between PrintPage calls of one
-        ' job. They go back to 0 only when a job ends, so the next job starts at the first
-        ' character.
+        ' job. They go back to 0 when a job ends or a page fails, so the next job starts at
+        ' the first character.
         Static Pagina As Integer
         Static Caracter As Integer
 

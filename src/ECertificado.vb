@@ -235,7 +235,7 @@ Public Class ECertificado
                     e.HasMorePages = True
                 Else
                     e.HasMorePages = False
-                    ' The counters are reset only when the last page has been emitted. The next
+                    ' The counters are reset when the last page has been emitted (or a page fails). The next
                     ' print or preview then starts again from the first copy.
                     p = 0 'resetea la variable 'p'
                     n = 0 'resetea la variable 'n'

@@ -513,8 +513,8 @@ Friend Class MAConcepto
     End Sub
 
     Private Sub PrintDocumento_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocumento.PrintPage
-        ' Static keeps the print offset across PrintPage calls of one job; it returns to 0 only
-        ' after the last page.
+        ' Static keeps the print offset across PrintPage calls of one job; it returns to 0 after
+        ' the last page, or after a page that fails.
         Static ByteCounter As Integer
         Try
             Dim Fuente As New System.Drawing.Font("Courier New", 8)
