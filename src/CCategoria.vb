@@ -51,6 +51,8 @@ Friend Class CCategoria
 					
 					.ShowDialog()
 					.Document.PrintController = New StandardPrintController ' Mono keeps the preview's controller on the document
+					.Icon.Dispose()
+					.Dispose()
 					
 				End With
 				
@@ -96,8 +98,8 @@ Friend Class CCategoria
 	''' </summary>
 	Private Sub PrintDocumento_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocumento.PrintPage
 		
-		' Both statics persist across calls and across print jobs; they return to zero only when a
-		' page ends the job with HasMorePages False.
+		' Both statics persist across calls and across print jobs; they return to zero when a page
+		' ends the job with HasMorePages False, or fails.
 		Static _Pagina As Integer
 		
 		Static _CImpresion As Integer
@@ -188,7 +190,9 @@ Friend Class CCategoria
 				
 			End While
 			
-			If LanbeRen.TmrBloqueo.Enabled = True Then LanbeRen.TmrBloqueo.Stop()
+			Dim BloqueoActivo As Boolean = LanbeRen.TmrBloqueo.Enabled
+			
+			If BloqueoActivo Then LanbeRen.TmrBloqueo.Stop()
 			
 			If PrintDocumento.PrinterSettings.PrintRange = Printing.PrintRange.AllPages Then
 				
@@ -225,13 +229,21 @@ Friend Class CCategoria
 				
 			End If
 			
-			If LanbeRen.TmrBloqueo.Enabled = True Then LanbeRen.TmrBloqueo.Start()
+			If BloqueoActivo Then LanbeRen.TmrBloqueo.Start()
 			
 		Catch ex As Exception
+			
+			_CImpresion = 0
+			
+			_Pagina = 0
 			
 			MessageBox.Show(ex.Message, "TelteRix LanbeRen 2010", MessageBoxButtons.OK, MessageBoxIcon.Error)
 			
 		End Try
+		
+		fuente.Dispose()
+		
+		fuente2.Dispose()
 		
 	End Sub
 	

@@ -124,6 +124,8 @@ Public Class CCentroCosto
                     .Icon = New Icon(Application.StartupPath & "\TelteRix.ico")
                     .ShowDialog()
                     .Document.PrintController = New StandardPrintController ' Mono keeps the preview's controller on the document
+                    .Icon.Dispose()
+                    .Dispose()
                 End With
             Else
                 Dim Impresion As New PrintDialog
@@ -166,8 +168,8 @@ Public Class CCentroCosto
 
     Private Sub PrintDocumento_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocumento.PrintPage
         ' Static values persist between PrintPage calls, so the position in the text and the page
-        ' count carry over from page to page. They are reset to 0 only after the last page of a
-        ' job.
+        ' count carry over from page to page. They are reset to 0 after the last page of a job,
+        ' or after a page that fails.
         Static intCurrentChar As Int32
 
         ' Counts pages, including those skipped because they fall outside the chosen range.
@@ -183,6 +185,7 @@ Public Class CCentroCosto
         Dim objRect As RectangleF
         Dim objFormat As StringFormat
         Dim CaracterComp, LineasComp As Integer
+        Dim BloqueoActivo As Boolean = False
 
         Try
             ' Coonfigura el tamaño de la página a imprimir.
@@ -241,7 +244,8 @@ Public Class CCentroCosto
             Loop
 
             ' Controla el Tmr Bloqueo
-            If LanbeRen.TmrBloqueo.Enabled Then LanbeRen.TmrBloqueo.Stop()
+            BloqueoActivo = LanbeRen.TmrBloqueo.Enabled
+            If BloqueoActivo Then LanbeRen.TmrBloqueo.Stop()
 
             ' hace la pregunta del if hacia abajo para saber cuando fin imprimir todos los caracteres.
             If PrintDocumento.PrinterSettings.PrintRange = PrintRange.AllPages Then
@@ -265,10 +269,15 @@ Public Class CCentroCosto
                 End If
             End If
 
-            If LanbeRen.TmrBloqueo.Enabled Then LanbeRen.TmrBloqueo.Start()
+            If BloqueoActivo Then LanbeRen.TmrBloqueo.Start()
         Catch ex As Exception
+            intCurrentChar = 0
+            PageNumber = 0
             MessageBox.Show(ex.Message, "TelteRix LanbeRen 2010", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            If LanbeRen.TmrBloqueo.Enabled Then LanbeRen.TmrBloqueo.Start()
+            If BloqueoActivo Then LanbeRen.TmrBloqueo.Start()
+        Finally
+            objFont.Dispose()
+            objFontTitulo.Dispose()
         End Try
     End Sub
 

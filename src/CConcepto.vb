@@ -54,6 +54,8 @@ Friend Class CConcepto
                     .Icon = New Icon(Application.StartupPath & "\TelteRix.ico")
                     .ShowDialog()
                     .Document.PrintController = New StandardPrintController ' Mono keeps the preview's controller on the document
+                    .Icon.Dispose()
+                    .Dispose()
                 End With
             Else
                 With New PrintDialog
@@ -253,12 +255,13 @@ Friend Class CConcepto
     End Sub
     ''' <summary>
     ''' Prints InformacionImpresion one page per call. The two Static counters keep their values
-    ''' across calls within a job and are set back to 0 only when the last page is reached.
+    ''' across calls within a job and are set back to 0 when the last page is reached or a page fails.
     ''' </summary>
     Private Sub PrintDocumento_PrintPage(ByVal sender As Object, ByVal e As PrintPageEventArgs) Handles PrintDocumento.PrintPage
         'Requiere System.Drawing.Printing
         Dim Fuentedos As Font = New Font("Courier New", 8)
         Dim FuenteTres As Font = New Font("Times New Roman", 25, FontStyle.Bold)
+        Dim BloqueoActivo As Boolean = False
         ' Counts pages, not characters. The first page of a job is 1.
         Static Caracteres As Integer
         ' Zero-based offset into InformacionImpresion where the next page starts.
@@ -327,7 +330,8 @@ Friend Class CConcepto
                 End If
             Loop
             'Tiempo de bloqueo
-            If LanbeRen.TmrBloqueo.Enabled = True Then LanbeRen.TmrBloqueo.Stop()
+            BloqueoActivo = LanbeRen.TmrBloqueo.Enabled
+            If BloqueoActivo Then LanbeRen.TmrBloqueo.Stop()
             ' The reset is needed because Static values would otherwise carry into the next
             ' preview or print.
             If PrintDocumento.PrinterSettings.PrintRange = PrintRange.AllPages Then
@@ -348,10 +352,15 @@ Friend Class CConcepto
                     Caracteres = 0
                 End If
             End If
-            If LanbeRen.TmrBloqueo.Enabled = True Then LanbeRen.TmrBloqueo.Start()
+            If BloqueoActivo Then LanbeRen.TmrBloqueo.Start()
         Catch ex As Exception
+            de_Charpagina = 0
+            Caracteres = 0
             MessageBox.Show(ex.Message, "TelteRix LanbeRen 2010", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            If LanbeRen.TmrBloqueo.Enabled = True Then LanbeRen.TmrBloqueo.Start()
+            If BloqueoActivo Then LanbeRen.TmrBloqueo.Start()
+        Finally
+            Fuentedos.Dispose()
+            FuenteTres.Dispose()
         End Try
     End Sub
     Private Sub BtnCImpresion_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnCImpresion.Click

@@ -266,6 +266,8 @@ Partial Friend Class CEmpleado
                     .Icon = New Icon(Application.StartupPath & "\TelteRix.ico")
                     .ShowDialog()
                     .Document.PrintController = New StandardPrintController ' Mono keeps the preview's controller on the document
+                    .Icon.Dispose()
+                    .Dispose()
                 End With
             Else
                 Dim D2 As New System.Windows.Forms.PrintDialog
@@ -305,6 +307,7 @@ Partial Friend Class CEmpleado
     Dim k, h As Integer
 #Region "EventosDispusoñarImprimir"
     Private Sub PrintDocumento_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocumento.PrintPage
+        Dim BloqueoActivo As Boolean = False
         Try
 
 #Region "DefinicionFuentes"
@@ -394,7 +397,8 @@ Partial Friend Class CEmpleado
             Loop
 #End Region
 #Region "ChequeoModoImpresion"
-            If LanbeRen.TmrBloqueo.Enabled Then LanbeRen.TmrBloqueo.Stop()
+            BloqueoActivo = LanbeRen.TmrBloqueo.Enabled
+            If BloqueoActivo Then LanbeRen.TmrBloqueo.Stop()
             ' In AllPages mode, pages continue until all the text is consumed. With a page range,
             ' they also stop once h reaches ToPage. With ToPage 2, the second page sets h to 2 and
             ' ends the job.
@@ -413,9 +417,13 @@ Partial Friend Class CEmpleado
                 k = 0
                 h = 0
             End If
-            If LanbeRen.TmrBloqueo.Enabled Then LanbeRen.TmrBloqueo.Start()
+            If BloqueoActivo Then LanbeRen.TmrBloqueo.Start()
+            Fuente_10.Dispose()
+            TituPrin.Dispose()
 #End Region
         Catch Eex As Exception
+            k = 0
+            h = 0
             MessageBox.Show(Eex.Message, "TelteRix LanbeRen 2010", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub

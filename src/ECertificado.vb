@@ -133,6 +133,8 @@ Public Class ECertificado
                         .ShowDialog()
                         ' Mono keeps the preview's controller on the document: put the standard one back.
                         .Document.PrintController = New StandardPrintController
+                        .Icon.Dispose()
+                        .Dispose()
                     End With
                 Else
                     Dim ventanadpi As New PrintDialog
@@ -233,7 +235,7 @@ Public Class ECertificado
                     e.HasMorePages = True
                 Else
                     e.HasMorePages = False
-                    ' The counters are reset only when the last page has been emitted. The next
+                    ' The counters are reset when the last page has been emitted (or a page fails). The next
                     ' print or preview then starts again from the first copy.
                     p = 0 'resetea la variable 'p'
                     n = 0 'resetea la variable 'n'
@@ -248,7 +250,12 @@ Public Class ECertificado
             End If
 
         Catch ex As Exception
+            p = 0
+            n = 0
             MessageBox.Show(ex.Message, "TelteRix LanbeRen 2010", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            Fuente.Dispose()
+            Fuente2.Dispose()
         End Try
     End Sub
 

@@ -101,6 +101,8 @@ Friend Class MACampoSIJP
                     .Icon = New System.Drawing.Icon(Application.StartupPath & "\TelteRix.ico")
                     .ShowDialog()
                     .Document.PrintController = New StandardPrintController ' Mono keeps the preview's controller on the document
+                    .Icon.Dispose()
+                    .Dispose()
                 End With
             Else 'Imprimimos el informe en papel
                 ImpDialog = New System.Windows.Forms.PrintDialog()
@@ -261,8 +263,8 @@ Friend Class MACampoSIJP
                 If Err.Number Then
                     Call SubLimpiarTex()
                     TblCampo.Items.Clear()
+                    DatosNoGuardados = False
                 End If
-                DatosNoGuardados = False
             End If
         Catch ex As Exception
             MessageBox.Show(ex.Message, "TelteRix LanbeRen 2010", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -425,8 +427,12 @@ Friend Class MACampoSIJP
             End If
             Exit Sub
         Catch ex As Exception
+            Posicion = 0 : Caracter = 0
             MessageBox.Show(ex.Message, "TelteRix LanbeRen 2010", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
+        Finally
+            oFont.Dispose()
+            oFont13.Dispose()
         End Try
     End Sub
     Private Sub BtnCImpresion_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnCImpresion.Click

@@ -95,6 +95,7 @@ Friend Class MAConcepto
             previewDlg.Document = PrintDocumento
             previewDlg.ShowDialog()
             previewDlg.Document.PrintController = New StandardPrintController ' Mono keeps the preview's controller on the document
+            previewDlg.Dispose()
             Me.Cursor = Cursors.Default
         Catch excpt As Exception
             Me.Cursor = Cursors.Default
@@ -512,8 +513,8 @@ Friend Class MAConcepto
     End Sub
 
     Private Sub PrintDocumento_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocumento.PrintPage
-        ' Static keeps the print offset across PrintPage calls of one job; it returns to 0 only
-        ' after the last page.
+        ' Static keeps the print offset across PrintPage calls of one job; it returns to 0 after
+        ' the last page, or after a page that fails.
         Static ByteCounter As Integer
         Try
             Dim Fuente As New System.Drawing.Font("Courier New", 8)
@@ -558,7 +559,10 @@ Friend Class MAConcepto
             e.Graphics.DrawString(Mid(InformacionImpresion, ByteCounter + 1, 8000), Fuente, Brushes.Black, rectPrintingArea, fmt)
             ByteCounter += chars
             If ByteCounter < InformacionImpresion.Length Then e.HasMorePages = True Else e.HasMorePages = False : ByteCounter = 0 : Me.Cursor = Cursors.Default ' Indicates no more pages
+            Fuente.Dispose()
+            FuenteTitulo.Dispose()
         Catch excpt As Exception
+            ByteCounter = 0
             MessageBox.Show(excpt.Message, "TelteRix LanbeRen 2010", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub

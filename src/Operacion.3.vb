@@ -15,8 +15,8 @@ Partial Module Operacion
             ' and its ";". Example: "#SI[a>1;2;3]" gives condition "a>1", Hasta 9, true part "2"
             ' and false part "3".
             Hasta = FormulaParcial.Length + 6
-            ' The true part ends at the first ";" after the condition.
-            FormulaParcial = Mid(Formula, Hasta, InStr(Len(FormulaParcial) + 6, Formula, ";") - Len(FormulaParcial) - 6) 'Si es la parte verdadera de la condicional
+            ' The true part ends at the next ";" outside brackets, so it may hold a conditional.
+            FormulaParcial = Mid(Formula, Hasta, BuscarSeparador(Formula, Hasta) - Hasta) 'Si es la parte verdadera de la condicional
 
             If InStr(FormulaParcial, "#SI[") <> 0 Then
                 Call SubRecursivoCondicional(FormulaParcial, ListaConcepto)
@@ -40,6 +40,22 @@ Partial Module Operacion
             Cancelar = True
         End Try
     End Sub
+
+    Function BuscarSeparador(ByVal Formula As String, ByVal Inicio As Integer) As Integer
+        'Devuelve la posicion del ";" del mismo nivel, saltando los condicionales anidados.
+        Dim Nivel As Integer = 0
+        For i As Integer = Inicio To Len(Formula)
+            Select Case Mid(Formula, i, 1)
+                Case "["
+                    Nivel += 1
+                Case "]"
+                    Nivel -= 1
+                Case ";"
+                    If Nivel = 0 Then Return i
+            End Select
+        Next
+        Return 0
+    End Function
 
     Private Sub SubEvaluacionFormulaCondicional(ByRef ListaConcepto As ListBox, ByVal FormulaValor As String)
         ' A condition needs at least one "<", ">" or "=". An empty condition also fails here.
@@ -83,10 +99,11 @@ Partial Module Operacion
     ''' </summary>
     Public Sub SubConceptoAutomatico(ByRef Tipo As String, ByRef NombreConcepto As String, ByRef Valor As String, ByRef AdicionalAlternativo As Boolean, ByRef Orden As Integer)
         Dim Estado As New Estado, EmpleadoSinConcepto As String
-        Dim TFil5 As DataRow, TFil5Nuevo As DataRow, TFil4 As DataRow, TFil6 As DataRow
+        Dim TFil5Nuevo As DataRow, TFil4 As DataRow, TFil6 As DataRow
 
         Try
             EmpleadoSinConcepto = ""
+            Cancelar = False
             Call SubAbrirTblBD4("SELECT * FROM SEmpleados")
             Call SubAbrirTblBD5("SELECT * FROM SEmpleadosConceptos")
             Call SubAbrirTblBD6("SELECT * FROM Empresa")
@@ -101,7 +118,6 @@ Partial Module Operacion
                 TFil4 = TTbl4.Rows(CInt(Ciclo)) ' Lo busco en la tabla de empleados
                 Estado.EqtNombre.Text = TFil4("Legajo").ToString & Space(2) & TFil4("Apellido").ToString & " " & TFil4("Nombre").ToString
                 TFil5Nuevo = TTbl5.NewRow ' Lo inserta.
-                TFil5 = TTbl5.Rows(0)
                 TFil5Nuevo("Empleador") = TFil6("Empleador").ToString
                 TFil5Nuevo("Legajo") = TFil4("Legajo").ToString
                 TFil5Nuevo("Orden") = Orden
@@ -124,7 +140,10 @@ Partial Module Operacion
                 ' Lets the status window repaint and pending UI events run before Cancelar is
                 ' checked.
                 Application.DoEvents()
-                If Cancelar Then Exit Sub
+                If Cancelar Then
+                    Estado.Close()
+                    Exit Sub
+                End If
 
             Next
             Estado.Close()
@@ -410,7 +429,7 @@ Partial Module Operacion
                                         ExpresionAccess = Trim(Str(ResultadoParcial))
                                     ElseIf I = Cierre And (Asc(Mid(ExpresionAccess, I, 1)) >= 48 And Asc(Mid(ExpresionAccess, I, 1)) <= 57 Or Asc(Mid(ExpresionAccess, I, 1)) = 44 Or Asc(Mid(ExpresionAccess, I, 1)) = 46) Then
                                         ExpresionAccess = ExpresionAccess.Substring(0, I2) & Trim(Str(ResultadoParcial))
-                                    ElseIf I2 = Apertura And (Asc(Mid(ExpresionAccess, I2, 1)) >= 48 And Asc(Mid(ExpresionAccess, I2, 1)) <= 57 Or Asc(Mid(ExpresionAccess, I2, 1)) = 44 Or Asc(Mid(ExpresionAccess, I2, 1)) = 46) Then
+                                    ElseIf I2 = Apertura And (Asc(Mid(ExpresionAccess, I2, 1)) >= 48 And Asc(Mid(ExpresionAccess, I2, 1)) <= 57 Or Asc(Mid(ExpresionAccess, I2, 1)) = 44 Or Asc(Mid(ExpresionAccess, I2, 1)) = 46 Or Mid(ExpresionAccess, I2, 1) = "-" And (Mid(ExpresionAccess, CierreExpresion, 1) = "(" And I2 <> CierreExpresion Or I2 = 1)) Then
                                         ExpresionAccess = Trim(Str(ResultadoParcial)) & ExpresionAccess.Substring(I - 1, LargoExpresion - I + 1)
                                     Else
                                         ExpresionAccess = ExpresionAccess.Substring(0, I2) & Trim(Str(ResultadoParcial)) & ExpresionAccess.Substring(I - 1, LargoExpresion - I + 1)

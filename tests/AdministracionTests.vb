@@ -96,6 +96,22 @@ Public Class AdministracionTests
         End Try
     End Sub
 
+    ' Con el servidor de actualizaciones caído, la consulta de la Ayuda avisa y el programa sigue.
+    <Fact>
+    Public Sub AyudaSinServidorAvisaDelError()
+        Bases.Nuevas()
+        Dim P As LanbeRen = VentanaPrincipal()
+        Dim C As Configuracion = AbrirMenu(Of Configuracion)(P.MainMenu.MenuItems(0).MenuItems(1))
+        Dim Proxy As Net.IWebProxy = Net.WebRequest.DefaultWebProxy
+        Try
+            Net.WebRequest.DefaultWebProxy = New Net.WebProxy("http://127.0.0.1:9")
+            Assert.Single(Mensajes(Sub() Pulsar(C.BtnAyuda)))
+        Finally
+            Net.WebRequest.DefaultWebProxy = Proxy
+            C.Close()
+        End Try
+    End Sub
+
     <Fact>
     Public Sub BloqueoPideLaClaveConSalir()
         Bases.Nuevas()
@@ -130,6 +146,23 @@ Public Class AdministracionTests
         Assert.Equal({"59442", "59442"}, {CStr(TEmpresas.Rows(0)("Valores")), CStr(TTValores.Rows(0)("Valores"))})
         C.Close()
         Assert.True(P.MainMenu.MenuItems(2).MenuItems(12).Enabled)
+    End Sub
+
+    ' Una empresa que no se puede abrir se salta con su mensaje: no se compactan en su lugar las bases de la anterior.
+    <Fact>
+    Public Sub CompactarTodasSaltaLaEmpresaQueNoSePuedeAbrir()
+        Bases.Nuevas()
+        Dim P As LanbeRen = VentanaPrincipal()
+        ' Los marcadores que guarda Crear en una empresa nueva.
+        SubAbrirEmpresasGral("SELECT * FROM Empresas")
+        TEmpresas.Rows.Add("NUEVA S.R.L.", Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, "1", "<valores>", "<valores-empleado>")
+        BDEmpresas.Update(TEmpresas)
+        Dim C As CompactarBD = AbrirMenu(Of CompactarBD)(P.MainMenu.MenuItems(2).MenuItems(12))
+        C.ChcEmpresa.Checked = True
+        Dim Textos As List(Of String) = Mensajes(Sub() Pulsar(C.BtnCompactar))
+        C.Close()
+        Assert.Equal(2, Textos.Count)
+        Assert.Contains("sueldos.mdb de la empresa EMPRESA MODELO S.A.", Textos(0))
     End Sub
 
     <Fact>
@@ -214,6 +247,10 @@ Public Class AdministracionTests
                 Assert.Contains("""Empresa""", Textos(0))
                 Assert.Contains("""Compactar BDs""", Textos(1))
                 Assert.Contains("liquidación de sueldos", Textos(2))
+                ' Con sólo "Empresa" abierta, el botón del Maestro tampoco pide la clave de Consulta/Impresión.
+                .MenuItems(12).Enabled = True : BloqueoTbl = False : BotonClave = ""
+                Assert.Contains("""Empresa""", String.Join("|", ConClave(Nothing, Sub() Pulsar(frmMaestro.BtnISueldo))))
+                Assert.Equal("", BotonClave)
             Finally
                 .MenuItems(6).Enabled = True : .MenuItems(12).Enabled = True : BloqueoTbl = False
             End Try

@@ -58,6 +58,50 @@ Public Class DatosTests
     End Sub
 
     <Fact>
+    Public Sub CambiosSinGuardarSeGuardanEnElCentroYLaCategoriaEditadosAunqueSeElijaOtroYSeRespondaSi()
+        Bases.Nuevas()
+        For Each Centro In {"Compras", "Ventas"}
+            Dim Nuevo As New NCentroCosto
+            Nuevo.TexNombre.Text = Centro
+            Mensajes(Sub() Privado(Nuevo, "BtnGuarDat_Click"))
+        Next
+        Dim Centros As New MCentroCosto
+        Privado(Centros, "MCentroCosto_Activated")
+        Centros.CmbSeleccion.SelectedItem = "Compras"
+        Centros.TexObservacion.Text = "Depósito"
+        Mensajes(Sub() Centros.CmbSeleccion.SelectedItem = "Ventas", DialogResult.Yes)
+        Mensajes(Sub() Privado(Centros, "BtnGuarDat_Click"))
+        Assert.Equal({"EMPRESA MODELO S.A.||Compras|Depósito", "EMPRESA MODELO S.A.||Ventas|"}, Valores("SELECT * FROM SCentroCosto WHERE CentroCosto <> 'Sin Centro de costos' ORDER BY CentroCosto"))
+
+        Dim Categorias As New MCategoria
+        Privado(Categorias, "MCategoria_Activated")
+        Categorias.CmbCategoria.SelectedItem = "Administrativo"
+        Privado(Categorias, "TexObservacion_KeyPress", Categorias.TexObservacion, New KeyPressEventArgs("."c))
+        Categorias.TexObservacion.Text = "Oficina"
+        Mensajes(Sub() Categorias.CmbCategoria.SelectedItem = "Operario", DialogResult.Yes)
+        Mensajes(Sub() Privado(Categorias, "BtnGuarDat_Click"))
+        Assert.Equal({"EMPRESA MODELO S.A.|Administrativo|Oficina", "EMPRESA MODELO S.A.|Operario|Personal jornalizado"}, Valores("SELECT * FROM SCategoria WHERE Categoria <> 'Sin Categoría' ORDER BY Categoria"))
+    End Sub
+
+    <Fact>
+    Public Sub ConceptoNuevoConservaLaCategoriaAlVolverALaVentanaYElAutomaticoSeEnlazaConOrdenMayorA32767()
+        Bases.Nuevas()
+        Dim Nuevo As New NConcepto
+        Privado(Nuevo, "NConcepto_Activated")
+        Nuevo.OpnFHorario.Checked = True
+        Nuevo.CmbCategoriaHorario.SelectedItem = "Operario"
+        Privado(Nuevo, "NConcepto_Activated") ' vuelve de otra ventana
+        Nuevo.TexNombreFormula.Text = "Extra" : Nuevo.TexOrden.Text = "12" : Nuevo.TexExpresionFormula.Text = "10"
+        Mensajes(Sub() Privado(Nuevo, "BtnGuarDat_Click"))
+        Assert.Equal({"12|EMPRESA MODELO S.A.|Extra|Operario|FH|10||False|False|"}, Valores("SELECT * FROM SConceptos WHERE Concepto = 'Extra'"))
+
+        Nuevo.OpnFFijo.Checked = True : Nuevo.ChcGeneralFormula.Checked = True
+        Nuevo.TexNombreFormula.Text = "Premio" : Nuevo.TexOrden.Text = "40000" : Nuevo.TexExpresionFormula.Text = "100"
+        Mensajes(Sub() Privado(Nuevo, "BtnGuarDat_Click"))
+        Assert.Equal(2, Valores("SELECT * FROM SEmpleadosConceptos WHERE Concepto = 'Premio' AND Orden = 40000").Length)
+    End Sub
+
+    <Fact>
     Public Sub ConceptoNuevoSeVerificaYSeEnlazaATodosLosEmpleados()
         Bases.Nuevas()
         Dim Nuevo As New NConcepto
@@ -217,18 +261,27 @@ Public Class DatosTests
     End Sub
 
     <Fact>
-    Public Sub ListadosTrasLaVistaPreviaVuelvenAlControladorDeImpresionEstandar()
+    Public Sub ListadosTrasLaVistaPreviaVuelvenAlControladorDeImpresionEstandarYAlBloqueo()
         ' Mono deja el controlador de la vista previa en el documento: luego Print() no llegaría a la impresora.
-        Dim Datos As Menu.MenuItemCollection = Principal().MainMenu.MenuItems(2).MenuItems
-        For Each Caso In {(Datos(2).MenuItems(0), {""}), (Datos(4).MenuItems(0), {""}), (Datos(5).MenuItems(0), {""}), (Datos(0).MenuItems(0), {"P", "E", "F"}),
-                          (Datos(0).MenuItems(4), {""}), (Datos(9).MenuItems(1), {""}), (Datos(9).MenuItems(3), {""})}
-            Dim Forma As Form = AbrirMenu(Of Form)(Caso.Item1)
-            For Each Sufijo As String In Caso.Item2
-                CType(Forma.Controls.Find("ChcPrevisualizar" & Sufijo, True)(0), CheckBox).Checked = True
-                Dialogos8(Sub() Pulsar(Forma.Controls.Find("BtnListado" & Sufijo, True)(0)))
-                Assert.IsType(Of Drawing.Printing.StandardPrintController)(Privado(Forma, "_PrintDocumento" & If(Sufijo = "P", "", Sufijo)).PrintController)
+        ' Cada página detiene el bloqueo automático mientras se imprime; después debe seguir corriendo.
+        Dim P As LanbeRen = Principal()
+        Dim Datos As Menu.MenuItemCollection = P.MainMenu.MenuItems(2).MenuItems
+        P.TmrBloqueo.Interval = 600000
+        P.TmrBloqueo.Start()
+        Try
+            For Each Caso In {(Datos(2).MenuItems(0), {""}), (Datos(4).MenuItems(0), {""}), (Datos(5).MenuItems(0), {""}), (Datos(0).MenuItems(0), {"P", "E", "F"}),
+                              (Datos(0).MenuItems(4), {""}), (Datos(9).MenuItems(1), {""}), (Datos(9).MenuItems(3), {""})}
+                Dim Forma As Form = AbrirMenu(Of Form)(Caso.Item1)
+                For Each Sufijo As String In Caso.Item2
+                    CType(Forma.Controls.Find("ChcPrevisualizar" & Sufijo, True)(0), CheckBox).Checked = True
+                    Dialogos8(Sub() Pulsar(Forma.Controls.Find("BtnListado" & Sufijo, True)(0)))
+                    Assert.IsType(Of Drawing.Printing.StandardPrintController)(Privado(Forma, "_PrintDocumento" & If(Sufijo = "P", "", Sufijo)).PrintController)
+                    Assert.True(P.TmrBloqueo.Enabled, Forma.Name & Sufijo)
+                Next
+                Dialogos8(Sub() Forma.Close())
             Next
-            Dialogos8(Sub() Forma.Close())
-        Next
+        Finally
+            P.TmrBloqueo.Stop()
+        End Try
     End Sub
 End Class

@@ -6,6 +6,22 @@ Public Class FormulaTests
         Operacion.SubInterpreteEcuacion(Expresion, Resultado)
         Assert.False(Cancelar)
         Assert.Equal(4.0, Resultado, 3)
+        ' Un número negativo al comienzo, seguido de más términos.
+        Expresion = "-2*3+10"
+        Operacion.SubInterpreteEcuacion(Expresion, Resultado)
+        Assert.False(Cancelar)
+        Assert.Equal(4.0, Resultado, 3)
+    End Sub
+
+    ' Tras el separador decimal sólo pasan cifras; lo seleccionado, que la tecla reemplaza, no cuenta.
+    <Fact>
+    Public Sub NumeroConDecimalRechazaLetrasTrasElSeparador()
+        Dim Caja As New TextBox With {.Text = "1,5"}, Tecla As Char = "a"c
+        Assert.Single(Mensajes(Sub() Operacion.SubCondicionNumeroConDecimal(Caja, Tecla)))
+        Assert.Equal(ChrW(0), Tecla)
+        Caja.SelectAll() : Tecla = ","c
+        Assert.Empty(Mensajes(Sub() Operacion.SubCondicionNumeroConDecimal(Caja, Tecla)))
+        Assert.NotEqual(ChrW(0), Tecla)
     End Sub
 
     <Fact>
@@ -34,6 +50,8 @@ Public Class FormulaTests
     Public Sub SiEvaluaLaCondicionYSusDosRamas()
         Dim Lista As New ListBox, Verdadera As Boolean
         Assert.Empty(Mensajes(Sub() Operacion.SubComputoFormula("#SI[10>2*3;1;(2+3)*4]", Lista)))
+        Assert.False(Cancelar)
+        Assert.Empty(Mensajes(Sub() Operacion.SubComputoFormula("#SI[10>2;#SI[1>2;5;6];7]", Lista)))
         Assert.False(Cancelar)
         Operacion.SubCalculoEcuacionCondicional("10>=2*5", Verdadera)
         Assert.True(Verdadera)
