@@ -117,6 +117,9 @@ Partial Friend Class GSueldos
 			' does not insert it a second time.
 			BDTblSueldo.Update(TTblSueldo)
 			TTblSueldo.AcceptChanges()
+			' ValoresRealizado stops GSueldos_Activated from reloading the list. It also makes
+			' FormClosing ask before leaving, and undo the stored header, until a calculation is
+			' done or the run is cancelled.
 			ValoresRealizado = True
 			OperacionCancelar = False
 			CalculoRealizado = False
@@ -300,12 +303,7 @@ Partial Friend Class GSueldos
 
 			TexValorMulti.Focus()
 
-			' ValoresRealizado stops GSueldos_Activated from reloading the list. It also makes
-			' FormClosing ask before leaving until a calculation is done or the run is cancelled.
-			ValoresRealizado = True
-			OperacionCancelar = False
 			IngresoRealizado = False
-			CalculoRealizado = False
 			TblConcepto.Enabled = True
 
 			' None of the chosen employees has an active FH concept.
