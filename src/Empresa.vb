@@ -472,8 +472,8 @@ Friend Class Empresa
 
     ''' <summary>
     ''' Loads the selected company into every field, sets Directorio and the derived values, and
-    ''' refreshes the labels for the variable data. Unsaved edits are offered back instead of being
-    ''' overwritten.
+    ''' refreshes the labels for the variable data. Unsaved edits are offered back; answering No
+    ''' discards them and loads the company chosen.
     ''' </summary>
     Private Sub CmbEmpleador_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CmbEmpleador.SelectedIndexChanged
         Try
@@ -489,16 +489,14 @@ Friend Class Empresa
                     CancelarCmb = False
                 Else
                     ' Analizo si hubieron cambios sin guardar en Datos Variables o Deposito
-                    If DatosNoGuardados Or DatosNoGuardadosDeposito Then
-                        If MessageBox.Show("Realizó cambios en datos que no guardó en las BDs. ¿Desea guardar los cambios de los datos en las BDs?", "TelteRix LanbeRen 2010", MessageBoxButtons.YesNo, MessageBoxIcon.Information) = DialogResult.Yes Then
-                            ' Yes means the user wants to keep the edits, so the combo goes back
-                            ' to the company they belong to. That assignment re-enters this
-                            ' handler, and CancelarCmb makes that one call do nothing.
-                            CancelarCmb = True
-                            CmbEmpleador.Text = SeleccionEmpleador
-                        End If
+                    If (DatosNoGuardados Or DatosNoGuardadosDeposito) AndAlso MessageBox.Show("Realizó cambios en datos que no guardó en las BDs. ¿Desea guardar los cambios de los datos en las BDs?", "TelteRix LanbeRen 2010", MessageBoxButtons.YesNo, MessageBoxIcon.Information) = DialogResult.Yes Then
+                        ' Yes means the user wants to keep the edits, so the combo goes back
+                        ' to the company they belong to. That assignment re-enters this
+                        ' handler, and CancelarCmb makes that one call do nothing.
+                        CancelarCmb = True
+                        CmbEmpleador.Text = SeleccionEmpleador
                     Else
-                        ' No hay cambios sin guardar en Datos Variables ni Deposito
+                        ' No hay cambios sin guardar en Datos Variables ni Deposito, o se descartan
                         ' EXTERIORIZO NUEVOS DATOS
                         Me.Cursor = Cursors.WaitCursor
 

@@ -114,6 +114,11 @@ Public Class EmpresaTests
             TEmpresas.Rows(0)("Valores") = "50374" : TEmpresas.Rows(0)("ValoresEmpleado") = "50374"
             BDEmpresas.Update(TEmpresas)
             Assert.Empty(Mensajes(Sub() E.CmbEmpleador.Text = "NUEVA S.R.L."))
+            ' Con un cambio sin guardar, No descarta el cambio y carga la empresa elegida.
+            E.TexCaja.Text = "otra"
+            Assert.Contains("no guardó", String.Join("|", Mensajes(Sub() E.CmbEmpleador.Text = "EMPRESA MODELO S.A.", DialogResult.No)))
+            Assert.Equal({"EMPRESA MODELO S.A.", "Florida 1"}, {E.TexEmpleador.Text, E.TexDireccion.Text})
+            Assert.Empty(Mensajes(Sub() E.CmbEmpleador.Text = "NUEVA S.R.L."))
             Assert.Contains("eliminados", String.Join("|", Mensajes(Sub() Pulsar(E.BtnEliminar), DialogResult.Yes)))
             Assert.False(Directory.Exists(Path.Combine(Carpeta, "1")))
             SubAbrirEmpresasGral("SELECT * FROM Empresas")
