@@ -236,9 +236,9 @@ Public Class TDEmpresa
                         End Select
                     Next
 
-                    ' Correcto is never changed after its declaration. This message therefore
-                    ' appears whenever the loop completes, even if SubAbrirTblBDOrigen or
-                    ' SubAbrirTblBDDestino reported an error.
+                    ' Correcto is never changed after its declaration. A table that cannot be
+                    ' opened ends the transfer in the Catch below, so this message appears only
+                    ' when the loop completes.
                     If Correcto = True Then MessageBox.Show("La transferencia de datos se realizó con éxito.", "TelteRix LanbeRen 2010", MessageBoxButtons.OK, MessageBoxIcon.Information)
                     Me.Cursor = Cursors.Default
 
@@ -263,9 +263,8 @@ Public Class TDEmpresa
         'ésta forma de conectar con la base de la Empresa es para toda la información detallada.
         Dim CBDTbl As OleDbCommandBuilder
 
-        ' Errors are shown here and not passed on, so BtnTransferir_Click keeps going with
-        ' whatever TTblOrigen then holds. That is an empty table if Fill failed, or the previous
-        ' table or Nothing if an earlier step failed.
+        ' Errors are passed on, so BtnTransferir_Click shows them and copies no rows from a
+        ' table that was not opened.
         Try
             ' The file path depends on RutaEmpleadorOrigen, which BtnTransferir_Click must set
             ' before calling this.
@@ -284,7 +283,7 @@ Public Class TDEmpresa
             BDTblOrigen.Fill(TTblOrigen)
 
         Catch ExceptionError As Exception
-            MessageBox.Show(ExceptionError.Message, "TelteRix LanbeRen 2010", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Throw
         End Try
     End Sub
 
@@ -307,7 +306,7 @@ Public Class TDEmpresa
             BDTblDestino.Fill(TTblDestino)
 
         Catch ExceptionError As Exception
-            MessageBox.Show(ExceptionError.Message, "TelteRix LanbeRen 2010", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Throw
         End Try
     End Sub
 End Class

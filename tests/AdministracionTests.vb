@@ -184,6 +184,16 @@ Public Class AdministracionTests
             Dim Textos As List(Of String) = Mensajes(Sub() Pulsar(T.BtnTransferir))
             Assert.Single(Textos)
             Assert.Contains("con éxito", Textos(0))
+            ' Una tabla que no se abre termina la transferencia con su error, sin copiar filas de otra.
+            Dim Carpeta As String = Path.Combine(Ruta, "1")
+            Directory.Move(Carpeta, Carpeta & ".bak")
+            T.CmbEmpleadorOrigen.Text = "DESTINO S.A." : T.CmbEmpleadorDestino.Text = "EMPRESA MODELO S.A."
+            For i As Integer = 0 To T.ListaTbl.Items.Count - 1
+                T.ListaTbl.SetSelected(i, T.ListaTbl.Items(i).ToString = "Categorías")
+            Next
+            Textos = Mensajes(Sub() Pulsar(T.BtnTransferir))
+            Directory.Move(Carpeta & ".bak", Carpeta)
+            Assert.Contains("director.mdb", Assert.Single(Textos))
             T.Close()
             Assert.True(P.MainMenu.MenuItems(0).MenuItems(4).Enabled)
 
