@@ -262,9 +262,12 @@ Partial Module Operacion
                 'Abre la tabla del período y el número de recibo de éste empleado.
                 SubAbrirTblBDSueldo8("SELECT * FROM Resultado WHERE NombreSueldo = '" & Replace(Sueldo9.Item("NombreSueldo").ToString, "'", "''") & "' AND Legajo = " & Legajo & " AND Apellido = '" & Replace(Apellido, "'", "''") & "' AND Nombre = '" & Replace(Nombre, "'", "''") & "'")
 
+                ' An employee with no row in that run adds nothing.
+                On Error Resume Next
                 ResultadoSueldo2 = TTblSueldo8.Rows(0) 'Mueve el cursor de tblsueldo8 al principio.
                 ' Adds the column named by Variable from this employee's row in each run.
                 If Err.Number = 0 Then Evaluar = Evaluar + CSng(ResultadoSueldo2.Item(Variable).ToString)
+                On Error GoTo 0
             Else
                 SinSueldo = False
             End If

@@ -70,6 +70,9 @@ Public Class FormulaTests
         Assert.Empty(Mensajes(Sub() Bruto = Operacion.FnCorchetesFecha("MM/EE/EEEE", "Bruto", 1, "GÓMEZ", "Juan Carlos", "2º ENERO 2006", "15/01/2006", "31/01/2006")))
         Assert.Equal(1650.0F, Bruto)
         Assert.False(Cancelar)
+        ' Un empleado que no está en esa liquidación suma 0.
+        Assert.Empty(Mensajes(Sub() Bruto = Operacion.FnCorchetesFecha("MM/EE/EEEE", "Bruto", 3, "PÉREZ", "Ana", "2º ENERO 2006", "15/01/2006", "31/01/2006")))
+        Assert.Equal(0.0F, Bruto)
     End Sub
 
     <Fact>
