@@ -178,8 +178,9 @@ Partial Friend Class CEmpleado
                 CmbEmpleado.Items.Add(JRwT.Item("Legajo").ToString & Space(5) & JRwT.Item("Apellido").ToString & " " & JRwT.Item("Nombre").ToString)
             Next Ciclo
             ' In a single-line If, all the colon-joined statements belong to the If, so the clears
-            ' run only when something was selected before the reload.
-            If AuxStr <> "" Then CmbEmpleado.Text = AuxStr : SubLimpiarTex() : TblHijos.Items.Clear() : TblConceptoActual.Items.Clear()
+            ' run only when something was selected before the reload; selecting it again then loads
+            ' the employee anew.
+            If AuxStr <> "" Then SubLimpiarTex() : TblHijos.Items.Clear() : TblConceptoActual.Items.Clear() : CmbEmpleado.Text = AuxStr
         Catch Eex As Exception
             MessageBox.Show(Eex.Message, "TelteRix LanbeRen 2010", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try

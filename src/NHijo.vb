@@ -138,6 +138,9 @@ Friend Class NHijo
             Dim ColDocumentos3 As DataRow = TTbl2.Rows(3)
             OpnHijo3.Text = ColDocumentos3.Item("NombreDocumento").ToString
             TextoComboBox = Me.CmbEmpleado.Text 'Para guardar lo que se ha tipeado o lo que se ha seleccionado antes de salir del Form para evitar que el último valor que visualizaba la persona no se pierda al volver al Form.
+            ' Refilling the combo is no new selection: the handler, which clears the unsaved flag,
+            ' stays out until the previous text is back.
+            RemoveHandler Me.CmbEmpleado.SelectedIndexChanged, AddressOf CmbEmpleado_SelectedIndexChanged
             Me.CmbEmpleado.Items.Clear()
             ' The legajo must stay first and be followed by a space, because the save handler
             ' parses it from this text.
@@ -145,6 +148,8 @@ Friend Class NHijo
                 Dim Col As DataRow = TTbl.Rows(Ciclo)
                 Me.CmbEmpleado.Items.Add(Col.Item("Legajo").ToString & Space(5) & Col.Item("Apellido").ToString & " " & Col.Item("Nombre").ToString)
             Next
+            Me.CmbEmpleado.Text = TextoComboBox
+            AddHandler Me.CmbEmpleado.SelectedIndexChanged, AddressOf CmbEmpleado_SelectedIndexChanged
             Me.TblHijo.Items.Clear()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "TelteRix LanbeRen 2010", MessageBoxButtons.OK, MessageBoxIcon.Error)

@@ -63,6 +63,8 @@ Public Class EmpleadoTests
             Assert.Empty(Mensajes(Sub() F.CmbEmpleado.SelectedIndex = 0))
             Assert.Equal({"GÓMEZ", "D.N.I.", "20-12345678-6", "LÓPEZ María Inés"}, {F.TexApellido.Text, F.TexTipo.Text, F.TexCUIL.Text, F.TexNombreConyuge.Text})
             Assert.Equal(7, F.TblConceptoActual.Items.Count)
+            Privado(F, "CEmpleado_Activated") ' vuelve de otra ventana
+            Assert.Equal({"GÓMEZ", "7"}, {F.TexApellido.Text, CStr(F.TblConceptoActual.Items.Count)})
             Elegir(F.TblHijos, "GÓMEZ Martín")
             Assert.Equal({"45123456", "10/6/2004"}, {F.TexNumeroHijo.Text, F.TexNacimientoHijo.Text})
 
@@ -235,6 +237,9 @@ Public Class EmpleadoTests
             Assert.Contains("Faltan datos requeridos.", Assert.Single(Mensajes(Sub() Privado(F, "BtnGuarDatHijo_Click"))))
             F.CmbEmpleado.SelectedIndex = 0
             F.TexNombreHijo.Text = "GÓMEZ Ana" : F.OpnHijo3.Checked = True : F.TexNumeroHijo.Text = "52000111"
+            ' Al volver de otra ventana siguen el empleado elegido y el aviso de datos sin guardar.
+            Privado(F, "NHijo_Activated")
+            Assert.Contains("no guardó", String.Concat(Mensajes(Sub() Privado(F, "NHijo_Closing", F, New ComponentModel.CancelEventArgs), DialogResult.Yes)))
             Assert.Empty(Mensajes(Sub() Privado(F, "BtnGuarDatHijo_Click")))
             Assert.Equal({"1", "GÓMEZ Ana", "C.I.", "52000111", ""}, Valores("SELECT * FROM SHijos", "Legajo", "ApellidoNombreHijo", "DocumentoHijo", "NumeroHijo", "NacimientoHijo"))
         End Using
