@@ -383,6 +383,9 @@ Public Class ILibro
                     NumeroPaginaImpresion = 0
                 End If
             End If
+            ' The sheet number goes back to its start too, as in the header sheets, so printing from
+            ' the preview numbers the sheets as the preview did.
+            If Not e.HasMorePages And ChcNumeracion.Checked Then NumeroHojaLibro = TexNumeracion.Text
             If BloqueoActivo Then
                 LanbeRen.TmrBloqueo.Start()
             End If

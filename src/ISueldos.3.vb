@@ -180,15 +180,15 @@ Partial Friend Class ISueldos
                     NetoActual = NetoR ' Neto Actual lo guardo para cuando lo reste al Nuevo neto
                     ' The net is raised to a multiple of 0.5 and never lowered. For 1234.70, Tp is
                     ' 0.2 and the net becomes 1235, a difference of 0.30. For 1234.20, Tp is -0.3
-                    ' and it becomes 1234.50. A net with no cents, such as 1234.00, also gets Tp =
-                    ' -0.5 and becomes 1234.50.
+                    ' and it becomes 1234.50. A net with no cents, such as 1234.00, gets Tp = -0.5
+                    ' and stays as it is, as 1234.50 does.
                     Dim Tp As Double = NetoR - Int(NetoR) - 0.5
                     Select Case Tp
                         Case Is > 0
                             NetoR = Int(NetoR) + 1
                             NetoDiferencia = NetoR - NetoActual
                             Call SubConceptoFAdicionalRedondeo(NetoDiferencia, FilaRedondeo)
-                        Case 0
+                        Case 0, -0.5
                         Case Is < 0
                             NetoR = Int(NetoR) + 0.5
                             NetoDiferencia = NetoR - NetoActual

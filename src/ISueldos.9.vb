@@ -84,8 +84,8 @@ Partial Friend Class ISueldos
 
                     ' The parity of IndicadorLeftLetraIrDosRecibos picks the copy. Even values cut
                     ' the text at "Firma empleador" and odd values cut it at "Firma empleado". The
-                    ' counter goes up once per PrintPage call, so successive printed pages
-                    ' alternate between the two copies.
+                    ' counter goes up once per PrintPage call and once per skipped page, so
+                    ' successive pages alternate between the two copies.
                     If IndicadorLeftLetraIrDosRecibos / 2 = Int(IndicadorLeftLetraIrDosRecibos / 2) Then
 
                         ' Mid is 1-based, while PuntoIrt counts the characters already consumed,
@@ -216,6 +216,10 @@ Partial Friend Class ISueldos
 
                     End If
 
+                    ' A skipped page is a copy as well: the next one is the other copy, and after the
+                    ' employer copy it belongs to the next receipt.
+                    If IndicadorLeftLetraIrDosRecibos / 2 = Int(IndicadorLeftLetraIrDosRecibos / 2) Then Private_I = Private_I + 1
+                    IndicadorLeftLetraIrDosRecibos = IndicadorLeftLetraIrDosRecibos + 1
                     PuntoIrt = PuntoIrt + MiCantCaracteFinal
 
                 End While
@@ -458,7 +462,7 @@ Partial Friend Class ISueldos
                         On Error GoTo 0
 
                         ' Each sheet here holds one whole receipt, so Private_I advances once per
-                        ' printed page.
+                        ' sheet, printed or skipped.
                         Private_I = Private_I + 1
 
                         ' In this layout one slice runs through "Firma empleador" and is drawn as
@@ -472,6 +476,8 @@ Partial Friend Class ISueldos
 
                     End If
 
+                    ' A skipped sheet holds a receipt as well, so the next one reads the next count.
+                    Private_I = Private_I + 1
                     PuntoIrt = PuntoIrt + MiCantCaracteFinal
 
                 End While
@@ -662,6 +668,8 @@ Partial Friend Class ISueldos
 
                 End If
 
+                ' A skipped page is a copy as well, so the next one is the other copy.
+                IndicadorLeftLetraIrDosRecibos = IndicadorLeftLetraIrDosRecibos + 1
                 PuntoIrt = PuntoIrt + MiCantCaracteFinal
 
             End While

@@ -46,6 +46,25 @@ Module Sueldos8
         Return Control.GetPreviewPageInfo.Length
     End Function
 
+    ' Las páginas de un documento como imágenes PNG: todas, o sólo la página Numero, como un rango de impresión.
+    Function Imagenes(ByVal Documento As PrintDocument, Optional ByVal Numero As Integer = 0) As List(Of Byte())
+        Dim Control As New PreviewPrintController
+        Documento.PrintController = Control
+        If Numero > 0 Then
+            Documento.PrinterSettings.PrintRange = PrintRange.SomePages
+            Documento.PrinterSettings.FromPage = Numero : Documento.PrinterSettings.ToPage = Numero
+        End If
+        Documento.Print()
+        Documento.PrinterSettings.PrintRange = PrintRange.AllPages
+        Documento.PrintController = New StandardPrintController
+        Return Control.GetPreviewPageInfo.Select(Function(Pagina)
+                                                      Using Imagen As New Drawing.Bitmap(Pagina.Image), Flujo As New MemoryStream
+                                                          Imagen.Save(Flujo, Drawing.Imaging.ImageFormat.Png)
+                                                          Return Flujo.ToArray
+                                                      End Using
+                                                  End Function).ToList
+    End Function
+
     ' Elige un ítem del menú Administración como lo hace un clic.
     Sub Menu(ByVal Ventana As LanbeRen, ByVal Indice As Integer)
         Dim Item As MenuItem = Ventana.MainMenu.MenuItems(1).MenuItems(Indice)
@@ -134,7 +153,11 @@ Public Class SueldosTests
 
     <Fact>
     Public Sub RecibosDelModeloDosPorHoja()
-        Dim Sueldos As ISueldos = Consulta(Principal(), Modelo)
+        Dim Ventana As LanbeRen = Principal()
+        ' GÓMEZ con un concepto menos que FERNÁNDEZ: la segunda copia de cada hoja va más arriba.
+        Filas("Parcial", Modelo, " AND Legajo = 1 AND Concepto = 'Presentismo'")(0).Delete()
+        BDTblSueldo9.Update(TTblSueldo9)
+        Dim Sueldos As ISueldos = Consulta(Ventana, Modelo)
         Sueldos.ChcPrevisualizar.Checked = True
         Sueldos.Chc2Recibos.Checked = True
         Assert.Contains("recibos de la liquidación Demo", String.Join("|", Dialogos8(Sub() Sueldos.BtnRecibos.PerformClick())))
@@ -142,6 +165,27 @@ Public Class SueldosTests
         Assert.Equal(4, Text.RegularExpressions.Regex.Matches(Texto, "RECIBO DE HABERES").Count)
         Assert.Contains("Son pesos :  un mil cuatrocientos cuarenta y nueve con 50/100", Texto)
         Assert.Equal(2, Paginas(Sueldos.PrintDocumento2R))
+        ' Una página impresa sola es la misma que en la impresión completa: una hoja por recibo, y
+        ' luego una copia por página.
+        Assert.Equal(Imagenes(Sueldos.PrintDocumento2R)(1), Assert.Single(Imagenes(Sueldos.PrintDocumento2R, 2)))
+        Sueldos.Chc2Recibos.Checked = False
+        Dialogos8(Sub() Sueldos.BtnRecibos.PerformClick())
+        Dim Todas As List(Of Byte()) = Imagenes(Sueldos.PrintDocumento2R)
+        Assert.Equal(4, Todas.Count)
+        Assert.Equal(Todas(1), Assert.Single(Imagenes(Sueldos.PrintDocumento2R, 2)))
+        Assert.Equal(Todas(2), Assert.Single(Imagenes(Sueldos.PrintDocumento2R, 3)))
+        ' Con más de 7 conceptos, dos por hoja da una página por copia.
+        For Each Fila As DataRow In Filas("Parcial", Modelo, " AND Concepto = 'Obra social'").Cast(Of DataRow).ToList
+            For Extra As Integer = 1 To 3
+                TTblSueldo9.Rows.Add(Fila.ItemArray)("Concepto") = "Extra " & Extra
+            Next
+        Next
+        BDTblSueldo9.Update(TTblSueldo9)
+        Sueldos.Chc2Recibos.Checked = True
+        Dialogos8(Sub() Sueldos.BtnRecibos.PerformClick())
+        Todas = Imagenes(Sueldos.PrintDocumento2R)
+        Assert.Equal(4, Todas.Count)
+        Assert.Equal(Todas(2), Assert.Single(Imagenes(Sueldos.PrintDocumento2R, 3)))
         Sueldos.Close()
     End Sub
 
@@ -149,12 +193,20 @@ Public Class SueldosTests
     Public Sub EliminarAdicionarYModificarUnConceptoRecalculan()
         Dim Ventana As LanbeRen = Principal()
         Generar(Ventana, "FEBRERO 2025").Close()
+        ' Un legajo de tres cifras: "100  FERNÁNDEZ   Laura".
+        For Each Tabla In {"Empleado", "Valores"}
+            For Each Fila As DataRow In Filas(Tabla, "FEBRERO 2025", " AND Legajo = 2") : Fila("Legajo") = 100 : Next
+            BDTblSueldo9.Update(TTblSueldo9)
+        Next
+        SubAbrirTblBD("SELECT * FROM SEmpleados WHERE Legajo = 2")
+        TTbl.Rows(0)("Legajo") = 100
+        BDTbl.Update(TTbl)
         Dim Sueldos As ISueldos = Consulta(Ventana, "FEBRERO 2025")
         Sueldos.ListaEmpleado.SelectedIndex = 1
         Sueldos.TblConcepto.Items(0).Selected = True
         Dialogos8(Sub() Sueldos.BtnEliminarConcepto.PerformClick(), DialogResult.Yes)
         Assert.Empty(Filas("Valores", "FEBRERO 2025"))
-        Assert.Equal(99.0, CDbl(Filas("Resultado", "FEBRERO 2025", " AND Legajo = 2")(0)("Bruto")))
+        Assert.Equal(99.0, CDbl(Filas("Resultado", "FEBRERO 2025", " AND Legajo = 100")(0)("Bruto")))
 
         Dim Adicion As New IAConcepto
         Dialogos8(Sub() Adicion.Show())
@@ -162,17 +214,32 @@ Public Class SueldosTests
         Adicion.TexMulti.Text = "160"
         Dialogos8(Sub() Privado(Adicion, "BtnAceptar_Click"))
         Dim Valor As DataRow = Filas("Valores", "FEBRERO 2025")(0)
-        Assert.Equal({"2", "Horas normales", "Operario", "160"}, {Valor("Legajo").ToString, Valor("Concepto").ToString, Valor("Categoria").ToString, Valor("Multiplicador").ToString})
-        Assert.Equal(1419.0, CDbl(Filas("Resultado", "FEBRERO 2025", " AND Legajo = 2")(0)("Bruto")))
+        Assert.Equal({"100", "FERNÁNDEZ", "Laura", "Horas normales", "Operario", "160"}, {Valor("Legajo").ToString, Valor("Apellido").ToString, Valor("Nombre").ToString, Valor("Concepto").ToString, Valor("Categoria").ToString, Valor("Multiplicador").ToString})
+        Assert.Equal({"FERNÁNDEZ", "Laura"}, {Filas("Parcial", "FEBRERO 2025", " AND Concepto = 'Horas normales'")(0)("Apellido").ToString, TTblSueldo9.Rows(0)("Nombre").ToString})
+        Assert.Equal(1419.0, CDbl(Filas("Resultado", "FEBRERO 2025", " AND Legajo = 100")(0)("Bruto")))
 
         Sueldos.TblConcepto.Items(0).Selected = True
         Dim Modificacion As New IMFConcepto
         Dialogos8(Sub() Modificacion.Show())
         Modificacion.TexMulti.Text = "170"
         Dialogos8(Sub() Privado(Modificacion, "BtnAceptar_Click"))
-        Dim Resultado As DataRow = Filas("Resultado", "FEBRERO 2025", " AND Legajo = 2")(0)
+        Dim Resultado As DataRow = Filas("Resultado", "FEBRERO 2025", " AND Legajo = 100")(0)
         Assert.Equal({1501.5F, 1246.26F}, {CSng(Resultado("Bruto")), CSng(Resultado("Neto"))})
         Assert.Equal("un mil doscientos cuarenta y seis con 26/100", Resultado("Letra"))
+
+        ' Con ajuste de redondeo, un neto sin centavos queda como está.
+        Dim Ajuste As DataRow = Filas("Parcial", "FEBRERO 2025", " AND Concepto = 'Horas normales'")(0)
+        Ajuste = TTblSueldo9.Rows.Add(Ajuste.ItemArray)
+        Ajuste("Concepto") = "Ajuste redondeo" : Ajuste("Tipo") = "FA" : Ajuste("Orden") = 1000 : Ajuste("FormulaValor") = "0" : Ajuste("FormulaMulti") = DBNull.Value
+        BDTblSueldo9.Update(TTblSueldo9)
+        Sueldos.TblConcepto.Items(0).Selected = True
+        Modificacion = New IMFConcepto
+        Dialogos8(Sub() Modificacion.Show())
+        Modificacion.TexMulti.Text = "388"
+        Dialogos8(Sub() Privado(Modificacion, "BtnAceptar_Click"))
+        Resultado = Filas("Resultado", "FEBRERO 2025", " AND Legajo = 100")(0)
+        Assert.Equal({3300.0F, 2739.0F}, {CSng(Resultado("Bruto")), CSng(Resultado("Neto"))})
+        Assert.Equal(0.0, CDbl(Filas("Parcial", "FEBRERO 2025", " AND Concepto = 'Ajuste redondeo'")(0)("Resultado")))
         Sueldos.Close()
     End Sub
 
@@ -206,11 +273,15 @@ Public Class SueldosTests
         Assert.Contains("Antes debe seleccionar una Liquidación de Sueldos.", String.Join("|", Dialogos8(Sub() Libro.BtnLibro.PerformClick())))
         GlbListaSueldo = Modelo
         Libro.ChcPrevisualizarLibro.Checked = True
+        Libro.ChcEncabezado.Checked = True : Libro.ChcNumeracion.Checked = True : Libro.TexNumeracion.Text = "7"
         Dialogos8(Sub() Libro.BtnLibro.PerformClick())
+        ' Tras la vista previa, imprimir desde ella numera de nuevo desde la hoja 7.
+        Assert.Equal(7, Privado(Libro, "NumeroHojaLibro"))
         Dim Texto As String = Privado(Libro, "InformacionImpresion")
         Assert.Contains("GÓMEZ Martín", Texto)
         Assert.Contains("1.177,77", Texto)
         Assert.Equal(1, Paginas(Libro.PrintDocumento))
+        Assert.Equal(7, Privado(Libro, "NumeroHojaLibro"))
 
         Libro.ChcPrevisualizarEncabezado.Checked = True
         Libro.TexHoja.Text = "3"
