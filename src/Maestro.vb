@@ -401,7 +401,7 @@ Friend Class Maestro
             ' the form leaves room for WebComunicacion, which starts at y 396. At 428 the form
             ' ends above it.
             If Rnd() >= 0.5 Then
-                WebComunicacion.Navigate("file:///C:/Users/Usuario/Documents/TelteRix/Desarrollo%20software/ST2010%20VB2010%20Express%2060/propaganda5.htm")
+                WebComunicacion.Navigate(Application.StartupPath & "/propaganda5.htm")
                 Me.Height = 514
             Else
                 Me.Height = 428
