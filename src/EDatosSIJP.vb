@@ -28,6 +28,7 @@ Friend Class EDatosSIJP
         frmEformula.TexExpresionFormula.Text = Me.TexValorNumerico.Text ' el contenido de vlados se traslada al formulario EFormula
 
         Call Operacion.SubLlamarEFormula(TexValorNumerico, frmEformula)
+        If Not Cancelar Then DatosNoGuardados = True
 
     End Sub
 
@@ -150,6 +151,8 @@ Friend Class EDatosSIJP
 
     Private Sub EDatosSIJP_Activated(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Me.Activated
         Try
+            ' Unsaved edits stay on screen; Modificar reloads the list once they are saved.
+            If DatosNoGuardados Then Exit Sub
             Call Operacion.SubAbrirTblBD("SELECT * FROM SCampoSIJP " & _
                                          "ORDER BY Inicio, NombreCampo")
             Dim TIndice As Integer

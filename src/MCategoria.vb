@@ -95,6 +95,7 @@ Friend Class MCategoria
 				BtnEliminar.Enabled = True
 				' Keeps the name as loaded, to detect renames and to reselect it on reactivation.
 				SeleccionCategoria = CmbCategoria.Text
+				DatosNoGuardados = False
 			End If
 			Me.Cursor = System.Windows.Forms.Cursors.Default
 		Catch Ex As Exception
@@ -109,11 +110,12 @@ Friend Class MCategoria
 	
 	''' <summary>
 	''' Runs each time the window regains focus. It rebuilds the list from the database and
-	''' reselects the last category by name.
+	''' reselects the last category by name; unsaved edits are left on screen as they are.
 	''' </summary>
 	Private Sub MCategoria_Activated(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Activated
 		Dim VarTDR As System.Data.DataRow
 		Try
+			If DatosNoGuardados Then Exit Sub
 			SubAbrirTblBD("SELECT * FROM SCategoria ORDER BY Categoria")
 			SubLimpiarTex()
 			CmbCategoria.Items.Clear()
@@ -156,9 +158,9 @@ Friend Class MCategoria
 		LanbeRen.BarraEstado.Panels.Item(0).Text = ""
 	End Sub
 	
-	Private Sub TexObservacion_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles TexObservacion.KeyPress
-		' Only typing in the notes marks the data unsaved. Edits to the name never raise the
-		' warning.
+	Private Sub TexObservacion_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles TexObservacion.KeyPress, TexNombre.KeyPress
+		' Typing in the name or the notes marks the data unsaved; the boxes filled by a selection
+		' do not.
 		DatosNoGuardados = True
 	End Sub
 

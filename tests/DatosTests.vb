@@ -81,6 +81,12 @@ Public Class DatosTests
         Mensajes(Sub() Categorias.CmbCategoria.SelectedItem = "Operario", DialogResult.Yes)
         Mensajes(Sub() Privado(Categorias, "BtnGuarDat_Click"))
         Assert.Equal({"EMPRESA MODELO S.A.|Administrativo|Oficina", "EMPRESA MODELO S.A.|Operario|Personal jornalizado"}, Valores("SELECT * FROM SCategoria WHERE Categoria <> 'Sin Categoría' ORDER BY Categoria"))
+        ' Un nombre escrito queda sin guardar aunque se vuelva de otra ventana, y al cerrar se pregunta por él.
+        Privado(Categorias.TexNombre, "OnKeyPress", New KeyPressEventArgs("s"c))
+        Categorias.TexNombre.Text = "Administrativos"
+        Privado(Categorias, "MCategoria_Activated")
+        Assert.Equal("Administrativos", Categorias.TexNombre.Text)
+        Assert.Contains("no guardó", String.Concat(Mensajes(Sub() Privado(Categorias, "MCategoria_FormClosing", Categorias, New FormClosingEventArgs(CloseReason.UserClosing, False)), DialogResult.Yes)))
     End Sub
 
     <Fact>
@@ -248,10 +254,24 @@ Public Class DatosTests
         Dim Item As MenuItem = Sueldos8.Principal().MainMenu.MenuItems(2).MenuItems(9).MenuItems(3)
         Mensajes(Sub() Pulsar(frmMaestro.BtnEstructuraSIJP))
         Dim Estructura As EDatosSIJP = Application.OpenForms.OfType(Of EDatosSIJP)().Last()
+        ' Una fórmula hecha en el editor queda sin guardar aunque se vuelva de otra ventana.
+        Estructura.TblDato.Items.Cast(Of ListViewItem).First(Function(i) i.SubItems(2).Text = "Remuneración total").Selected = True
+        Dim Editor As EFormula = Privado(Estructura, "frmEformula"), Reloj As New Timer With {.Interval = 100}
+        AddHandler Reloj.Tick, Sub()
+                                   If Not Editor.Visible Then Return
+                                   Reloj.Stop()
+                                   Editor.TexExpresionFormula.Text = """TotalBruto""*2"
+                                   Privado(Editor, "BtnAceptar_Click")
+                               End Sub
+        Reloj.Start()
+        Privado(Estructura, "BtnFormula_Click")
+        Privado(Estructura, "EDatosSIJP_Activated")
+        Assert.Equal("""TotalBruto""*2", Estructura.TexValorNumerico.Text)
         Dim Cuil = Function() Estructura.TblDato.Items.Cast(Of ListViewItem).First(Function(i) i.SubItems(2).Text = "CUIL")
         Cuil().Selected = True
         Privado(Estructura, "TexLargo_KeyPress", Estructura.TexLargo, New KeyPressEventArgs("0"c))
         Estructura.TexLargo.Text = "10"
+        Privado(Estructura, "EDatosSIJP_Activated") ' vuelve de otra ventana con el cambio sin guardar
         Mensajes(Sub() Privado(Estructura, "BtnModificar_Click"))
         Assert.Equal("10", Cuil().SubItems(4).Text)
         Assert.Contains("CUIL el largo es necesario que sea 11 en vez de 10", String.Concat(Mensajes(Sub() Estructura.Close(), DialogResult.Yes)))
