@@ -263,28 +263,23 @@ Public Class TDEmpresa
         'ésta forma de conectar con la base de la Empresa es para toda la información detallada.
         Dim CBDTbl As OleDbCommandBuilder
 
-        ' Errors are passed on, so BtnTransferir_Click shows them and copies no rows from a
+        ' Errors are not caught here: BtnTransferir_Click shows them and copies no rows from a
         ' table that was not opened.
-        Try
-            ' The file path depends on RutaEmpleadorOrigen, which BtnTransferir_Click must set
-            ' before calling this.
-            BDTblOrigen = New OleDbDataAdapter(SeleccionSQL, "Provider=Microsoft.Jet.OLEDB.4.0; Data Source=" & Ruta & RutaEmpleadorOrigen & "director.mdb;Jet OLEDB:Database Password=YOUR_DB_PASSWORD")
-            CBDTbl = New OleDbCommandBuilder(BDTblOrigen)
-            ' Brackets are needed because some copied columns have names Jet cannot read bare,
-            ' such as "Jornal/Mensual" in SEmpleados.
-            CBDTbl.QuotePrefix = "["
-            CBDTbl.QuoteSuffix = "]"
-            ' GetUpdateCommand and GetDeleteCommand throw when the selected table has no primary
-            ' key or unique column. This happens even though the transfer only adds rows.
-            BDTblOrigen.UpdateCommand = CBDTbl.GetUpdateCommand
-            BDTblOrigen.InsertCommand = CBDTbl.GetInsertCommand
-            BDTblOrigen.DeleteCommand = CBDTbl.GetDeleteCommand
-            TTblOrigen = New DataTable
-            BDTblOrigen.Fill(TTblOrigen)
-
-        Catch ExceptionError As Exception
-            Throw
-        End Try
+        ' The file path depends on RutaEmpleadorOrigen, which BtnTransferir_Click must set
+        ' before calling this.
+        BDTblOrigen = New OleDbDataAdapter(SeleccionSQL, "Provider=Microsoft.Jet.OLEDB.4.0; Data Source=" & Ruta & RutaEmpleadorOrigen & "director.mdb;Jet OLEDB:Database Password=YOUR_DB_PASSWORD")
+        CBDTbl = New OleDbCommandBuilder(BDTblOrigen)
+        ' Brackets are needed because some copied columns have names Jet cannot read bare,
+        ' such as "Jornal/Mensual" in SEmpleados.
+        CBDTbl.QuotePrefix = "["
+        CBDTbl.QuoteSuffix = "]"
+        ' GetUpdateCommand and GetDeleteCommand throw when the selected table has no primary
+        ' key or unique column. This happens even though the transfer only adds rows.
+        BDTblOrigen.UpdateCommand = CBDTbl.GetUpdateCommand
+        BDTblOrigen.InsertCommand = CBDTbl.GetInsertCommand
+        BDTblOrigen.DeleteCommand = CBDTbl.GetDeleteCommand
+        TTblOrigen = New DataTable
+        BDTblOrigen.Fill(TTblOrigen)
     End Sub
 
     Sub SubAbrirTblBDDestino(ByVal SeleccionSQL As String)
@@ -292,21 +287,16 @@ Public Class TDEmpresa
         'ésta forma de conectar con la base de la Empresa es para toda la información detallada.
         Dim CBDTbl As OleDbCommandBuilder
 
-        Try
-            ' The file path depends on RutaEmpleadorDestino, which BtnTransferir_Click must set
-            ' before calling this.
-            BDTblDestino = New OleDbDataAdapter(SeleccionSQL, "Provider=Microsoft.Jet.OLEDB.4.0; Data Source=" & Ruta & RutaEmpleadorDestino & "director.mdb;Jet OLEDB:Database Password=YOUR_DB_PASSWORD")
-            CBDTbl = New OleDbCommandBuilder(BDTblDestino)
-            CBDTbl.QuotePrefix = "["
-            CBDTbl.QuoteSuffix = "]"
-            BDTblDestino.UpdateCommand = CBDTbl.GetUpdateCommand
-            BDTblDestino.InsertCommand = CBDTbl.GetInsertCommand
-            BDTblDestino.DeleteCommand = CBDTbl.GetDeleteCommand
-            TTblDestino = New DataTable
-            BDTblDestino.Fill(TTblDestino)
-
-        Catch ExceptionError As Exception
-            Throw
-        End Try
+        ' The file path depends on RutaEmpleadorDestino, which BtnTransferir_Click must set
+        ' before calling this.
+        BDTblDestino = New OleDbDataAdapter(SeleccionSQL, "Provider=Microsoft.Jet.OLEDB.4.0; Data Source=" & Ruta & RutaEmpleadorDestino & "director.mdb;Jet OLEDB:Database Password=YOUR_DB_PASSWORD")
+        CBDTbl = New OleDbCommandBuilder(BDTblDestino)
+        CBDTbl.QuotePrefix = "["
+        CBDTbl.QuoteSuffix = "]"
+        BDTblDestino.UpdateCommand = CBDTbl.GetUpdateCommand
+        BDTblDestino.InsertCommand = CBDTbl.GetInsertCommand
+        BDTblDestino.DeleteCommand = CBDTbl.GetDeleteCommand
+        TTblDestino = New DataTable
+        BDTblDestino.Fill(TTblDestino)
     End Sub
 End Class
