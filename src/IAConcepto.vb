@@ -37,6 +37,10 @@ Friend Class IAConcepto
             ' Carga concepto en tabla Conceptos
             '----------------------------------
             Emp = frmISueldos.TblConcepto.Items.Count - 1
+            ' The list shows "Legajo  Apellido   Nombre": the space after the surname is searched
+            ' for past the two after the legajo. For "12  Perez   Juan", that space is at 10, so
+            ' the surname is the 7 characters from 3 and Right takes "Juan".
+            Dim FinApellido As Integer = InStr(InStr(frmISueldos.ListaEmpleado.Text, " ") + 2, frmISueldos.ListaEmpleado.Text, " ")
             ' SelectedItems(0) throws when nothing is selected. The Catch shows the message and
             ' the dialog stays open. The list entry is added before any database write, so a later
             ' failure leaves it shown.
@@ -53,11 +57,8 @@ Friend Class IAConcepto
                 ' The length passed is the 1-based position of the first space, so the space is
                 ' kept. For "012 Perez Juan", InStr gives 4 and Legajo becomes "012 ".
                 NuevaFila.Item("Legajo") = frmISueldos.ListaEmpleado.Text.Substring(0, InStr(frmISueldos.ListaEmpleado.Text, " "))             'Legajo Empleado
-                NuevaFila.Item("Apellido") = Trim(Mid(frmISueldos.ListaEmpleado.Text, InStr(frmISueldos.ListaEmpleado.Text, " "), InStr(InStr(frmISueldos.ListaEmpleado.Text, " ") + 2, frmISueldos.ListaEmpleado.Text, " ") - InStr(frmISueldos.ListaEmpleado.Text, " "))) 'Apellido Empleado
-                ' The list shows "Legajo  Apellido   Nombre": the space after the surname is
-                ' searched for past the two after the legajo. For "12  Perez   Juan", that space
-                ' is at 10, so the surname is the 7 characters from 3 and Right takes "Juan".
-                NuevaFila.Item("Nombre") = Trim(Microsoft.VisualBasic.Right(frmISueldos.ListaEmpleado.Text, Len(frmISueldos.ListaEmpleado.Text) - InStr(InStr(frmISueldos.ListaEmpleado.Text, " ") + 2, frmISueldos.ListaEmpleado.Text, " ")))    'Nombre Empleado
+                NuevaFila.Item("Apellido") = Trim(Mid(frmISueldos.ListaEmpleado.Text, InStr(frmISueldos.ListaEmpleado.Text, " "), FinApellido - InStr(frmISueldos.ListaEmpleado.Text, " "))) 'Apellido Empleado
+                NuevaFila.Item("Nombre") = Trim(Microsoft.VisualBasic.Right(frmISueldos.ListaEmpleado.Text, Len(frmISueldos.ListaEmpleado.Text) - FinApellido))    'Nombre Empleado
                 NuevaFila.Item("Concepto") = TblConceptoDisponible.SelectedItems(0).SubItems(1).Text
                 NuevaFila.Item("Categoria") = Trim(TblConceptoDisponible.SelectedItems(0).SubItems(3).Text)
                 NuevaFila.Item("Tipo") = "FH"
@@ -78,8 +79,8 @@ Friend Class IAConcepto
             NuevaFila2 = TTblSueldo2.NewRow
             NuevaFila2.Item("NombreSueldo") = frmISueldos.ListaSueldo.Text                                                                           'NombreSueldo
             NuevaFila2.Item("Legajo") = frmISueldos.ListaEmpleado.Text.Substring(0, InStr(frmISueldos.ListaEmpleado.Text, " "))                      'Legajo Empleado
-            NuevaFila2.Item("Apellido") = Trim(Mid(frmISueldos.ListaEmpleado.Text, InStr(frmISueldos.ListaEmpleado.Text, " "), InStr(InStr(frmISueldos.ListaEmpleado.Text, " ") + 2, frmISueldos.ListaEmpleado.Text, " ") - InStr(frmISueldos.ListaEmpleado.Text, " "))) 'Apellido Empleado
-            NuevaFila2.Item("Nombre") = Trim(Microsoft.VisualBasic.Right(frmISueldos.ListaEmpleado.Text, Len(frmISueldos.ListaEmpleado.Text) - InStr(InStr(frmISueldos.ListaEmpleado.Text, " ") + 2, frmISueldos.ListaEmpleado.Text, " "))) 'Nombre Empleado
+            NuevaFila2.Item("Apellido") = Trim(Mid(frmISueldos.ListaEmpleado.Text, InStr(frmISueldos.ListaEmpleado.Text, " "), FinApellido - InStr(frmISueldos.ListaEmpleado.Text, " "))) 'Apellido Empleado
+            NuevaFila2.Item("Nombre") = Trim(Microsoft.VisualBasic.Right(frmISueldos.ListaEmpleado.Text, Len(frmISueldos.ListaEmpleado.Text) - FinApellido)) 'Nombre Empleado
             ' Maps the display name back to the two-letter code used in Load. FH stores the typed
             ' Multiplicador, FM stores both formulas, and every type stores FormulaValor, which the
             ' recalculation values. A name not listed leaves Tipo unset.
