@@ -39,11 +39,7 @@ Module Sueldos8
 
     ' Las páginas que da un documento por su propio manejador PrintPage.
     Function Paginas(ByVal Documento As PrintDocument) As Integer
-        Dim Control As New PreviewPrintController
-        Documento.PrintController = Control
-        Documento.Print()
-        Documento.PrintController = New StandardPrintController
-        Return Control.GetPreviewPageInfo.Length
+        Return Imagenes(Documento).Count
     End Function
 
     ' Las páginas de un documento como imágenes PNG: todas, o sólo la página Numero, como un rango de impresión.
